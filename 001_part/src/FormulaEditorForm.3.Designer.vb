@@ -1,0 +1,4 @@
+Partial Class FormulaEditorForm
+    Inherits System.Windows.Forms.Form
+
+End Class

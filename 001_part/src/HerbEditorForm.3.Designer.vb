@@ -1,0 +1,4 @@
+Partial Class HerbEditorForm
+    Inherits System.Windows.Forms.Form
+
+End Class

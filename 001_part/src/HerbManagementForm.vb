@@ -1,0 +1,4 @@
+Partial Class HerbManagementForm
+    Inherits System.Windows.Forms.Form
+
+End Class

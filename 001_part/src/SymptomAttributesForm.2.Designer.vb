@@ -1,0 +1,1293 @@
+Partial Class SymptomAttributesForm
+    Inherits System.Windows.Forms.Form
+
+    '注意: 以下过程是 Windows 窗体设计器所必需的
+    '可以使用 Windows 窗体设计器修改它。
+    '不要使用代码编辑器修改它。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ComboBox_zzsx = New System.Windows.Forms.ComboBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.GroupBox_xu = New System.Windows.Forms.GroupBox
+        Me.FlowLayoutPanel3 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Label_xu_qixu = New System.Windows.Forms.Label
+        Me.ComboBox_xu_qixu = New System.Windows.Forms.ComboBox
+        Me.Label_xu_xuexu = New System.Windows.Forms.Label
+        Me.ComboBox_xu_xiexu = New System.Windows.Forms.ComboBox
+        Me.Label_xu_yingxu = New System.Windows.Forms.Label
+        Me.ComboBox_xu_yingxu = New System.Windows.Forms.ComboBox
+        Me.Label_xu_yangxu = New System.Windows.Forms.Label
+        Me.ComboBox_xu_yangxu = New System.Windows.Forms.ComboBox
+        Me.Label_xu_jingxu = New System.Windows.Forms.Label
+        Me.ComboBox_xu_jingxu = New System.Windows.Forms.ComboBox
+        Me.Label_xu_jnxu = New System.Windows.Forms.Label
+        Me.ComboBox_xu_jnxu = New System.Windows.Forms.ComboBox
+        Me.GroupBox_by = New System.Windows.Forms.GroupBox
+        Me.FlowLayoutPanel4 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Label_by_fong = New System.Windows.Forms.Label
+        Me.ComboBox_by_fong = New System.Windows.Forms.ComboBox
+        Me.Label_by_han = New System.Windows.Forms.Label
+        Me.ComboBox_by_han = New System.Windows.Forms.ComboBox
+        Me.Label_by_shu = New System.Windows.Forms.Label
+        Me.ComboBox_by_su = New System.Windows.Forms.ComboBox
+        Me.Label_by_si = New System.Windows.Forms.Label
+        Me.ComboBox_by_si = New System.Windows.Forms.ComboBox
+        Me.Label_by_zao = New System.Windows.Forms.Label
+        Me.ComboBox_by_zao = New System.Windows.Forms.ComboBox
+        Me.Label_by_re = New System.Windows.Forms.Label
+        Me.ComboBox_by_re = New System.Windows.Forms.ComboBox
+        Me.Label_by_du = New System.Windows.Forms.Label
+        Me.ComboBox_by_du = New System.Windows.Forms.ComboBox
+        Me.Label_by_tang = New System.Windows.Forms.Label
+        Me.ComboBox_by_tang = New System.Windows.Forms.ComboBox
+        Me.Label_by_huo = New System.Windows.Forms.Label
+        Me.ComboBox_by_huo = New System.Windows.Forms.ComboBox
+        Me.Label_by_cong = New System.Windows.Forms.Label
+        Me.ComboBox_by_cong = New System.Windows.Forms.ComboBox
+        Me.Label_by_xueyu = New System.Windows.Forms.Label
+        Me.ComboBox_by_xueyu = New System.Windows.Forms.ComboBox
+        Me.Label_by_shuiyun = New System.Windows.Forms.Label
+        Me.ComboBox_by_shuiyun = New System.Windows.Forms.ComboBox
+        Me.Label_by_qizhi = New System.Windows.Forms.Label
+        Me.ComboBox_by_qizi = New System.Windows.Forms.ComboBox
+        Me.Label_by_sizi = New System.Windows.Forms.Label
+        Me.ComboBox_by_shizi = New System.Windows.Forms.ComboBox
+        Me.Label_jk = New System.Windows.Forms.Label
+        Me.ComboBox_jk = New System.Windows.Forms.ComboBox
+        Me.Label233 = New System.Windows.Forms.Label
+        Me.GroupBox_bw = New System.Windows.Forms.GroupBox
+        Me.FlowLayoutPanel5 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Label_bw_xing = New System.Windows.Forms.Label
+        Me.ComboBox_bw_xing = New System.Windows.Forms.ComboBox
+        Me.Label_bw_xiaochang = New System.Windows.Forms.Label
+        Me.ComboBox_bw_xiaochong = New System.Windows.Forms.ComboBox
+        Me.Label_bw_gan = New System.Windows.Forms.Label
+        Me.ComboBox_bw_gan = New System.Windows.Forms.ComboBox
+        Me.Label_bw_dan = New System.Windows.Forms.Label
+        Me.ComboBox_bw_dan = New System.Windows.Forms.ComboBox
+        Me.Label_bw_pi = New System.Windows.Forms.Label
+        Me.ComboBox_bw_pi = New System.Windows.Forms.ComboBox
+        Me.Label_bw_wei = New System.Windows.Forms.Label
+        Me.ComboBox_bw_wei = New System.Windows.Forms.ComboBox
+        Me.Label_bw_fei = New System.Windows.Forms.Label
+        Me.ComboBox_bw_fei = New System.Windows.Forms.ComboBox
+        Me.Label_bw_dachang = New System.Windows.Forms.Label
+        Me.ComboBox_bw_dachang = New System.Windows.Forms.ComboBox
+        Me.Label_bw_sheng = New System.Windows.Forms.Label
+        Me.ComboBox_bw_sheng = New System.Windows.Forms.ComboBox
+        Me.Label_bw_panggang = New System.Windows.Forms.Label
+        Me.ComboBox_bw_pangguang = New System.Windows.Forms.ComboBox
+        Me.Label_bw_shongren = New System.Windows.Forms.Label
+        Me.ComboBox_bw_chongreng = New System.Windows.Forms.ComboBox
+        Me.Label_bw_sanjiao = New System.Windows.Forms.Label
+        Me.ComboBox_bw_sanjiao = New System.Windows.Forms.ComboBox
+        Me.Label_bw_shongjiao = New System.Windows.Forms.Label
+        Me.ComboBox_bw_shangjiao = New System.Windows.Forms.ComboBox
+        Me.Label_bw_zhongjiao = New System.Windows.Forms.Label
+        Me.ComboBox_bw_zhongjiao = New System.Windows.Forms.ComboBox
+        Me.Label_bw_xiajiao = New System.Windows.Forms.Label
+        Me.ComboBox_bw_xiajiao = New System.Windows.Forms.ComboBox
+        Me.Label_bw_nvzhibao = New System.Windows.Forms.Label
+        Me.ComboBox_bw_nvzhibao = New System.Windows.Forms.ComboBox
+        Me.Label241 = New System.Windows.Forms.Label
+        Me.GroupBox_bingxing = New System.Windows.Forms.GroupBox
+        Me.FlowLayoutPanel2 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Label_bx_han = New System.Windows.Forms.Label
+        Me.ComboBox_bx_han = New System.Windows.Forms.ComboBox
+        Me.Label_bx_re = New System.Windows.Forms.Label
+        Me.ComboBox_bx_re = New System.Windows.Forms.ComboBox
+        Me.Label_bx_hrjz = New System.Windows.Forms.Label
+        Me.ComboBox_bx_hrjz = New System.Windows.Forms.ComboBox
+        Me.Label_bx_xu = New System.Windows.Forms.Label
+        Me.ComboBox_bx_xu = New System.Windows.Forms.ComboBox
+        Me.Label_bx_shi = New System.Windows.Forms.Label
+        Me.ComboBox_bx_shi = New System.Windows.Forms.ComboBox
+        Me.Label_bx_xushijz = New System.Windows.Forms.Label
+        Me.ComboBox_bx_xsjz = New System.Windows.Forms.ComboBox
+        Me.GroupBox_biaoli = New System.Windows.Forms.GroupBox
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.Label_biaozheng = New System.Windows.Forms.Label
+        Me.ComboBox_biaozheng = New System.Windows.Forms.ComboBox
+        Me.Label_lizheng = New System.Windows.Forms.Label
+        Me.ComboBox_lizheng = New System.Windows.Forms.ComboBox
+        Me.Label_bbblz = New System.Windows.Forms.Label
+        Me.ComboBox_banbiaobanlizheng = New System.Windows.Forms.ComboBox
+        Me.Label207 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox_xu.SuspendLayout()
+        Me.FlowLayoutPanel3.SuspendLayout()
+        Me.GroupBox_by.SuspendLayout()
+        Me.FlowLayoutPanel4.SuspendLayout()
+        Me.GroupBox_bw.SuspendLayout()
+        Me.FlowLayoutPanel5.SuspendLayout()
+        Me.GroupBox_bingxing.SuspendLayout()
+        Me.FlowLayoutPanel2.SuspendLayout()
+        Me.GroupBox_biaoli.SuspendLayout()
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'ComboBox_zzsx
+        '
+        Me.ComboBox_zzsx.FormattingEnabled = True
+        Me.ComboBox_zzsx.Location = New System.Drawing.Point(75, 12)
+        Me.ComboBox_zzsx.Name = "ComboBox_zzsx"
+        Me.ComboBox_zzsx.Size = New System.Drawing.Size(121, 20)
+        Me.ComboBox_zzsx.TabIndex = 0
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 12)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "症状属性"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.GroupBox_xu)
+        Me.GroupBox1.Controls.Add(Me.GroupBox_by)
+        Me.GroupBox1.Controls.Add(Me.GroupBox_bw)
+        Me.GroupBox1.Controls.Add(Me.GroupBox_bingxing)
+        Me.GroupBox1.Controls.Add(Me.GroupBox_biaoli)
+        Me.GroupBox1.Location = New System.Drawing.Point(14, 59)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(918, 377)
+        Me.GroupBox1.TabIndex = 52
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "症状属性"
+        '
+        'GroupBox_xu
+        '
+        Me.GroupBox_xu.Controls.Add(Me.FlowLayoutPanel3)
+        Me.GroupBox_xu.Location = New System.Drawing.Point(6, 132)
+        Me.GroupBox_xu.Name = "GroupBox_xu"
+        Me.GroupBox_xu.Size = New System.Drawing.Size(906, 58)
+        Me.GroupBox_xu.TabIndex = 40
+        Me.GroupBox_xu.TabStop = False
+        Me.GroupBox_xu.Text = "正气"
+        '
+        'FlowLayoutPanel3
+        '
+        Me.FlowLayoutPanel3.Controls.Add(Me.Label_xu_qixu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.ComboBox_xu_qixu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.Label_xu_xuexu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.ComboBox_xu_xiexu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.Label_xu_yingxu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.ComboBox_xu_yingxu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.Label_xu_yangxu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.ComboBox_xu_yangxu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.Label_xu_jingxu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.ComboBox_xu_jingxu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.Label_xu_jnxu)
+        Me.FlowLayoutPanel3.Controls.Add(Me.ComboBox_xu_jnxu)
+        Me.FlowLayoutPanel3.Location = New System.Drawing.Point(12, 14)
+        Me.FlowLayoutPanel3.Name = "FlowLayoutPanel3"
+        Me.FlowLayoutPanel3.Size = New System.Drawing.Size(894, 31)
+        Me.FlowLayoutPanel3.TabIndex = 16
+        '
+        'Label_xu_qixu
+        '
+        Me.Label_xu_qixu.AutoSize = True
+        Me.Label_xu_qixu.Location = New System.Drawing.Point(3, 6)
+        Me.Label_xu_qixu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_xu_qixu.Name = "Label_xu_qixu"
+        Me.Label_xu_qixu.Size = New System.Drawing.Size(35, 12)
+        Me.Label_xu_qixu.TabIndex = 5
+        Me.Label_xu_qixu.Text = "气虚 "
+        '
+        'ComboBox_xu_qixu
+        '
+        Me.ComboBox_xu_qixu.FormattingEnabled = True
+        Me.ComboBox_xu_qixu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_xu_qixu.Location = New System.Drawing.Point(44, 3)
+        Me.ComboBox_xu_qixu.Name = "ComboBox_xu_qixu"
+        Me.ComboBox_xu_qixu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_xu_qixu.TabIndex = 4
+        '
+        'Label_xu_xuexu
+        '
+        Me.Label_xu_xuexu.AutoSize = True
+        Me.Label_xu_xuexu.Location = New System.Drawing.Point(110, 6)
+        Me.Label_xu_xuexu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_xu_xuexu.Name = "Label_xu_xuexu"
+        Me.Label_xu_xuexu.Size = New System.Drawing.Size(35, 12)
+        Me.Label_xu_xuexu.TabIndex = 6
+        Me.Label_xu_xuexu.Text = "血虚 "
+        '
+        'ComboBox_xu_xiexu
+        '
+        Me.ComboBox_xu_xiexu.FormattingEnabled = True
+        Me.ComboBox_xu_xiexu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_xu_xiexu.Location = New System.Drawing.Point(151, 3)
+        Me.ComboBox_xu_xiexu.Name = "ComboBox_xu_xiexu"
+        Me.ComboBox_xu_xiexu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_xu_xiexu.TabIndex = 7
+        '
+        'Label_xu_yingxu
+        '
+        Me.Label_xu_yingxu.AutoSize = True
+        Me.Label_xu_yingxu.Location = New System.Drawing.Point(217, 6)
+        Me.Label_xu_yingxu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_xu_yingxu.Name = "Label_xu_yingxu"
+        Me.Label_xu_yingxu.Size = New System.Drawing.Size(35, 12)
+        Me.Label_xu_yingxu.TabIndex = 8
+        Me.Label_xu_yingxu.Text = "阴虚 "
+        '
+        'ComboBox_xu_yingxu
+        '
+        Me.ComboBox_xu_yingxu.FormattingEnabled = True
+        Me.ComboBox_xu_yingxu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_xu_yingxu.Location = New System.Drawing.Point(258, 3)
+        Me.ComboBox_xu_yingxu.Name = "ComboBox_xu_yingxu"
+        Me.ComboBox_xu_yingxu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_xu_yingxu.TabIndex = 9
+        '
+        'Label_xu_yangxu
+        '
+        Me.Label_xu_yangxu.AutoSize = True
+        Me.Label_xu_yangxu.Location = New System.Drawing.Point(324, 6)
+        Me.Label_xu_yangxu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_xu_yangxu.Name = "Label_xu_yangxu"
+        Me.Label_xu_yangxu.Size = New System.Drawing.Size(29, 12)
+        Me.Label_xu_yangxu.TabIndex = 10
+        Me.Label_xu_yangxu.Text = "阳虚"
+        '
+        'ComboBox_xu_yangxu
+        '
+        Me.ComboBox_xu_yangxu.FormattingEnabled = True
+        Me.ComboBox_xu_yangxu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_xu_yangxu.Location = New System.Drawing.Point(359, 3)
+        Me.ComboBox_xu_yangxu.Name = "ComboBox_xu_yangxu"
+        Me.ComboBox_xu_yangxu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_xu_yangxu.TabIndex = 11
+        '
+        'Label_xu_jingxu
+        '
+        Me.Label_xu_jingxu.AutoSize = True
+        Me.Label_xu_jingxu.Location = New System.Drawing.Point(425, 6)
+        Me.Label_xu_jingxu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_xu_jingxu.Name = "Label_xu_jingxu"
+        Me.Label_xu_jingxu.Size = New System.Drawing.Size(35, 12)
+        Me.Label_xu_jingxu.TabIndex = 12
+        Me.Label_xu_jingxu.Text = "津亏 "
+        '
+        'ComboBox_xu_jingxu
+        '
+        Me.ComboBox_xu_jingxu.FormattingEnabled = True
+        Me.ComboBox_xu_jingxu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_xu_jingxu.Location = New System.Drawing.Point(466, 3)
+        Me.ComboBox_xu_jingxu.Name = "ComboBox_xu_jingxu"
+        Me.ComboBox_xu_jingxu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_xu_jingxu.TabIndex = 13
+        '
+        'Label_xu_jnxu
+        '
+        Me.Label_xu_jnxu.AutoSize = True
+        Me.Label_xu_jnxu.Location = New System.Drawing.Point(532, 6)
+        Me.Label_xu_jnxu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_xu_jnxu.Name = "Label_xu_jnxu"
+        Me.Label_xu_jnxu.Size = New System.Drawing.Size(35, 12)
+        Me.Label_xu_jnxu.TabIndex = 14
+        Me.Label_xu_jnxu.Text = "精虚 "
+        '
+        'ComboBox_xu_jnxu
+        '
+        Me.ComboBox_xu_jnxu.FormattingEnabled = True
+        Me.ComboBox_xu_jnxu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_xu_jnxu.Location = New System.Drawing.Point(573, 3)
+        Me.ComboBox_xu_jnxu.Name = "ComboBox_xu_jnxu"
+        Me.ComboBox_xu_jnxu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_xu_jnxu.TabIndex = 15
+        '
+        'GroupBox_by
+        '
+        Me.GroupBox_by.Controls.Add(Me.FlowLayoutPanel4)
+        Me.GroupBox_by.Controls.Add(Me.Label233)
+        Me.GroupBox_by.Location = New System.Drawing.Point(0, 196)
+        Me.GroupBox_by.Name = "GroupBox_by"
+        Me.GroupBox_by.Size = New System.Drawing.Size(915, 89)
+        Me.GroupBox_by.TabIndex = 39
+        Me.GroupBox_by.TabStop = False
+        Me.GroupBox_by.Text = "病邪 "
+        '
+        'FlowLayoutPanel4
+        '
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_fong)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_fong)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_han)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_han)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_shu)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_su)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_si)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_si)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_zao)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_zao)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_re)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_re)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_du)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_du)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_tang)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_tang)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_huo)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_huo)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_cong)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_cong)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_xueyu)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_xueyu)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_shuiyun)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_shuiyun)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_qizhi)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_qizi)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_by_sizi)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_by_shizi)
+        Me.FlowLayoutPanel4.Controls.Add(Me.Label_jk)
+        Me.FlowLayoutPanel4.Controls.Add(Me.ComboBox_jk)
+        Me.FlowLayoutPanel4.Location = New System.Drawing.Point(6, 13)
+        Me.FlowLayoutPanel4.Name = "FlowLayoutPanel4"
+        Me.FlowLayoutPanel4.Size = New System.Drawing.Size(909, 70)
+        Me.FlowLayoutPanel4.TabIndex = 32
+        '
+        'Label_by_fong
+        '
+        Me.Label_by_fong.AutoSize = True
+        Me.Label_by_fong.Location = New System.Drawing.Point(3, 6)
+        Me.Label_by_fong.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_fong.Name = "Label_by_fong"
+        Me.Label_by_fong.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_fong.TabIndex = 12
+        Me.Label_by_fong.Text = "风  "
+        '
+        'ComboBox_by_fong
+        '
+        Me.ComboBox_by_fong.FormattingEnabled = True
+        Me.ComboBox_by_fong.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_fong.Location = New System.Drawing.Point(38, 3)
+        Me.ComboBox_by_fong.Name = "ComboBox_by_fong"
+        Me.ComboBox_by_fong.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_fong.TabIndex = 3
+        '
+        'Label_by_han
+        '
+        Me.Label_by_han.AutoSize = True
+        Me.Label_by_han.Location = New System.Drawing.Point(104, 6)
+        Me.Label_by_han.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_han.Name = "Label_by_han"
+        Me.Label_by_han.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_han.TabIndex = 14
+        Me.Label_by_han.Text = "寒  "
+        '
+        'ComboBox_by_han
+        '
+        Me.ComboBox_by_han.FormattingEnabled = True
+        Me.ComboBox_by_han.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_han.Location = New System.Drawing.Point(139, 3)
+        Me.ComboBox_by_han.Name = "ComboBox_by_han"
+        Me.ComboBox_by_han.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_han.TabIndex = 4
+        '
+        'Label_by_shu
+        '
+        Me.Label_by_shu.AutoSize = True
+        Me.Label_by_shu.Location = New System.Drawing.Point(205, 6)
+        Me.Label_by_shu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_shu.Name = "Label_by_shu"
+        Me.Label_by_shu.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_shu.TabIndex = 15
+        Me.Label_by_shu.Text = "暑  "
+        '
+        'ComboBox_by_su
+        '
+        Me.ComboBox_by_su.FormattingEnabled = True
+        Me.ComboBox_by_su.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_su.Location = New System.Drawing.Point(240, 3)
+        Me.ComboBox_by_su.Name = "ComboBox_by_su"
+        Me.ComboBox_by_su.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_su.TabIndex = 5
+        '
+        'Label_by_si
+        '
+        Me.Label_by_si.AutoSize = True
+        Me.Label_by_si.Location = New System.Drawing.Point(306, 6)
+        Me.Label_by_si.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_si.Name = "Label_by_si"
+        Me.Label_by_si.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_si.TabIndex = 16
+        Me.Label_by_si.Text = "湿  "
+        '
+        'ComboBox_by_si
+        '
+        Me.ComboBox_by_si.FormattingEnabled = True
+        Me.ComboBox_by_si.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_si.Location = New System.Drawing.Point(341, 3)
+        Me.ComboBox_by_si.Name = "ComboBox_by_si"
+        Me.ComboBox_by_si.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_si.TabIndex = 6
+        '
+        'Label_by_zao
+        '
+        Me.Label_by_zao.AutoSize = True
+        Me.Label_by_zao.Location = New System.Drawing.Point(407, 6)
+        Me.Label_by_zao.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_zao.Name = "Label_by_zao"
+        Me.Label_by_zao.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_zao.TabIndex = 17
+        Me.Label_by_zao.Text = "燥  "
+        '
+        'ComboBox_by_zao
+        '
+        Me.ComboBox_by_zao.FormattingEnabled = True
+        Me.ComboBox_by_zao.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_zao.Location = New System.Drawing.Point(442, 3)
+        Me.ComboBox_by_zao.Name = "ComboBox_by_zao"
+        Me.ComboBox_by_zao.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_zao.TabIndex = 7
+        '
+        'Label_by_re
+        '
+        Me.Label_by_re.AutoSize = True
+        Me.Label_by_re.Location = New System.Drawing.Point(508, 6)
+        Me.Label_by_re.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_re.Name = "Label_by_re"
+        Me.Label_by_re.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_re.TabIndex = 18
+        Me.Label_by_re.Text = "热  "
+        '
+        'ComboBox_by_re
+        '
+        Me.ComboBox_by_re.FormattingEnabled = True
+        Me.ComboBox_by_re.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_re.Location = New System.Drawing.Point(543, 3)
+        Me.ComboBox_by_re.Name = "ComboBox_by_re"
+        Me.ComboBox_by_re.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_re.TabIndex = 8
+        '
+        'Label_by_du
+        '
+        Me.Label_by_du.AutoSize = True
+        Me.Label_by_du.Location = New System.Drawing.Point(609, 6)
+        Me.Label_by_du.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_du.Name = "Label_by_du"
+        Me.Label_by_du.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_du.TabIndex = 28
+        Me.Label_by_du.Text = "毒  "
+        '
+        'ComboBox_by_du
+        '
+        Me.ComboBox_by_du.FormattingEnabled = True
+        Me.ComboBox_by_du.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_du.Location = New System.Drawing.Point(644, 3)
+        Me.ComboBox_by_du.Name = "ComboBox_by_du"
+        Me.ComboBox_by_du.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_du.TabIndex = 29
+        '
+        'Label_by_tang
+        '
+        Me.Label_by_tang.AutoSize = True
+        Me.Label_by_tang.Location = New System.Drawing.Point(710, 6)
+        Me.Label_by_tang.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_tang.Name = "Label_by_tang"
+        Me.Label_by_tang.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_tang.TabIndex = 19
+        Me.Label_by_tang.Text = "痰  "
+        '
+        'ComboBox_by_tang
+        '
+        Me.ComboBox_by_tang.FormattingEnabled = True
+        Me.ComboBox_by_tang.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_tang.Location = New System.Drawing.Point(745, 3)
+        Me.ComboBox_by_tang.Name = "ComboBox_by_tang"
+        Me.ComboBox_by_tang.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_tang.TabIndex = 9
+        '
+        'Label_by_huo
+        '
+        Me.Label_by_huo.AutoSize = True
+        Me.Label_by_huo.Location = New System.Drawing.Point(811, 6)
+        Me.Label_by_huo.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_huo.Name = "Label_by_huo"
+        Me.Label_by_huo.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_huo.TabIndex = 26
+        Me.Label_by_huo.Text = "火  "
+        '
+        'ComboBox_by_huo
+        '
+        Me.ComboBox_by_huo.FormattingEnabled = True
+        Me.ComboBox_by_huo.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_huo.Location = New System.Drawing.Point(846, 3)
+        Me.ComboBox_by_huo.Name = "ComboBox_by_huo"
+        Me.ComboBox_by_huo.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_huo.TabIndex = 27
+        '
+        'Label_by_cong
+        '
+        Me.Label_by_cong.AutoSize = True
+        Me.Label_by_cong.Location = New System.Drawing.Point(3, 32)
+        Me.Label_by_cong.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_cong.Name = "Label_by_cong"
+        Me.Label_by_cong.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_cong.TabIndex = 31
+        Me.Label_by_cong.Text = "虫  "
+        '
+        'ComboBox_by_cong
+        '
+        Me.ComboBox_by_cong.FormattingEnabled = True
+        Me.ComboBox_by_cong.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_cong.Location = New System.Drawing.Point(38, 29)
+        Me.ComboBox_by_cong.Name = "ComboBox_by_cong"
+        Me.ComboBox_by_cong.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_cong.TabIndex = 30
+        '
+        'Label_by_xueyu
+        '
+        Me.Label_by_xueyu.AutoSize = True
+        Me.Label_by_xueyu.Location = New System.Drawing.Point(104, 32)
+        Me.Label_by_xueyu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_xueyu.Name = "Label_by_xueyu"
+        Me.Label_by_xueyu.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_xueyu.TabIndex = 20
+        Me.Label_by_xueyu.Text = "血瘀"
+        '
+        'ComboBox_by_xueyu
+        '
+        Me.ComboBox_by_xueyu.FormattingEnabled = True
+        Me.ComboBox_by_xueyu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_xueyu.Location = New System.Drawing.Point(139, 29)
+        Me.ComboBox_by_xueyu.Name = "ComboBox_by_xueyu"
+        Me.ComboBox_by_xueyu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_xueyu.TabIndex = 10
+        '
+        'Label_by_shuiyun
+        '
+        Me.Label_by_shuiyun.AutoSize = True
+        Me.Label_by_shuiyun.Location = New System.Drawing.Point(205, 32)
+        Me.Label_by_shuiyun.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_shuiyun.Name = "Label_by_shuiyun"
+        Me.Label_by_shuiyun.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_shuiyun.TabIndex = 21
+        Me.Label_by_shuiyun.Text = "水饮"
+        '
+        'ComboBox_by_shuiyun
+        '
+        Me.ComboBox_by_shuiyun.FormattingEnabled = True
+        Me.ComboBox_by_shuiyun.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_shuiyun.Location = New System.Drawing.Point(240, 29)
+        Me.ComboBox_by_shuiyun.Name = "ComboBox_by_shuiyun"
+        Me.ComboBox_by_shuiyun.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_shuiyun.TabIndex = 11
+        '
+        'Label_by_qizhi
+        '
+        Me.Label_by_qizhi.AutoSize = True
+        Me.Label_by_qizhi.Location = New System.Drawing.Point(306, 32)
+        Me.Label_by_qizhi.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_qizhi.Name = "Label_by_qizhi"
+        Me.Label_by_qizhi.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_qizhi.TabIndex = 23
+        Me.Label_by_qizhi.Text = "气滞"
+        '
+        'ComboBox_by_qizi
+        '
+        Me.ComboBox_by_qizi.FormattingEnabled = True
+        Me.ComboBox_by_qizi.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_qizi.Location = New System.Drawing.Point(341, 29)
+        Me.ComboBox_by_qizi.Name = "ComboBox_by_qizi"
+        Me.ComboBox_by_qizi.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_qizi.TabIndex = 22
+        '
+        'Label_by_sizi
+        '
+        Me.Label_by_sizi.AutoSize = True
+        Me.Label_by_sizi.Location = New System.Drawing.Point(407, 32)
+        Me.Label_by_sizi.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_by_sizi.Name = "Label_by_sizi"
+        Me.Label_by_sizi.Size = New System.Drawing.Size(29, 12)
+        Me.Label_by_sizi.TabIndex = 24
+        Me.Label_by_sizi.Text = "食滞"
+        '
+        'ComboBox_by_shizi
+        '
+        Me.ComboBox_by_shizi.FormattingEnabled = True
+        Me.ComboBox_by_shizi.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_by_shizi.Location = New System.Drawing.Point(442, 29)
+        Me.ComboBox_by_shizi.Name = "ComboBox_by_shizi"
+        Me.ComboBox_by_shizi.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_by_shizi.TabIndex = 25
+        '
+        'Label_jk
+        '
+        Me.Label_jk.AutoSize = True
+        Me.Label_jk.Location = New System.Drawing.Point(508, 32)
+        Me.Label_jk.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_jk.Name = "Label_jk"
+        Me.Label_jk.Size = New System.Drawing.Size(29, 12)
+        Me.Label_jk.TabIndex = 32
+        Me.Label_jk.Text = "结块"
+        '
+        'ComboBox_jk
+        '
+        Me.ComboBox_jk.FormattingEnabled = True
+        Me.ComboBox_jk.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_jk.Location = New System.Drawing.Point(543, 29)
+        Me.ComboBox_jk.Name = "ComboBox_jk"
+        Me.ComboBox_jk.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_jk.TabIndex = 33
+        '
+        'Label233
+        '
+        Me.Label233.AutoSize = True
+        Me.Label233.Location = New System.Drawing.Point(101, 23)
+        Me.Label233.Name = "Label233"
+        Me.Label233.Size = New System.Drawing.Size(0, 12)
+        Me.Label233.TabIndex = 13
+        '
+        'GroupBox_bw
+        '
+        Me.GroupBox_bw.Controls.Add(Me.FlowLayoutPanel5)
+        Me.GroupBox_bw.Controls.Add(Me.Label241)
+        Me.GroupBox_bw.Location = New System.Drawing.Point(6, 291)
+        Me.GroupBox_bw.Name = "GroupBox_bw"
+        Me.GroupBox_bw.Size = New System.Drawing.Size(909, 81)
+        Me.GroupBox_bw.TabIndex = 38
+        Me.GroupBox_bw.TabStop = False
+        Me.GroupBox_bw.Text = " 病位"
+        '
+        'FlowLayoutPanel5
+        '
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_xing)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_xing)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_xiaochang)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_xiaochong)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_gan)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_gan)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_dan)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_dan)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_pi)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_pi)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_wei)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_wei)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_fei)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_fei)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_dachang)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_dachang)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_sheng)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_sheng)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_panggang)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_pangguang)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_shongren)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_chongreng)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_sanjiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_sanjiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_shongjiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_shangjiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_zhongjiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_zhongjiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_xiajiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_xiajiao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.Label_bw_nvzhibao)
+        Me.FlowLayoutPanel5.Controls.Add(Me.ComboBox_bw_nvzhibao)
+        Me.FlowLayoutPanel5.Location = New System.Drawing.Point(0, 20)
+        Me.FlowLayoutPanel5.Name = "FlowLayoutPanel5"
+        Me.FlowLayoutPanel5.Size = New System.Drawing.Size(909, 52)
+        Me.FlowLayoutPanel5.TabIndex = 36
+        '
+        'Label_bw_xing
+        '
+        Me.Label_bw_xing.AutoSize = True
+        Me.Label_bw_xing.Location = New System.Drawing.Point(3, 6)
+        Me.Label_bw_xing.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_xing.Name = "Label_bw_xing"
+        Me.Label_bw_xing.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_xing.TabIndex = 13
+        Me.Label_bw_xing.Text = "心  "
+        '
+        'ComboBox_bw_xing
+        '
+        Me.ComboBox_bw_xing.FormattingEnabled = True
+        Me.ComboBox_bw_xing.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_xing.Location = New System.Drawing.Point(38, 3)
+        Me.ComboBox_bw_xing.Name = "ComboBox_bw_xing"
+        Me.ComboBox_bw_xing.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_xing.TabIndex = 3
+        '
+        'Label_bw_xiaochang
+        '
+        Me.Label_bw_xiaochang.AutoSize = True
+        Me.Label_bw_xiaochang.Location = New System.Drawing.Point(104, 6)
+        Me.Label_bw_xiaochang.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_xiaochang.Name = "Label_bw_xiaochang"
+        Me.Label_bw_xiaochang.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_xiaochang.TabIndex = 14
+        Me.Label_bw_xiaochang.Text = "小肠"
+        '
+        'ComboBox_bw_xiaochong
+        '
+        Me.ComboBox_bw_xiaochong.FormattingEnabled = True
+        Me.ComboBox_bw_xiaochong.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_xiaochong.Location = New System.Drawing.Point(139, 3)
+        Me.ComboBox_bw_xiaochong.Name = "ComboBox_bw_xiaochong"
+        Me.ComboBox_bw_xiaochong.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_xiaochong.TabIndex = 4
+        '
+        'Label_bw_gan
+        '
+        Me.Label_bw_gan.AutoSize = True
+        Me.Label_bw_gan.Location = New System.Drawing.Point(205, 6)
+        Me.Label_bw_gan.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_gan.Name = "Label_bw_gan"
+        Me.Label_bw_gan.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_gan.TabIndex = 15
+        Me.Label_bw_gan.Text = "肝  "
+        '
+        'ComboBox_bw_gan
+        '
+        Me.ComboBox_bw_gan.FormattingEnabled = True
+        Me.ComboBox_bw_gan.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_gan.Location = New System.Drawing.Point(240, 3)
+        Me.ComboBox_bw_gan.Name = "ComboBox_bw_gan"
+        Me.ComboBox_bw_gan.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_gan.TabIndex = 5
+        '
+        'Label_bw_dan
+        '
+        Me.Label_bw_dan.AutoSize = True
+        Me.Label_bw_dan.Location = New System.Drawing.Point(306, 6)
+        Me.Label_bw_dan.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_dan.Name = "Label_bw_dan"
+        Me.Label_bw_dan.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_dan.TabIndex = 16
+        Me.Label_bw_dan.Text = "胆  "
+        '
+        'ComboBox_bw_dan
+        '
+        Me.ComboBox_bw_dan.FormattingEnabled = True
+        Me.ComboBox_bw_dan.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_dan.Location = New System.Drawing.Point(341, 3)
+        Me.ComboBox_bw_dan.Name = "ComboBox_bw_dan"
+        Me.ComboBox_bw_dan.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_dan.TabIndex = 6
+        '
+        'Label_bw_pi
+        '
+        Me.Label_bw_pi.AutoSize = True
+        Me.Label_bw_pi.Location = New System.Drawing.Point(407, 6)
+        Me.Label_bw_pi.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_pi.Name = "Label_bw_pi"
+        Me.Label_bw_pi.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_pi.TabIndex = 17
+        Me.Label_bw_pi.Text = "脾  "
+        '
+        'ComboBox_bw_pi
+        '
+        Me.ComboBox_bw_pi.FormattingEnabled = True
+        Me.ComboBox_bw_pi.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_pi.Location = New System.Drawing.Point(442, 3)
+        Me.ComboBox_bw_pi.Name = "ComboBox_bw_pi"
+        Me.ComboBox_bw_pi.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_pi.TabIndex = 7
+        '
+        'Label_bw_wei
+        '
+        Me.Label_bw_wei.AutoSize = True
+        Me.Label_bw_wei.Location = New System.Drawing.Point(508, 6)
+        Me.Label_bw_wei.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_wei.Name = "Label_bw_wei"
+        Me.Label_bw_wei.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_wei.TabIndex = 18
+        Me.Label_bw_wei.Text = "胃  "
+        '
+        'ComboBox_bw_wei
+        '
+        Me.ComboBox_bw_wei.FormattingEnabled = True
+        Me.ComboBox_bw_wei.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_wei.Location = New System.Drawing.Point(543, 3)
+        Me.ComboBox_bw_wei.Name = "ComboBox_bw_wei"
+        Me.ComboBox_bw_wei.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_wei.TabIndex = 8
+        '
+        'Label_bw_fei
+        '
+        Me.Label_bw_fei.AutoSize = True
+        Me.Label_bw_fei.Location = New System.Drawing.Point(609, 6)
+        Me.Label_bw_fei.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_fei.Name = "Label_bw_fei"
+        Me.Label_bw_fei.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_fei.TabIndex = 19
+        Me.Label_bw_fei.Text = "肺  "
+        '
+        'ComboBox_bw_fei
+        '
+        Me.ComboBox_bw_fei.FormattingEnabled = True
+        Me.ComboBox_bw_fei.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_fei.Location = New System.Drawing.Point(644, 3)
+        Me.ComboBox_bw_fei.Name = "ComboBox_bw_fei"
+        Me.ComboBox_bw_fei.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_fei.TabIndex = 9
+        '
+        'Label_bw_dachang
+        '
+        Me.Label_bw_dachang.AutoSize = True
+        Me.Label_bw_dachang.Location = New System.Drawing.Point(710, 6)
+        Me.Label_bw_dachang.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_dachang.Name = "Label_bw_dachang"
+        Me.Label_bw_dachang.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_dachang.TabIndex = 20
+        Me.Label_bw_dachang.Text = "大肠"
+        '
+        'ComboBox_bw_dachang
+        '
+        Me.ComboBox_bw_dachang.FormattingEnabled = True
+        Me.ComboBox_bw_dachang.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_dachang.Location = New System.Drawing.Point(745, 3)
+        Me.ComboBox_bw_dachang.Name = "ComboBox_bw_dachang"
+        Me.ComboBox_bw_dachang.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_dachang.TabIndex = 10
+        '
+        'Label_bw_sheng
+        '
+        Me.Label_bw_sheng.AutoSize = True
+        Me.Label_bw_sheng.Location = New System.Drawing.Point(811, 6)
+        Me.Label_bw_sheng.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_sheng.Name = "Label_bw_sheng"
+        Me.Label_bw_sheng.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_sheng.TabIndex = 21
+        Me.Label_bw_sheng.Text = "肾  "
+        '
+        'ComboBox_bw_sheng
+        '
+        Me.ComboBox_bw_sheng.FormattingEnabled = True
+        Me.ComboBox_bw_sheng.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_sheng.Location = New System.Drawing.Point(846, 3)
+        Me.ComboBox_bw_sheng.Name = "ComboBox_bw_sheng"
+        Me.ComboBox_bw_sheng.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_sheng.TabIndex = 11
+        '
+        'Label_bw_panggang
+        '
+        Me.Label_bw_panggang.AutoSize = True
+        Me.Label_bw_panggang.Location = New System.Drawing.Point(3, 32)
+        Me.Label_bw_panggang.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_panggang.Name = "Label_bw_panggang"
+        Me.Label_bw_panggang.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_panggang.TabIndex = 22
+        Me.Label_bw_panggang.Text = "膀胱"
+        '
+        'ComboBox_bw_pangguang
+        '
+        Me.ComboBox_bw_pangguang.FormattingEnabled = True
+        Me.ComboBox_bw_pangguang.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_pangguang.Location = New System.Drawing.Point(38, 29)
+        Me.ComboBox_bw_pangguang.Name = "ComboBox_bw_pangguang"
+        Me.ComboBox_bw_pangguang.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_pangguang.TabIndex = 12
+        '
+        'Label_bw_shongren
+        '
+        Me.Label_bw_shongren.AutoSize = True
+        Me.Label_bw_shongren.Location = New System.Drawing.Point(104, 32)
+        Me.Label_bw_shongren.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_shongren.Name = "Label_bw_shongren"
+        Me.Label_bw_shongren.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_shongren.TabIndex = 26
+        Me.Label_bw_shongren.Text = "冲任"
+        '
+        'ComboBox_bw_chongreng
+        '
+        Me.ComboBox_bw_chongreng.FormattingEnabled = True
+        Me.ComboBox_bw_chongreng.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_chongreng.Location = New System.Drawing.Point(139, 29)
+        Me.ComboBox_bw_chongreng.Name = "ComboBox_bw_chongreng"
+        Me.ComboBox_bw_chongreng.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_chongreng.TabIndex = 27
+        '
+        'Label_bw_sanjiao
+        '
+        Me.Label_bw_sanjiao.AutoSize = True
+        Me.Label_bw_sanjiao.Location = New System.Drawing.Point(205, 32)
+        Me.Label_bw_sanjiao.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_sanjiao.Name = "Label_bw_sanjiao"
+        Me.Label_bw_sanjiao.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_sanjiao.TabIndex = 32
+        Me.Label_bw_sanjiao.Text = "三焦"
+        '
+        'ComboBox_bw_sanjiao
+        '
+        Me.ComboBox_bw_sanjiao.FormattingEnabled = True
+        Me.ComboBox_bw_sanjiao.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_sanjiao.Location = New System.Drawing.Point(240, 29)
+        Me.ComboBox_bw_sanjiao.Name = "ComboBox_bw_sanjiao"
+        Me.ComboBox_bw_sanjiao.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_sanjiao.TabIndex = 28
+        '
+        'Label_bw_shongjiao
+        '
+        Me.Label_bw_shongjiao.AutoSize = True
+        Me.Label_bw_shongjiao.Location = New System.Drawing.Point(306, 32)
+        Me.Label_bw_shongjiao.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_shongjiao.Name = "Label_bw_shongjiao"
+        Me.Label_bw_shongjiao.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_shongjiao.TabIndex = 33
+        Me.Label_bw_shongjiao.Text = "上焦"
+        '
+        'ComboBox_bw_shangjiao
+        '
+        Me.ComboBox_bw_shangjiao.FormattingEnabled = True
+        Me.ComboBox_bw_shangjiao.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_shangjiao.Location = New System.Drawing.Point(341, 29)
+        Me.ComboBox_bw_shangjiao.Name = "ComboBox_bw_shangjiao"
+        Me.ComboBox_bw_shangjiao.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_shangjiao.TabIndex = 29
+        '
+        'Label_bw_zhongjiao
+        '
+        Me.Label_bw_zhongjiao.AutoSize = True
+        Me.Label_bw_zhongjiao.Location = New System.Drawing.Point(407, 32)
+        Me.Label_bw_zhongjiao.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_zhongjiao.Name = "Label_bw_zhongjiao"
+        Me.Label_bw_zhongjiao.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_zhongjiao.TabIndex = 34
+        Me.Label_bw_zhongjiao.Text = "中焦"
+        '
+        'ComboBox_bw_zhongjiao
+        '
+        Me.ComboBox_bw_zhongjiao.FormattingEnabled = True
+        Me.ComboBox_bw_zhongjiao.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_zhongjiao.Location = New System.Drawing.Point(442, 29)
+        Me.ComboBox_bw_zhongjiao.Name = "ComboBox_bw_zhongjiao"
+        Me.ComboBox_bw_zhongjiao.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_zhongjiao.TabIndex = 30
+        '
+        'Label_bw_xiajiao
+        '
+        Me.Label_bw_xiajiao.AutoSize = True
+        Me.Label_bw_xiajiao.Location = New System.Drawing.Point(508, 32)
+        Me.Label_bw_xiajiao.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_xiajiao.Name = "Label_bw_xiajiao"
+        Me.Label_bw_xiajiao.Size = New System.Drawing.Size(29, 12)
+        Me.Label_bw_xiajiao.TabIndex = 35
+        Me.Label_bw_xiajiao.Text = "下焦"
+        '
+        'ComboBox_bw_xiajiao
+        '
+        Me.ComboBox_bw_xiajiao.FormattingEnabled = True
+        Me.ComboBox_bw_xiajiao.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_xiajiao.Location = New System.Drawing.Point(543, 29)
+        Me.ComboBox_bw_xiajiao.Name = "ComboBox_bw_xiajiao"
+        Me.ComboBox_bw_xiajiao.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_xiajiao.TabIndex = 31
+        '
+        'Label_bw_nvzhibao
+        '
+        Me.Label_bw_nvzhibao.AutoSize = True
+        Me.Label_bw_nvzhibao.Location = New System.Drawing.Point(609, 32)
+        Me.Label_bw_nvzhibao.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bw_nvzhibao.Name = "Label_bw_nvzhibao"
+        Me.Label_bw_nvzhibao.Size = New System.Drawing.Size(41, 12)
+        Me.Label_bw_nvzhibao.TabIndex = 25
+        Me.Label_bw_nvzhibao.Text = "女子胞"
+        '
+        'ComboBox_bw_nvzhibao
+        '
+        Me.ComboBox_bw_nvzhibao.FormattingEnabled = True
+        Me.ComboBox_bw_nvzhibao.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bw_nvzhibao.Location = New System.Drawing.Point(656, 29)
+        Me.ComboBox_bw_nvzhibao.Name = "ComboBox_bw_nvzhibao"
+        Me.ComboBox_bw_nvzhibao.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bw_nvzhibao.TabIndex = 24
+        '
+        'Label241
+        '
+        Me.Label241.AutoSize = True
+        Me.Label241.Location = New System.Drawing.Point(462, 96)
+        Me.Label241.Name = "Label241"
+        Me.Label241.Size = New System.Drawing.Size(0, 12)
+        Me.Label241.TabIndex = 23
+        '
+        'GroupBox_bingxing
+        '
+        Me.GroupBox_bingxing.Controls.Add(Me.FlowLayoutPanel2)
+        Me.GroupBox_bingxing.Location = New System.Drawing.Point(6, 81)
+        Me.GroupBox_bingxing.Name = "GroupBox_bingxing"
+        Me.GroupBox_bingxing.Size = New System.Drawing.Size(909, 59)
+        Me.GroupBox_bingxing.TabIndex = 37
+        Me.GroupBox_bingxing.TabStop = False
+        Me.GroupBox_bingxing.Text = "病性"
+        '
+        'FlowLayoutPanel2
+        '
+        Me.FlowLayoutPanel2.Controls.Add(Me.Label_bx_han)
+        Me.FlowLayoutPanel2.Controls.Add(Me.ComboBox_bx_han)
+        Me.FlowLayoutPanel2.Controls.Add(Me.Label_bx_re)
+        Me.FlowLayoutPanel2.Controls.Add(Me.ComboBox_bx_re)
+        Me.FlowLayoutPanel2.Controls.Add(Me.Label_bx_hrjz)
+        Me.FlowLayoutPanel2.Controls.Add(Me.ComboBox_bx_hrjz)
+        Me.FlowLayoutPanel2.Controls.Add(Me.Label_bx_xu)
+        Me.FlowLayoutPanel2.Controls.Add(Me.ComboBox_bx_xu)
+        Me.FlowLayoutPanel2.Controls.Add(Me.Label_bx_shi)
+        Me.FlowLayoutPanel2.Controls.Add(Me.ComboBox_bx_shi)
+        Me.FlowLayoutPanel2.Controls.Add(Me.Label_bx_xushijz)
+        Me.FlowLayoutPanel2.Controls.Add(Me.ComboBox_bx_xsjz)
+        Me.FlowLayoutPanel2.Location = New System.Drawing.Point(10, 13)
+        Me.FlowLayoutPanel2.Name = "FlowLayoutPanel2"
+        Me.FlowLayoutPanel2.Size = New System.Drawing.Size(896, 32)
+        Me.FlowLayoutPanel2.TabIndex = 17
+        '
+        'Label_bx_han
+        '
+        Me.Label_bx_han.AutoSize = True
+        Me.Label_bx_han.Location = New System.Drawing.Point(3, 6)
+        Me.Label_bx_han.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bx_han.Name = "Label_bx_han"
+        Me.Label_bx_han.Size = New System.Drawing.Size(17, 12)
+        Me.Label_bx_han.TabIndex = 10
+        Me.Label_bx_han.Text = "寒"
+        '
+        'ComboBox_bx_han
+        '
+        Me.ComboBox_bx_han.FormattingEnabled = True
+        Me.ComboBox_bx_han.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bx_han.Location = New System.Drawing.Point(26, 3)
+        Me.ComboBox_bx_han.Name = "ComboBox_bx_han"
+        Me.ComboBox_bx_han.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bx_han.TabIndex = 5
+        '
+        'Label_bx_re
+        '
+        Me.Label_bx_re.AutoSize = True
+        Me.Label_bx_re.Location = New System.Drawing.Point(92, 6)
+        Me.Label_bx_re.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bx_re.Name = "Label_bx_re"
+        Me.Label_bx_re.Size = New System.Drawing.Size(17, 12)
+        Me.Label_bx_re.TabIndex = 11
+        Me.Label_bx_re.Text = "热"
+        '
+        'ComboBox_bx_re
+        '
+        Me.ComboBox_bx_re.FormattingEnabled = True
+        Me.ComboBox_bx_re.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bx_re.Location = New System.Drawing.Point(115, 3)
+        Me.ComboBox_bx_re.Name = "ComboBox_bx_re"
+        Me.ComboBox_bx_re.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bx_re.TabIndex = 6
+        '
+        'Label_bx_hrjz
+        '
+        Me.Label_bx_hrjz.AutoSize = True
+        Me.Label_bx_hrjz.Location = New System.Drawing.Point(181, 6)
+        Me.Label_bx_hrjz.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bx_hrjz.Name = "Label_bx_hrjz"
+        Me.Label_bx_hrjz.Size = New System.Drawing.Size(53, 12)
+        Me.Label_bx_hrjz.TabIndex = 15
+        Me.Label_bx_hrjz.Text = "寒热夹杂"
+        '
+        'ComboBox_bx_hrjz
+        '
+        Me.ComboBox_bx_hrjz.FormattingEnabled = True
+        Me.ComboBox_bx_hrjz.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bx_hrjz.Location = New System.Drawing.Point(240, 3)
+        Me.ComboBox_bx_hrjz.Name = "ComboBox_bx_hrjz"
+        Me.ComboBox_bx_hrjz.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bx_hrjz.TabIndex = 14
+        '
+        'Label_bx_xu
+        '
+        Me.Label_bx_xu.AutoSize = True
+        Me.Label_bx_xu.Location = New System.Drawing.Point(306, 6)
+        Me.Label_bx_xu.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bx_xu.Name = "Label_bx_xu"
+        Me.Label_bx_xu.Size = New System.Drawing.Size(23, 12)
+        Me.Label_bx_xu.TabIndex = 12
+        Me.Label_bx_xu.Text = "虚 "
+        '
+        'ComboBox_bx_xu
+        '
+        Me.ComboBox_bx_xu.FormattingEnabled = True
+        Me.ComboBox_bx_xu.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bx_xu.Location = New System.Drawing.Point(335, 3)
+        Me.ComboBox_bx_xu.Name = "ComboBox_bx_xu"
+        Me.ComboBox_bx_xu.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bx_xu.TabIndex = 9
+        '
+        'Label_bx_shi
+        '
+        Me.Label_bx_shi.AutoSize = True
+        Me.Label_bx_shi.Location = New System.Drawing.Point(401, 6)
+        Me.Label_bx_shi.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bx_shi.Name = "Label_bx_shi"
+        Me.Label_bx_shi.Size = New System.Drawing.Size(23, 12)
+        Me.Label_bx_shi.TabIndex = 13
+        Me.Label_bx_shi.Text = "实 "
+        '
+        'ComboBox_bx_shi
+        '
+        Me.ComboBox_bx_shi.FormattingEnabled = True
+        Me.ComboBox_bx_shi.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bx_shi.Location = New System.Drawing.Point(430, 3)
+        Me.ComboBox_bx_shi.Name = "ComboBox_bx_shi"
+        Me.ComboBox_bx_shi.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bx_shi.TabIndex = 7
+        '
+        'Label_bx_xushijz
+        '
+        Me.Label_bx_xushijz.AutoSize = True
+        Me.Label_bx_xushijz.Location = New System.Drawing.Point(496, 6)
+        Me.Label_bx_xushijz.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bx_xushijz.Name = "Label_bx_xushijz"
+        Me.Label_bx_xushijz.Size = New System.Drawing.Size(53, 12)
+        Me.Label_bx_xushijz.TabIndex = 16
+        Me.Label_bx_xushijz.Text = "虚实夹杂"
+        '
+        'ComboBox_bx_xsjz
+        '
+        Me.ComboBox_bx_xsjz.FormattingEnabled = True
+        Me.ComboBox_bx_xsjz.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_bx_xsjz.Location = New System.Drawing.Point(555, 3)
+        Me.ComboBox_bx_xsjz.Name = "ComboBox_bx_xsjz"
+        Me.ComboBox_bx_xsjz.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_bx_xsjz.TabIndex = 8
+        '
+        'GroupBox_biaoli
+        '
+        Me.GroupBox_biaoli.Controls.Add(Me.FlowLayoutPanel1)
+        Me.GroupBox_biaoli.Controls.Add(Me.Label207)
+        Me.GroupBox_biaoli.Location = New System.Drawing.Point(6, 20)
+        Me.GroupBox_biaoli.Name = "GroupBox_biaoli"
+        Me.GroupBox_biaoli.Size = New System.Drawing.Size(909, 55)
+        Me.GroupBox_biaoli.TabIndex = 36
+        Me.GroupBox_biaoli.TabStop = False
+        Me.GroupBox_biaoli.Text = "表里"
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label_biaozheng)
+        Me.FlowLayoutPanel1.Controls.Add(Me.ComboBox_biaozheng)
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label_lizheng)
+        Me.FlowLayoutPanel1.Controls.Add(Me.ComboBox_lizheng)
+        Me.FlowLayoutPanel1.Controls.Add(Me.Label_bbblz)
+        Me.FlowLayoutPanel1.Controls.Add(Me.ComboBox_banbiaobanlizheng)
+        Me.FlowLayoutPanel1.Location = New System.Drawing.Point(6, 17)
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(889, 34)
+        Me.FlowLayoutPanel1.TabIndex = 9
+        '
+        'Label_biaozheng
+        '
+        Me.Label_biaozheng.AutoSize = True
+        Me.Label_biaozheng.Location = New System.Drawing.Point(3, 6)
+        Me.Label_biaozheng.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_biaozheng.Name = "Label_biaozheng"
+        Me.Label_biaozheng.Size = New System.Drawing.Size(17, 12)
+        Me.Label_biaozheng.TabIndex = 3
+        Me.Label_biaozheng.Text = "表"
+        '
+        'ComboBox_biaozheng
+        '
+        Me.ComboBox_biaozheng.FormattingEnabled = True
+        Me.ComboBox_biaozheng.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_biaozheng.Location = New System.Drawing.Point(26, 3)
+        Me.ComboBox_biaozheng.Name = "ComboBox_biaozheng"
+        Me.ComboBox_biaozheng.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_biaozheng.TabIndex = 2
+        '
+        'Label_lizheng
+        '
+        Me.Label_lizheng.AutoSize = True
+        Me.Label_lizheng.Location = New System.Drawing.Point(92, 6)
+        Me.Label_lizheng.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_lizheng.Name = "Label_lizheng"
+        Me.Label_lizheng.Size = New System.Drawing.Size(17, 12)
+        Me.Label_lizheng.TabIndex = 7
+        Me.Label_lizheng.Text = "里"
+        '
+        'ComboBox_lizheng
+        '
+        Me.ComboBox_lizheng.FormattingEnabled = True
+        Me.ComboBox_lizheng.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_lizheng.Location = New System.Drawing.Point(115, 3)
+        Me.ComboBox_lizheng.Name = "ComboBox_lizheng"
+        Me.ComboBox_lizheng.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_lizheng.TabIndex = 4
+        '
+        'Label_bbblz
+        '
+        Me.Label_bbblz.AutoSize = True
+        Me.Label_bbblz.Location = New System.Drawing.Point(181, 6)
+        Me.Label_bbblz.Margin = New System.Windows.Forms.Padding(3, 6, 3, 0)
+        Me.Label_bbblz.Name = "Label_bbblz"
+        Me.Label_bbblz.Size = New System.Drawing.Size(53, 12)
+        Me.Label_bbblz.TabIndex = 8
+        Me.Label_bbblz.Text = "半表半里"
+        '
+        'ComboBox_banbiaobanlizheng
+        '
+        Me.ComboBox_banbiaobanlizheng.FormattingEnabled = True
+        Me.ComboBox_banbiaobanlizheng.Items.AddRange(New Object() {"no", "yes"})
+        Me.ComboBox_banbiaobanlizheng.Location = New System.Drawing.Point(240, 3)
+        Me.ComboBox_banbiaobanlizheng.Name = "ComboBox_banbiaobanlizheng"
+        Me.ComboBox_banbiaobanlizheng.Size = New System.Drawing.Size(60, 20)
+        Me.ComboBox_banbiaobanlizheng.TabIndex = 6
+        '
+        'Label207
+        '
+        Me.Label207.AutoSize = True
+        Me.Label207.Location = New System.Drawing.Point(299, 17)
+        Me.Label207.Name = "Label207"
+        Me.Label207.Size = New System.Drawing.Size(0, 12)
+        Me.Label207.TabIndex = 5
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(207, 15)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(0, 12)
+        Me.Label2.TabIndex = 53
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(475, 517)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.TabIndex = 54
+        Me.Button1.Text = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'SymptomAttributesForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1225, 633)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ComboBox_zzsx)
+        Me.Name = "SymptomAttributesForm"
+        Me.Text = "zzsx"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox_xu.ResumeLayout(False)
+        Me.FlowLayoutPanel3.ResumeLayout(False)
+        Me.FlowLayoutPanel3.PerformLayout()
+        Me.GroupBox_by.ResumeLayout(False)
+        Me.GroupBox_by.PerformLayout()
+        Me.FlowLayoutPanel4.ResumeLayout(False)
+        Me.FlowLayoutPanel4.PerformLayout()
+        Me.GroupBox_bw.ResumeLayout(False)
+        Me.GroupBox_bw.PerformLayout()
+        Me.FlowLayoutPanel5.ResumeLayout(False)
+        Me.FlowLayoutPanel5.PerformLayout()
+        Me.GroupBox_bingxing.ResumeLayout(False)
+        Me.FlowLayoutPanel2.ResumeLayout(False)
+        Me.FlowLayoutPanel2.PerformLayout()
+        Me.GroupBox_biaoli.ResumeLayout(False)
+        Me.GroupBox_biaoli.PerformLayout()
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.FlowLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

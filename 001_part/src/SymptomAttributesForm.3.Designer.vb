@@ -1,0 +1,4 @@
+Partial Class SymptomAttributesForm
+    Inherits System.Windows.Forms.Form
+
+End Class
