@@ -538,7 +538,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
-        ' Controls are rescaled by the ratio of the current size to the stored x and y.
+        ' Controls are rescaled by the ratio of the current size to the stored x and y, which
+        ' Form1_Load stores together with the tags; Mono raises Resize before that.
+        If x = 0 Then Exit Sub
         Dim xs As Single = Me.Width / x
         Dim Ys As Single = Me.Height / y
         setControls(xs, Ys, Me)

@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' Field initializers run right after MyBase.New() and before InitializeComponent, so this
     ''' helper already exists when control events fire during setup.
     ''' </summary>
-    Dim _diagnosisHelper As DiagnosisRecord = New DiagnosisRecord   '调用子窗口类，用于返回临床主要表现一和二
+    Dim _diagnosisHelper As HerbProbabilityUpdater = New HerbProbabilityUpdater   '调用子窗口类，用于返回临床主要表现一和二
 
     '******组合诊断模块*****
     Dim RecordId As Integer = 0    ''iid的子值

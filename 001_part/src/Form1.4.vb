@@ -7,26 +7,13 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    <DllImport("gdi32.dll")>
-    Public Shared Function BitBlt(ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
-    End Function
-    <DllImport("User32.dll")>
-    Public Shared Function GetWindowDC(ByVal hwd As IntPtr) As IntPtr
-    End Function
-    <DllImport("User32.dll")>
-    Public Shared Function ReleaseDC(ByVal hwd As IntPtr, ByVal dc As IntPtr) As Integer
-    End Function
-    <DllImport("user32.dll")>
-    Public Shared Function GetWindowRect(ByVal hWnd As IntPtr, ByRef lpRect As RECT) As Boolean
-    End Function
-
     '定义捕获窗口函数
     Private Sub CaptureScreen()
 
         '创建一个和窗口大小相同的位图对象
         Dim mygraphics As Graphics = Panel_zymzbl.CreateGraphics()
 
-        Dim r As RECT
+        Dim r As GLEHR.RECT
         ' GetWindowRect returns screen coordinates; only the width and height are used.
         GetWindowRect(Panel_zymzbl.Handle, r)
         Dim rectSrc As Rectangle = Rectangle.FromLTRB(r.Left, r.Top, r.Right, r.Bottom)

@@ -255,7 +255,7 @@ Partial Public Class Form1
     ''' Adds the current herb and dose to the prescription. ListBox10 holds bare names for the
     ''' duplicate check, and ListBoxycfy holds the display lines.
     ''' </summary>
-    Private Sub Buttontjyw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttontjyw.Click
+    Private Sub Buttontjyw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClickButtonTjyw.Click
         Cursor = Cursors.WaitCursor
         Dim YaoWuYongLiangKeYong As String = ""
 
@@ -296,8 +296,8 @@ Partial Public Class Form1
 
         Me.Label24.Text = ("已选方药(" & yinyang & ssss & yinyang1 & ")")
 
-        Process.GetCurrentProcess.MinWorkingSet = CType(5, IntPtr)
-        Process.GetCurrentProcess.MinWorkingSet = CType(5, IntPtr)
+        TrimWorkingSet(Process.GetCurrentProcess)
+        TrimWorkingSet(Process.GetCurrentProcess)
         Cursor = Cursors.Default
     End Sub
 

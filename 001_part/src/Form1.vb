@@ -209,7 +209,7 @@ Partial Public Class Form1
     ''' 100, top 50, right 900, bottom 650 gives an 800 by 600 area.
     ''' </summary>
     <DllImport("user32.dll", EntryPoint:="GetWindowRect")> _
-    Public Shared Function GetWindowRect(ByVal hWnd As IntPtr, ByRef lpRect As RECT) As Boolean
+    Public Shared Function GetWindowRect(ByVal hWnd As IntPtr, ByRef lpRect As GLEHR.RECT) As Boolean
     End Function
 
 End Class

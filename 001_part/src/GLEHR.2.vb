@@ -191,10 +191,10 @@ Partial Public Class GLEHR
 
     Private Sub Label7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label7.Click
         Me.Cursor = System.Windows.Forms.Cursors.AppStarting
-        Dim myclass1 As New Class1
+        Dim myclass1 As New HerbProbabilityUpdater
         ' jkfwe runs only while hzzyzz is still empty.
-        If hzzyzz = "" Then
-            myclass1.jkfwe()
+        If ClinicalSyndromeNote = "" Then
+            myclass1.ResetProbabilities()
         End If
         zysz.Show()
         Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -202,7 +202,7 @@ Partial Public Class GLEHR
 
     Private Sub Label10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label10.Click
         Try
-            Dim myclass1 As New Class1
+            Dim myclass1 As New HerbProbabilityUpdater
             Me.Cursor = System.Windows.Forms.Cursors.AppStarting
             ' 连接数据库文件 
             Dim myconn As New OleDbConnection(strCon_sjk)
@@ -215,8 +215,8 @@ Partial Public Class GLEHR
             myda.Connection = myconn
             mydr = myda.ExecuteReader()
             If mydr.HasRows = True Then        '数据库不为空
-                myclass1.xsxyjb()   '调用函数xsxyjb（）    
-                myclass1.xs_zyzzczjzyjbz()
+                myclass1.ShowWesternDiseases()   '调用函数xsxyjb（）    
+                myclass1.ShowTcmDiseases()
                 mydr.Close()
                 myda.Dispose()
                 myconn.Close()
@@ -239,21 +239,21 @@ Partial Public Class GLEHR
 
     Private Sub Label9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label9.Click
         Me.Cursor = System.Windows.Forms.Cursors.AppStarting
-        Dim myclass1 As New Class1
+        Dim myclass1 As New HerbProbabilityUpdater
         ' jkfwe runs only when both hzzyzz and TextBox_zysz are empty.
-        If hzzyzz = "" And TextBox_zysz.Text = "" Then
-            myclass1.jkfwe()
+        If ClinicalSyndromeNote = "" And TextBox_zysz.Text = "" Then
+            myclass1.ResetProbabilities()
         End If
         ' Nothing opens unless yes123 equals this exact string.
-        If yes123 = "cccccccccc" Then
+        If SecretTokenA = "cccccccccc" Then
             Dim myresult As MsgBoxResult
             myresult = MsgBox("启用人工参与? ", MsgBoxStyle.YesNo)
             ' Yes opens the manual window. No computes the results first and then shows zybzxy.
             If myresult = vbYes Then
                 zizhubz.Show()
             Else
-                myclass1.xszybzfjjg()
-                myclass1.zhongyaocl1()
+                myclass1.ShowPathogenesisList()
+                myclass1.PopulateHerbComboBoxes()
                 '动态初始化主诉子窗口，以便传送主窗体的菜单栏到子窗体
                 zybzxy.MainMenuStrip = Me.MainMenuStrip
                 zybzxy.Show()
@@ -273,8 +273,8 @@ Partial Public Class GLEHR
         If System.Windows.Forms.MessageBox.Show(cs + "是否确定退出？", "退出",
             Windows.Forms.MessageBoxButtons.OKCancel, Windows.Forms.MessageBoxIcon.Question, Windows.Forms.MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
             '使用 IntPtr.Zero 值，会导致进程的最大最小内存值都设置为系统默认值。 
-            System.Diagnostics.Process.GetCurrentProcess().MinWorkingSet = New System.IntPtr(5)
-            System.Diagnostics.Process.GetCurrentProcess().MinWorkingSet = New System.IntPtr(5)
+            TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess())
+            TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess())
             '如果关闭自己打开的窗体，不关闭主窗体，则ActiveForm不能为自己，可调用Me.Dispose语句 消除form占用的所有资源
             Me.Dispose()
         Else

@@ -5,7 +5,7 @@ Partial Public Class GLEHR
     Inherits System.Windows.Forms.Form
 
     Private Sub GLEHR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim clas As New Class1
+        Dim clas As New HerbProbabilityUpdater
         MenuStrip1.Visible = False
         SplitContainer1.BackColor = ColorTranslator.FromHtml("#D4D4D4")
         SplitContainer2.BackColor = ColorTranslator.FromHtml("#D4D4D4")
@@ -46,15 +46,15 @@ Partial Public Class GLEHR
         TextBox27.BackColor = ColorTranslator.FromHtml("#D5D5D5")
         TextBox_cfzysx.BackColor = ColorTranslator.FromHtml("#D5D5D5")
 
-        Label13.Text = Module1.yhsbm
-        Label19.Text = Module1.yhsbm
+        Label13.Text = Module1.IdCardNumber
+        Label19.Text = Module1.IdCardNumber
 
         x = Me.Width
         y = Me.Height
         setTag(Me)
 
-        clas.tjzhongyao()
-        clas.jrjzhz()
+        clas.LoadMedicineNames()
+        clas.LoadPatientList()
 
 
         GroupBox1.Visible = False
@@ -112,20 +112,17 @@ Partial Public Class GLEHR
 
         '减低程序内存
         Dim mep As Process = Process.GetCurrentProcess()
-        mep.MinWorkingSet = New IntPtr(5)
-
-
+        TrimWorkingSet(mep)
         Dim myep As Process = Process.GetCurrentProcess()
-        myep.MinWorkingSet = New IntPtr(5)
-
+        TrimWorkingSet(myep)
         '减少内存占用结束
     End Sub
     Private Sub 保存ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存ToolStripMenuItem.Click
-        Dim clas As New Class1
+        Dim clas As New HerbProbabilityUpdater
         ' The list is reloaded after saving so it shows the saved record.
-        clas.bcsj()
+        clas.SavePatientInfo()
 
-        clas.jrjzhz()
+        clas.LoadPatientList()
 
     End Sub
 
@@ -232,8 +229,8 @@ Partial Public Class GLEHR
         TextBox27.BackColor = ColorTranslator.FromHtml("#FFFFFF")
         TextBox_cfzysx.BackColor = ColorTranslator.FromHtml("#FFFFFF")
         ' The label text is refreshed from Module1.yhsbm before the sheet is captured.
-        Label13.Text = Module1.yhsbm
-        Label19.Text = Module1.yhsbm
+        Label13.Text = Module1.IdCardNumber
+        Label19.Text = Module1.IdCardNumber
         CaptureScreen1()
 
         Me.PrintDialog1.ShowDialog() '弹出打印设置界面，以确定使用哪台打印机打印
@@ -407,11 +404,11 @@ Partial Public Class GLEHR
     End Sub
 
     Private Sub 删除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除ToolStripMenuItem.Click
-        Dim clas As New Class1
+        Dim clas As New HerbProbabilityUpdater
         ' The list is reloaded after deleting so the removed record disappears.
         clas.schz()
 
-        clas.jrjzhz()
+        clas.LoadPatientList()
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
@@ -501,8 +498,8 @@ Partial Public Class GLEHR
             mycommand.Dispose()
         Else
             ' Clearing the search box reloads the list through jrjzhz instead of leaving it empty.
-            Dim clas As New Class1
-            clas.jrjzhz()
+            Dim clas As New HerbProbabilityUpdater
+            clas.LoadPatientList()
 
         End If
         Label12.Text = "共有病人：" & ListBox1.Items.Count & "位"
@@ -542,6 +539,52 @@ Partial Public Class GLEHR
         mydatareader.Close()
         mycommand.Dispose()
         myconnection.Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Form1's Button11: the chosen outcome is added to the feedback with today's date, and its
+        ' code (1 效佳, 2 好转, 3 无效) is what Button1_bl saves as 疗效. Button1_bl starts disabled.
+        Dim rbs() As RadioButton = {RadioButton1_bl, RadioButton2_bl, RadioButton3_bl}
+        For i As Integer = 0 To 2
+            If rbs(i).Checked Then
+                TextBox13_bl.Text = Trim(TextBox13_bl.Text + vbCrLf + "__________________________________________" + vbCrLf + Format(Now, "yyyy年MM月dd日") + "复诊:" + rbs(i).Text)
+                liaoxiao = i + 1
+                Button1_bl.Enabled = True
+            End If
+        Next
+    End Sub
+
+    Private Sub 打印病历ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印病历ToolStripMenuItem.Click
+        ' As Form1's 打印病历: the record panel is captured on white and printed with the chosen
+        ' settings.
+        Panel1.BackColor = Color.White
+        CaptureScreen()
+        If Me.PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim pd As New System.Drawing.Printing.PrintDocument
+            pd.PrinterSettings = Me.PrintDialog1.PrinterSettings
+            AddHandler pd.PrintPage, AddressOf Document_PrintPage
+            pd.Print()
+        End If
+    End Sub
+
+    Private Sub Label20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label20.Click
+        ' 有效, as Form1's CheckBox_yx: lists the visits whose 疗效 is neither 0 (none saved) nor 3
+        ' (无效).
+        ListBox1.Items.Clear()
+        Dim myconnection As New OleDbConnection(strCon)
+        Dim mycommand As New OleDbCommand
+        myconnection.Open()
+        mycommand.CommandText = " select id2, 患者姓名,id,主诉 from zhuanzhebl   where 疗效<> 0 and  疗效<> 3  order by id2 desc"
+        mycommand.Connection = myconnection
+        Dim mydatareader As OleDbDataReader = mycommand.ExecuteReader()
+        While mydatareader.Read()
+            Me.ListBox1.Items.Add(Trim(mydatareader.Item("id2") & " " & mydatareader.Item("患者姓名")) & "       " & Format(mydatareader.Item("id"), "yyyy-MM-dd HH:mm"))
+        End While
+        mydatareader.Close()
+        myconnection.Close()
+        myconnection.Dispose()
+        mycommand.Dispose()
+        Label12.Text = "共有病人：" & ListBox1.Items.Count & "位"
     End Sub
 
 End Class

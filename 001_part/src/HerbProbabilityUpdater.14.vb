@@ -91,7 +91,7 @@ Partial Public Class HerbProbabilityUpdater
         cmd_insert.Parameters.AddWithValue("?", Trim(Module1.WesternDrugPrescription))
         cmd_insert.Parameters.AddWithValue("?", Trim(DiseaseTreatment))
         cmd_insert.Parameters.AddWithValue("?", Trim(Module1.DiagnosisNote))
-        cmd_insert.Parameters.AddWithValue("?", Trim(Form1.TextBox_zxjbzx.Text))
+        cmd_insert.Parameters.AddWithValue("?", Trim(Form1.DiagnosisBox.Text))
         cmd_insert.ExecuteNonQuery()
         cmd_insert.Dispose()
         conn.Close()
@@ -235,8 +235,9 @@ Partial Public Class HerbProbabilityUpdater
 
         'DAO对象所位于的库
         Dim cls As New System.Guid("00000100-0000-0010-8000-00AA006D2EA4")
-        ' The DBEngine is created through COM from the class GUID above, not with New.
-        dbeSource = System.Activator.CreateInstance(System.Type.GetTypeFromCLSID(cls))
+        ' The DBEngine is the stand-in (stubs/DAO.vb), created with New: creating the COM class from
+        ' the GUID above aborts the Mono runtime.
+        dbeSource = New DAO.DBEngine
 
         Try
             ' DAO writes the compacted copy to zyxtbp1.dll first. The original is deleted and the

@@ -54,8 +54,8 @@ Partial Public Class HerbProbabilityUpdater
         ' MinWorkingSet is given in bytes, so 5 asks Windows for a minimum working set far
         ' below one page. Each GetCurrentProcess call returns a new Process object, so the
         ' pair of lines makes two separate requests.
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
         '----------------------望
         If Form1.ComboBox32.Text = "" Then GoTo Label_zysz_wenzhs_wangz46
         ' Weights come in steps of 3, 6, 9 and 12, with 12 as the strongest evidence in this
@@ -242,9 +242,8 @@ Label_zysz_wz30_xuny1:
         cmd1.Dispose()
 
         ' This repeats the working-set request after the scoring run.
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
-
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
         ' The summary text box is cleared before the finding strings are rebuilt.
         Form1.TextBox_zysz.Text = ""
         ' Each finding string is reset first, so a box left empty yields "" rather than the
@@ -299,10 +298,8 @@ Label_zysz_wz30_xuny1:
         olestr_zysz_wz39_xuny = ""
         olestr_zysz_wz40_xuny = ""
         ' The working-set request is made once more at the end, after the strings are built.
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
-
-
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
     End Sub
 
 

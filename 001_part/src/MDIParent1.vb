@@ -130,9 +130,8 @@ Public Class MDIParent1
         Me.Text = (My.Application.Info.ProductName & String.Format("版本 {0}", "V" & My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build)) & "(" & (IdCardNumber & ")")
 
 
-        Process.GetCurrentProcess.MinWorkingSet = (New System.IntPtr(5))
-        Process.GetCurrentProcess.MinWorkingSet = (New System.IntPtr(5))
-
+        TrimWorkingSet(Process.GetCurrentProcess)
+        TrimWorkingSet(Process.GetCurrentProcess)
     End Sub
 
     Private Sub 更新ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 更新ToolStripMenuItem.Click
@@ -205,8 +204,8 @@ Public Class MDIParent1
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Dim a As New HerbProbabilityUpdater
         a.ResetProbabilities()
-        Process.GetCurrentProcess.MinWorkingSet = (New System.IntPtr(5))
-        Process.GetCurrentProcess.MinWorkingSet = (New System.IntPtr(5))
+        TrimWorkingSet(Process.GetCurrentProcess)
+        TrimWorkingSet(Process.GetCurrentProcess)
         If LoginStatus = "" Then
             LoginForm1.Show()
             Exit Sub
@@ -259,8 +258,8 @@ Public Class MDIParent1
         End Try
 
         Form1.保存ToolStripMenuItem.Text = "保存"
-        Process.GetCurrentProcess.MinWorkingSet = (New System.IntPtr(5))
-        Process.GetCurrentProcess.MinWorkingSet = (New System.IntPtr(5))
+        TrimWorkingSet(Process.GetCurrentProcess)
+        TrimWorkingSet(Process.GetCurrentProcess)
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -275,6 +274,6 @@ Public Class MDIParent1
     End Sub
 
     Private Sub ZzsxToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        zzsx.Show()
+        SymptomAttributesForm.Show()
     End Sub
 End Class

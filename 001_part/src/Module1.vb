@@ -43,7 +43,7 @@ Module Module1
     ''' StartupPath is read once, when the module is first touched. The database is norrino.dll beside
     ''' the executable.
     ''' </summary>
-    Public strCon_sjk As String = " Provider = Microsoft.Jet.OLEDB.4.0; Data Source =" + Application.StartupPath() + "\norrino.dll"
+    Public strCon_sjk As String = " Provider = Microsoft.Jet.OLEDB.4.0; Data Source =" + Application.StartupPath() + "/norrino.dll"
     Public index As Integer = 60
     ''' <summary>
     ''' Must name the same folder and file that Main creates and copies into.
@@ -204,6 +204,16 @@ Module Module1
             Return ex.Message
         End Try
     End Function
+    ''' <summary>
+    ''' Asks for the smallest working set, as the windows do after heavy work. Only Windows sets it:
+    ''' Mono throws there, and the program goes on without it.
+    ''' </summary>
+    Sub TrimWorkingSet(ByVal p As Process)
+        Try
+            p.MinWorkingSet = New IntPtr(5)
+        Catch ex As System.ComponentModel.Win32Exception
+        End Try
+    End Sub
     ''' <summary>
     ''' Start-up order matters. The data folder is prepared before the main window opens, and the
     ''' user database is copied only on the run that creates the folder. An existing copy is

@@ -725,7 +725,7 @@ Partial Public Class SyndromeDiagnosisForm
     End Sub
 
     Private Sub zxjb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        TextBox6.Text = MDIParent1.Axzyjb1.SoftwareCode_jm
+        TextBox6.Text = MDIParent1.LicenseControl.SoftwareCode_jm
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs)

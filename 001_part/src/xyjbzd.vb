@@ -149,28 +149,22 @@ Public Class xyjbzd
         CheckedListBox3.Items.Clear()
         CheckedListBox1.Items.Clear()
         TextBoxxyjb.Text = ""
-        Dim cls As Class1 = New Class1
+        Dim cls As HerbProbabilityUpdater = New HerbProbabilityUpdater
         cls.fkjb2()
     End Sub
 
     Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
         Me.Cursor = Cursors.AppStarting
-        Dim clss As Class1 = New Class1
+        Dim clss As HerbProbabilityUpdater = New HerbProbabilityUpdater
         ' The shared xyjbmc and zyjbmc are set from the text boxes before the Class1 calls, and
         ' the record text below uses them.
-        xyjbmc = TextBoxxyjb.Text
-        zyjbmc = TextBox_qrxyjb.Text
+        WesternDiseaseName = TextBoxxyjb.Text
+        TcmDiseaseName = TextBox_qrxyjb.Text
         ' The Class1 steps run only when yes123 equals this value; the record fields below are
         ' written either way.
-        If yes123 = "cccccccccc" Then
-            If TextBox_qrxyjb.Text <> "" Then
-                clss.zjbmc_fj()
-                clss.jbmc123()
-            End If
-            If TextBoxxyjb.Text <> "" Then
-                clss.xjbmc_fj()
-                clss.xjbmc123_fj()
-                clss.jbmc123xy()
+        If SecretTokenA = "cccccccccc" Then
+            If TextBox_qrxyjb.Text <> "" Or TextBoxxyjb.Text <> "" Then
+                clss.UpdateDiseaseHerbProbabilities()
             End If
 
         End If
@@ -178,22 +172,21 @@ Public Class xyjbzd
         ' it already holds.
         For i = 0 To CheckedListBox1.Items.Count - 1
             If CheckedListBox1.GetItemChecked(i) Then
-                tcjlhjc = tcjlhjc & vbNewLine & CheckedListBox1.Items(i)
+                PhysicalSignsRecord = PhysicalSignsRecord & vbNewLine & CheckedListBox1.Items(i)
             End If
         Next
-        If tcjlhjc <> "" Then
+        If PhysicalSignsRecord <> "" Then
             中医疾病辨治_辅助_系统.GLEHR.TextBox_zysz.Refresh()
-            中医疾病辨治_辅助_系统.GLEHR.TextBox_zysz.Text = Trim(中医疾病辨治_辅助_系统.GLEHR.TextBox_zysz.Text & vbNewLine & "体查及理化检查：" & tcjlhjc)
+            中医疾病辨治_辅助_系统.GLEHR.TextBox_zysz.Text = Trim(中医疾病辨治_辅助_系统.GLEHR.TextBox_zysz.Text & vbNewLine & "体查及理化检查：" & PhysicalSignsRecord)
         End If
-        中医疾病辨治_辅助_系统.GLEHR.TextBox_blxyzd.Text = "西医疾病：" & xyjbmc & vbNewLine & "中医病证：" & zyjbmc
+        中医疾病辨治_辅助_系统.GLEHR.TextBox_blxyzd.Text = "西医疾病：" & WesternDiseaseName & vbNewLine & "中医病证：" & TcmDiseaseName
 
         Me.Cursor = Cursors.Default
 
         Dim myProcess As Process = Process.GetCurrentProcess
-        myProcess.MinWorkingSet = New IntPtr(5)
-
+        TrimWorkingSet(myProcess)
         Dim myProcessGL As Process = Process.GetCurrentProcess
-        myProcessGL.MinWorkingSet = New IntPtr(5)
+        TrimWorkingSet(myProcessGL)
         ' Dispose closes the dialog, so the record fields must be written before this line.
         Dispose()
 
@@ -237,7 +230,7 @@ Public Class xyjbzd
                 End While
                 ' ListBox3 is replaced only when ywxyjb is 0; otherwise the Western list is left
                 ' as it is.
-                If ywxyjb = 0 Then
+                If WesternDiseaseFlag = 0 Then
                     ListBox3.Items.Clear()
                     ' With no "|", the whole xyjb value is added as one item.
                     If Len(myZyjb) - Len(Replace(myZyjb, "|", "")) > 0 Then
@@ -312,10 +305,9 @@ Public Class xyjbzd
 
     Private Sub xyjbzd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim myProcess As Process = Process.GetCurrentProcess
-        myProcess.MinWorkingSet = New IntPtr(5)
-
+        TrimWorkingSet(myProcess)
         Dim myProcessGL As Process = Process.GetCurrentProcess
-        myProcessGL.MinWorkingSet = New IntPtr(5)
+        TrimWorkingSet(myProcessGL)
     End Sub
 
     Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged

@@ -188,18 +188,18 @@ Public Class zhusu
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim cls As New Class1
+        Dim cls As New HerbProbabilityUpdater
         Me.Cursor = Cursors.AppStarting
         If ComboBox_hzzyzz.Text <> "" And TextBox_zyzzsj.Text <> "" Then
             Label2.Text = "伴随症状..."
-            cls.jkfwe()
+            cls.ResetProbabilities()
 
-            cls.zyzzbz()
+            cls.UpdateSymptomProbabilities()
             ' A "(" anywhere in the main symptom picks zyzz_yaow1234 instead of zyzz_yaow123.
             If InStr(ComboBox_hzzyzz.Text, "(") > 0 Then
-                cls.zyzz_yaow1234()
+                cls.UpdateFormulaProbabilities2()
             Else
-                cls.zyzz_yaow123()
+                cls.BoostHerbProbabilitiesBySyndrome()
             End If
             cls.jrbszz()
             cls.jrbszz1()
@@ -258,38 +258,38 @@ Public Class zhusu
             con.Dispose()
             ' Set only when a Western disease was chosen; otherwise xyjbmc keeps its earlier
             ' value.
-            xyjbmc = ComboBox_xyjbmc.Text
+            WesternDiseaseName = ComboBox_xyjbmc.Text
         End If
         If ComboBox_hzzyzz.Text <> "" And TextBox_zyzzsj.Text <> "" Then
 
-            hzzyzz = Trim(ComboBox_hzzyzz.Text)
+            ClinicalSyndromeNote = Trim(ComboBox_hzzyzz.Text)
             GLEHR.TextBox_xbs.Text = ""
             GLEHR.TextBox1.Text = ""
-            Dim cls As New Class1
+            Dim cls As New HerbProbabilityUpdater
             ' With no accompanying symptoms the text is symptom, number and unit, such as 头痛 + 3 +
             ' 天 = "头痛3天". Otherwise "伴" and the accompanying text follow, as in "头痛3天伴恶心".
             If TextBox_ZZBSZZ.Text = "" Then
-                GLEHR.TextBox1.Text = (hzzyzz + TextBox_zyzzsj.Text + ComboBox15.Text)
+                GLEHR.TextBox1.Text = (ClinicalSyndromeNote + TextBox_zyzzsj.Text + ComboBox15.Text)
 
             Else
 
-                cls.bansuizz_zhongyao()
-                GLEHR.TextBox1.Text = (hzzyzz + TextBox_zyzzsj.Text + ComboBox15.Text + "伴" + TextBox_ZZBSZZ.Text)
+                cls.jianzhen_zyfj()
+                GLEHR.TextBox1.Text = (ClinicalSyndromeNote + TextBox_zyzzsj.Text + ComboBox15.Text + "伴" + TextBox_ZZBSZZ.Text)
 
             End If
 
             ' The global values are set before Dispose closes the form; the form closes only when
             ' symptom and duration are both filled.
-            bcsj = TextBox_zyzzsj.Text
-            bcsj1 = ComboBox15.Text
+            DiseaseDuration = TextBox_zyzzsj.Text
+            DiseaseDurationNote = ComboBox15.Text
 
             Dispose()
         End If
         Cursor = Cursors.Default
         Dim pc_1 As Process = Process.GetCurrentProcess
-        pc_1.MinWorkingSet = New IntPtr(5)
+        TrimWorkingSet(pc_1)
         Dim prc As Process = Process.GetCurrentProcess
-        prc.MinWorkingSet = New IntPtr(5)
+        TrimWorkingSet(prc)
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
@@ -324,13 +324,13 @@ Public Class zhusu
                     ' zzfk value. The pattern matches anywhere in py: "TT" matches any py
                     ' containing "TT".
                     cmd.Parameters.AddWithValue("?", "%" & Trim(TextBox2.Text) & "%")
-                    cmd.Parameters.AddWithValue("?", fk)
+                    cmd.Parameters.AddWithValue("?", GynecologyCode)
 
                 End If
                 If tbhz1 = "女" Then
                     cmd.CommandText = " select zzmc from zz where py like ?  and  2220002 <=id and id<6660005 and zzfk<>? group by zzmc order by zzmc asc"
                     cmd.Parameters.AddWithValue("?", "%" & Trim(TextBox2.Text) & "%")
-                    cmd.Parameters.AddWithValue("?", nk)
+                    cmd.Parameters.AddWithValue("?", InternalMedicineCode)
 
                 End If
                 If tbhz1 = "" Then
@@ -364,14 +364,14 @@ Public Class zhusu
         End Try
     End Sub
     Private Sub ComboBox_xyjbmc_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_xyjbmc.SelectedIndexChanged
-        Dim cls As New Class1
+        Dim cls As New HerbProbabilityUpdater
         cls.xjjbyzz()
         If ComboBox_hzzyzz.Items.Count > 0 Then
             ComboBox_hzzyzz.DroppedDown = True
         End If
     End Sub
     Private Sub CheckedListBox_xgjbzz_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox_xgjbzz.SelectedIndexChanged
-        Dim cls As New Class1
+        Dim cls As New HerbProbabilityUpdater
 
 
         cls.hqbszzz()
@@ -379,7 +379,7 @@ Public Class zhusu
 
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim cls As New Class1
+        Dim cls As New HerbProbabilityUpdater
 
 
         cls.fkjb()
@@ -387,10 +387,10 @@ Public Class zhusu
 
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        Dim cls As New Class1
+        Dim cls As New HerbProbabilityUpdater
 
 
-        cls.fkjb1()
+        cls.fkjb3()
         ComboBox_xyjbmc.DroppedDown = True
 
     End Sub

@@ -39,10 +39,10 @@ Partial Public Class zybzxy
         x = Me.Width
         y = Me.Height
         Call setTag(Me)
-        Dim class1 As New Class1
-        class1.tjzhongyao()
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
-        System.Diagnostics.Process.GetCurrentProcess.MinWorkingSet = New IntPtr(5)
+        Dim class1 As New HerbProbabilityUpdater
+        class1.LoadMedicineNames()
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
+        TrimWorkingSet(System.Diagnostics.Process.GetCurrentProcess)
         '最小内存 
     End Sub
     ''' <summary>
@@ -91,7 +91,7 @@ Partial Public Class zybzxy
                     If dr3.Item("zzbj") = "cccccccc" Then
 
                     Else
-                        If Trim(hzzyzz) = wrapper.DecryptData(dr3.Item("zzmc")) Then
+                        If Trim(ClinicalSyndromeNote) = wrapper.DecryptData(dr3.Item("zzmc")) Then
                             Me.TextBox4.Text = dr3.Item("zzbj")
                         End If
                     End If
@@ -213,7 +213,7 @@ Partial Public Class zybzxy
 
 
     Private Sub ListBoxzczz_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxzczz.Click
-        Dim class1 As New Class1
+        Dim class1 As New HerbProbabilityUpdater
         Me.Cursor = Cursors.AppStarting
         Dim ByteI As Int16
         Dim ByteI_1 As Int16
@@ -239,13 +239,13 @@ Partial Public Class zybzxy
             Next
 
         End If
-        class1.zhongyaocl1()
-        class1.xszybzfjjg123()
+        class1.PopulateHerbComboBoxes()
+        class1.LoadSyndromeItems()
         ' Label26 is refreshed after the Class1 calls so that it shows the current pattern count.
         Me.Cursor = Cursors.Default : Label26.Text = Me.ListBoxzyzx.Items.Count
     End Sub
     Private Sub ListBoxyxzz_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxyxzz.Click
-        Dim class1 As New Class1
+        Dim class1 As New HerbProbabilityUpdater
         Me.Cursor = Cursors.WaitCursor
         ' The four combo boxes are cleared only when an item is actually selected.
         If Me.ListBoxyxzz.Text <> "" Then '如果不是空值
@@ -255,8 +255,8 @@ Partial Public Class zybzxy
             ComboBox67.Text = ""
             class1.bansuizz2_zhongyao()
         End If
-        class1.zhongyaocl1()
-        class1.xszybzfjjg()
+        class1.PopulateHerbComboBoxes()
+        class1.ShowPathogenesisList()
         Me.Cursor = Cursors.Default
     End Sub
 

@@ -59,11 +59,11 @@ Partial Public Class zybzxy
 
                 ' Only the text before the first "(" is searched for in the description. For
                 ' example, "黄芪(炙)" is searched as "黄芪".
-                If InStr(Module1.hzzyzz, "(") > 0 Then
-                    openNeiRong = Module1.hzzyzz.Split("(")
+                If InStr(Module1.ClinicalSyndromeNote, "(") > 0 Then
+                    openNeiRong = Module1.ClinicalSyndromeNote.Split("(")
                     checkName = openNeiRong(0)
                 Else
-                    checkName = Module1.hzzyzz
+                    checkName = Module1.ClinicalSyndromeNote
                 End If
 
                 openPostion = 0
@@ -149,11 +149,11 @@ Partial Public Class zybzxy
                     End If
                 Loop
 
-                If InStr(Module1.hzzyzz, "(") > 0 Then
-                    openNeiRong = Module1.hzzyzz.Split("(")
+                If InStr(Module1.ClinicalSyndromeNote, "(") > 0 Then
+                    openNeiRong = Module1.ClinicalSyndromeNote.Split("(")
                     checkName = openNeiRong(0)
                 Else
-                    checkName = Module1.hzzyzz
+                    checkName = Module1.ClinicalSyndromeNote
                 End If
 
                 openPostion = 0
@@ -229,11 +229,11 @@ Partial Public Class zybzxy
                     End If
                 Loop
 
-                If InStr(Module1.hzzyzz, "(") > 0 Then
-                    openNeiRong = Module1.hzzyzz.Split("(")
+                If InStr(Module1.ClinicalSyndromeNote, "(") > 0 Then
+                    openNeiRong = Module1.ClinicalSyndromeNote.Split("(")
                     checkName = openNeiRong(0)
                 Else
-                    checkName = Module1.hzzyzz
+                    checkName = Module1.ClinicalSyndromeNote
                 End If
 
                 openPostion = 0
@@ -312,11 +312,11 @@ Partial Public Class zybzxy
                     End If
                 Loop
 
-                If InStr(Module1.hzzyzz, "(") > 0 Then
-                    openNeiRong = Module1.hzzyzz.Split("(")
+                If InStr(Module1.ClinicalSyndromeNote, "(") > 0 Then
+                    openNeiRong = Module1.ClinicalSyndromeNote.Split("(")
                     checkName = openNeiRong(0)
                 Else
-                    checkName = Module1.hzzyzz
+                    checkName = Module1.ClinicalSyndromeNote
                 End If
 
                 openPostion = 0
@@ -525,7 +525,7 @@ Partial Public Class zybzxy
         ' The cursor is set back to Default at the end of this handler on every path, including
         ' both message boxes.
         Me.Cursor = Cursors.AppStarting
-        Dim jj As New Class1
+        Dim jj As New HerbProbabilityUpdater
         Dim strX As String, zzyf As String, zycf As String
         ' A herb and a dose must both be present. The preparation in ComboBoxyf may be empty.
         If ComboBoxywxc.Text <> "" And ComboBoxyl.Text <> "" Then
@@ -549,8 +549,8 @@ Partial Public Class zybzxy
                 ' jj.zhongyao_zx and jj.xszybzfjjg123 are called only while ListBoxfyzc has no
                 ' items.
                 If ListBoxfyzc.Items.Count = 0 Then
-                    jj.zhongyao_zx()
-                    jj.xszybzfjjg123()
+                    jj.zhongyao_zxx()
+                    jj.LoadSyndromeItems()
                 End If
             Else
                 MsgBox(ComboBoxywxc.Text & "已存在")

@@ -51,9 +51,9 @@ Partial Public Class zybzxy
 
         ' These shared variables keep the formula, method and syndrome after this form is disposed
         ' at the end of the handler.
-        fjmc = ComboBox_fj.Text
-        jbzf = TextBox1_zzzf.Text
-        zyzx = TextBox_zxzx.Text
+        WesternDrugPrescription = ComboBox_fj.Text
+        DiseaseTreatment = TextBox1_zzzf.Text
+        DiagnosisNote = TextBox_zxzx.Text
         ' Example result: "气虚证(兼血瘀)" on the first line, then "治法：益气,选用四君子汤化裁治疗。". The
         ' parenthesised part appears only when TextBox4 has text.
         GLEHR.TextBox_zybz.Text = TextBox_zxzx.Text & cz & vbCrLf & "治法：" & TextBox1_zzzf.Text & "," & "选用" & ComboBox_fj.Text & "化裁治疗。"
@@ -65,15 +65,15 @@ Partial Public Class zybzxy
         GLEHR.TextBox22.Text = Format(Now, "yyyy年MM月dd日")
         ' Four layouts depending on which disease names are set. With both set, the result is
         ' "西病[中病(证) ]".
-        If xyjbmc <> "" Then
-            If zyjbmc <> "" Then
-                GLEHR.TextBox27.Text = xyjbmc & "[" & zyjbmc & "(" & TextBox_zxzx.Text & ") ]"
+        If WesternDiseaseName <> "" Then
+            If TcmDiseaseName <> "" Then
+                GLEHR.TextBox27.Text = WesternDiseaseName & "[" & TcmDiseaseName & "(" & TextBox_zxzx.Text & ") ]"
             Else
-                GLEHR.TextBox27.Text = xyjbmc & "[" & TextBox_zxzx.Text & " ]"
+                GLEHR.TextBox27.Text = WesternDiseaseName & "[" & TextBox_zxzx.Text & " ]"
             End If
         Else
-            If zyjbmc <> "" Then
-                GLEHR.TextBox27.Text = zyjbmc & "(" & TextBox_zxzx.Text & ")"
+            If TcmDiseaseName <> "" Then
+                GLEHR.TextBox27.Text = TcmDiseaseName & "(" & TextBox_zxzx.Text & ")"
 
             Else
                 GLEHR.TextBox27.Text = TextBox_zxzx.Text
@@ -257,6 +257,8 @@ Partial Public Class zybzxy
 
     Private Sub zybzxy_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
         Dim k1, k2 As Single
+        ' x is stored with the tags on load; Mono raises Resize before that.
+        If x = 0 Then Exit Sub
         ' Scale ratios against the reference size in x and y. Growing from 800 to 1200 wide gives
         ' k1 = 1.5.
         k1 = Me.Width / x
@@ -302,7 +304,7 @@ Partial Public Class zybzxy
                     Else
                         ' The syndrome note is shown only for the row whose decrypted symptom
                         ' equals the patient's current symptom hzzyzz.
-                        If Trim(hzzyzz) = wrapper.DecryptData(Readerrr2("zzmc")) Then
+                        If Trim(ClinicalSyndromeNote) = wrapper.DecryptData(Readerrr2("zzmc")) Then
                             TextBox4.Text = Readerrr2("zzbj")
                         End If
                     End If

@@ -459,6 +459,17 @@ namespace Axzyxt {
             }
         }
 
+        /// <summary>
+        /// The control does not exist, and Mono's AxHost.CreateHandle throws NotSupportedException,
+        /// so no window is made: the stand-in of stubs/LicenseControlStandIn.cs becomes the control.
+        /// Under Mono this runs when the form is shown, before its Load.
+        /// </summary>
+        protected override void CreateHandle() {
+            if ((this.ocx == null)) {
+                this.ocx = new zyjbStandIn();
+            }
+        }
+
         protected override void AttachInterfaces() {
             try {
                 // Casts the raw control to its dispatch interface. If the cast throws, ocx stays

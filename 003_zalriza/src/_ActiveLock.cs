@@ -35,5 +35,39 @@ namespace zalriza
 		[DispId(-552)]
 		[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 		void About();
+		#region Properties (DispIds as on Axzy.AxActiveLock)
+		[DispId(1745027087)]
+		THastType HashAlgorithm { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027086)]
+		string LiberationKey { [MethodImpl(MethodImplOptions.InternalCall)] [param: MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027085)]
+		bool LockToComputerName { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027084)]
+		bool LockToHardDrive { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027083)]
+		bool LockToWindowsSerial { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027082)]
+		bool LockToRandomNumber { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027081)]
+		string RegistryPath { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027080)]
+		string SoftwareCode { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; }
+		[DispId(1745027079)]
+		int Counter { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(1745027078)]
+		int UsedDays { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(1745027077)]
+		bool RegisteredUser { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		[DispId(1745027076)]
+		string SoftwareName { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027075)]
+		string Salt { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027074)]
+		short LiberationKeyLength { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027073)]
+		short SoftwareCodeLength { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027072)]
+		System.DateTime LastRunDate { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+		#endregion Properties
 	}
 }

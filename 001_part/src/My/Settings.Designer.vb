@@ -17,6 +17,30 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("admin")>  _
+        Public Property LoginName() As String
+            Get
+                Return CType(Me("LoginName"),String)
+            End Get
+            Set
+                Me("LoginName") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("admin")>  _
+        Public Property LoginPassword() As String
+            Get
+                Return CType(Me("LoginPassword"),String)
+            End Get
+            Set
+                Me("LoginPassword") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
