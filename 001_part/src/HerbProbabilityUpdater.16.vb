@@ -158,7 +158,8 @@ Partial Public Class HerbProbabilityUpdater
     End Function
     Public Sub DownloadAndRunUpdate()
 
-        My.Computer.Network.DownloadFile("http://www.tcm-assist.example/update/中医疾病辨治(辅助)系统update.exe", "" & Application.StartupPath & "\Temp\中医疾病辨治(辅助)系统update.exe", "", "", True, 30000, True)
+        ' No progress window: Mono's throws before the download starts.
+        My.Computer.Network.DownloadFile("http://www.tcm-assist.example/update/中医疾病辨治(辅助)系统update.exe", "" & Application.StartupPath & "\Temp\中医疾病辨治(辅助)系统update.exe", "", "", False, 30000, True)
         If File.Exists("" & Application.StartupPath & "\Temp\中医疾病辨治(辅助)系统update.exe") Then
             Shell("" & Application.StartupPath & "\Temp\中医疾病辨治(辅助)系统update.exe", AppWinStyle.MinimizedFocus)
         Else

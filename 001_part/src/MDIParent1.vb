@@ -198,7 +198,12 @@ Public Class MDIParent1
     End Sub
 
     Private Sub 主页ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 主页ToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://www.tcm-helper.example")
+        Try
+            System.Diagnostics.Process.Start("http://www.tcm-helper.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono 6.6 and later throw here instead of handing a URL to the desktop's opener.
+            System.Diagnostics.Process.Start("xdg-open", "http://www.tcm-helper.example")
+        End Try
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click

@@ -1,0 +1,93 @@
+Imports System.IO
+Imports ProgramSettings = 中医疾病辨治_辅助_系统.My.Settings
+
+''' <summary>
+''' The program's start, its login and the main window's menus (jobs 1, 4-7 and 10).
+''' </summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub Main_CopiesTheVisitsOnTheFirstRun_AndRunsTheMainWindow()
+        FreshDatabases()
+        Directory.Delete("C:\中医疾病辨治系统", True)
+        File.Delete("C:\中医疾病辨治系统\userdata.dll")
+        FolderStatus = "0ff"
+        Dim title As String = ""
+        AddHandler Forms.MDIParent1.Shown, Sub()
+                                         title = Forms.MDIParent1.Text
+                                         Forms.MDIParent1.Close()
+                                     End Sub
+        Module1.Main()
+        Assert.True(File.Exists("C:\中医疾病辨治系统\userdata.dll"))
+        Assert.Contains("版本 V100(", title)
+    End Sub
+
+    <Fact>
+    Public Sub Start_AsksForTheLogin_RefusesAWrongPassword_ThenOpensTheRecord()
+        FreshDatabases()
+        LoginStatus = ""
+        Forms.MDIParent1.Show()
+        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
+        Assert.True(Forms.LoginForm1.Visible)
+        Assert.False(Forms.Form1.Visible)
+        Forms.LoginForm1.UsernameTextBox.Text = "admin"
+        Forms.LoginForm1.PasswordTextBox.Text = "wrong"
+        Forms.LoginForm1.OK.PerformClick()
+        Assert.Equal("", LoginStatus)
+        Forms.LoginForm1.PasswordTextBox.Text = "admin"
+        Forms.LoginForm1.OK.PerformClick()
+        Assert.Equal({"用户名或密码错误"}, Messages)
+        Assert.Equal("admin", UserName)
+        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
+        Assert.True(Forms.Form1.Visible)
+        Assert.Same(Forms.MDIParent1, Forms.Form1.MdiParent)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeLogin_NeedsTheCurrentPassword_AndLastsAcrossRuns()
+        FreshDatabases()
+        Dim w As New ChangeLoginForm
+        w.Show()
+        w.TextBox_dqmm.Text = "nope"
+        w.TextBox_xyhm.Text = "doctor"
+        w.TextBox_xmm.Text = "s3cret"
+        w.Button_qd.PerformClick()
+        Assert.Equal("admin", ProgramSettings.Default.LoginName)
+        w.TextBox_dqmm.Text = ProgramSettings.Default.LoginPassword
+        w.Button_qd.PerformClick()
+        ProgramSettings.Default.Reload()
+        Assert.Equal({"doctor", "s3cret"}, {ProgramSettings.Default.LoginName, ProgramSettings.Default.LoginPassword})
+        Assert.Equal("当前密码错误", Messages(0))
+        ProgramSettings.Default.Reset()
+    End Sub
+
+    <Fact>
+    Public Sub Styles_RecolourTheMainWindow()
+        StartLoggedIn()
+        Forms.MDIParent1.古典ToolStripMenuItem.PerformClick()
+        Assert.Equal(ColorTranslator.FromHtml("#d4e9da"), Forms.MDIParent1.BackColor)
+        Assert.Equal(2, xt_Color)
+        Forms.MDIParent1.默认ToolStripMenuItem.PerformClick()
+        Assert.Equal(0, xt_Color)
+    End Sub
+
+    <Fact>
+    Public Sub ClearAndReset_ResetsTheKnowledgeBaseScores()
+        StartLoggedIn()
+        Sql("insert into zhongyao (id, zhongyao_zzmc, probility) values (1, ?, 7)", Enc("麻黄"))
+        Forms.MDIParent1.清空复位ToolStripMenuItem1.PerformClick()
+        Assert.Equal(0L, Sql("select probility from zhongyao"))
+    End Sub
+
+    <Fact>
+    Public Sub Closing_WithAnUnsavedRecord_AsksFirst()
+        StartLoggedIn()
+        Forms.Form1.保存ToolStripMenuItem.Text = "未保存！"
+        Answer = DialogResult.Cancel
+        Forms.MDIParent1.Close()
+        Assert.True(Forms.MDIParent1.Visible)
+        Assert.Equal("未保存患者病历！是否确定退出？", Messages(0))
+        Forms.Form1.保存ToolStripMenuItem.Text = "保存"
+    End Sub
+
+End Class
