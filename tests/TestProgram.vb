@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports Mono.Data.Sqlite
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -65,17 +64,19 @@ Module TestProgram
     End Function
 
     ''' <summary>
-    ''' Runs SQL on the knowledge base beside the program, with ? parameters, and gives the first
-    ''' column of the first row.
+    ''' Runs SQL on the knowledge base (strCon_sjk) with ? parameters, and gives the first column
+    ''' of the first row, if any.
     ''' </summary>
     Function Sql(ByVal text As String, ParamArray values() As Object) As Object
-        Using con As New SqliteConnection("Data Source=" & Application.StartupPath & "/norrino.dll"), cmd As New SqliteCommand(text, con)
-            con.Open()
-            For Each v In values
-                cmd.Parameters.Add(New SqliteParameter With {.Value = v})
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
+        Dim con As New OleDbConnection(strCon_sjk)
+        con.Open()
+        Dim cmd As New OleDbCommand(text, con)
+        For Each v In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim r As OleDbDataReader = cmd.ExecuteReader()
+        Sql = If(r.Read(), r(0), Nothing)
+        con.Close()
     End Function
 
     Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick

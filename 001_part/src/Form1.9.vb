@@ -382,6 +382,11 @@ Partial Public Class Form1
         TextBox_zysz.Text = Trim(zysz + vsw + fkqk + Gender + maix + maix1)
         TextBox_blxyzd.Text = "西医疾病：" + ComboBoxxjb.Text + Chr(13) + Chr(10) + "中医病证：" + ComboBox_zyjbbc.Text
         _diffMark = TextBox_zxzx.Text
+        ' The formula, method and syndrome read below and saved with the visit, as the earlier window
+        ' set them on 确认方药.
+        WesternDrugPrescription = ComboBox_fj.Text
+        DiseaseTreatment = TextBox1_zzzf.Text
+        DiagnosisNote = TextBox_zxzx.Text
         ' Diagnosis forms, with X for the Western disease, Y for the TCM disease and Z for
         ' _diffMark: "X[Y(Z)]", "X[Y]", "X[Z]", "X", "Y(Z)" or Z alone.
         If ComboBoxxjb.Text <> "" Then

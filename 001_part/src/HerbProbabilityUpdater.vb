@@ -68,6 +68,7 @@ Partial Public Class HerbProbabilityUpdater
         by_cong123 = 0
         bx_hanrejaza123 = 0
         RealPatternFlag = 0
+        ExcessFlag = 0
         zuid = 0
         zdid123 = 0
         ClinicalSyndromeNote = ""
