@@ -20,9 +20,9 @@ Partial Public Class Form1
         If TextBox8.Text <> "" Then
             p1 = ""
             p = ""
-            ' Asc of the last typed character falls outside 0–255 when it is a Chinese character,
+            ' AscW of the last typed character falls outside 0–255 when it is a Chinese character,
             ' so only then is the text treated as Chinese rather than pinyin.
-            p = Asc(Mid(TextBox8.Text, Len(TextBox8.Text), 1))
+            p = AscW(Mid(TextBox8.Text, Len(TextBox8.Text), 1))
             If p < 0 Or p > 255 Then
                 '不是英文字母
                 '转换

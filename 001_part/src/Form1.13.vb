@@ -98,26 +98,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' 载入疾病: the disease categories, the part of xyjb.tezheng after its first "|" as xjjbyzz
-    ''' takes it, once each, for fkjb3 to match.
+    ''' 载入疾病: the disease categories, for fkjb3 to match.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ComboBox_xyjbfk.Items.Clear()
-        Dim con As New OleDbConnection(strCon_sjk)
-        Dim cmd As New OleDbCommand
-        con.Open()
-        cmd.CommandText = " select tezheng from xyjb where status=0 group by tezheng"
-        cmd.Connection = con
-        Dim dr As OleDbDataReader = cmd.ExecuteReader
-        While dr.Read()
-            Dim xys() As String = Split(Trim(dr("tezheng")), "|")
-            Dim xtez As String = String.Join("|", xys, 1, xys.Length - 1)
-            If xtez <> "" And Not ComboBox_xyjbfk.Items.Contains(xtez) Then ComboBox_xyjbfk.Items.Add(xtez)
-        End While
-        dr.Close()
-        cmd.Dispose()
-        con.Close()
-        con.Dispose()
+        _diagnosisHelper.fkjb(ComboBox_xyjbfk.Items)
     End Sub
 
     Private Sub ComboBox_xyjbfk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_xyjbfk.SelectedIndexChanged

@@ -379,11 +379,11 @@ Partial Public Class Form1
                 zdlb = ""
                 Dim bz As String = ""
 
-                ' Asc gives a value outside 0..255 for a double-byte (Chinese) last character. In
+                ' AscW gives a value outside 0..255 for a double-byte (Chinese) last character. In
                 ' that case the whole text is converted to pinyin, and bz keeps the Chinese to
                 ' filter rows. For Latin input bz stays empty; InStr with an empty search string
                 ' returns 1 for a non-empty name, so every row passes.
-                _queryText = Asc(Mid(TextBox2.Text, Len(TextBox2.Text), 1))
+                _queryText = AscW(Mid(TextBox2.Text, Len(TextBox2.Text), 1))
 
 
                 If _queryText < 0 Or _queryText > 255 Then

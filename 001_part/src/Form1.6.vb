@@ -340,7 +340,7 @@ Partial Public Class Form1
             ' Only the last character decides how the text is searched. A code outside 0–255 means
             ' a non-single-byte character, and then the whole text is converted to pinyin. So
             ' "ab中" is converted, while "中ab" is searched as typed.
-            M2 = Asc(Mid(Me.TextBox1.Text, Len(Me.TextBox1.Text), 1))
+            M2 = AscW(Mid(Me.TextBox1.Text, Len(Me.TextBox1.Text), 1))
             If M2 < 0 Or M2 > 255 Then
                 M2 = Simple3Des.GetChineseSpell(Me.TextBox1.Text)
             Else

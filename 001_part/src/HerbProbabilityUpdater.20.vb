@@ -95,12 +95,14 @@ Partial Public Class HerbProbabilityUpdater
     End Sub
 
     ''' <summary>
-    ''' zhusu's 载入疾病: the disease categories into ListBox1, once each. A category is the part of
-    ''' xyjb.tezheng after its first "|", as xjjbyzz takes it for the box fkjb3 matches with
-    ''' tezheng like, and only status=0 rows count, as in fkjb3.
+    ''' 载入疾病: the disease categories into zhusu's ListBox1, or into the list given (Form1's
+    ''' ComboBox_xyjbfk), once each. A category is the part of xyjb.tezheng after its first "|", as
+    ''' xjjbyzz takes it for the box fkjb3 matches with tezheng like, and only status=0 rows count,
+    ''' as in fkjb3.
     ''' </summary>
-    Public Sub fkjb()
-        zhusu.ListBox1.Items.Clear()
+    Public Sub fkjb(Optional ByVal items As IList = Nothing)
+        If items Is Nothing Then items = zhusu.ListBox1.Items
+        items.Clear()
         Dim cnn As New OleDbConnection(strCon_sjk)
         Dim cmd As New OleDbCommand
         cnn.Open()
@@ -110,7 +112,7 @@ Partial Public Class HerbProbabilityUpdater
         While rdr1.Read()
             Dim xys() As String = Split(Trim(rdr1("tezheng")), "|")
             Dim xtez As String = String.Join("|", xys, 1, xys.Length - 1)
-            If xtez <> "" And Not zhusu.ListBox1.Items.Contains(xtez) Then zhusu.ListBox1.Items.Add(xtez)
+            If xtez <> "" And Not items.Contains(xtez) Then items.Add(xtez)
         End While
         rdr1.Close()
         cmd.Dispose()
