@@ -251,8 +251,8 @@ Partial Public Class Form1
                 End If
             Next
         Next
-        ' Tab 4 is the one that shows ListBox10 and ListBoxycfy.
-        TabControl1.SelectedIndex = 4
+        ' Tab 3 (证型方药加减) is the one that shows ListBox10 and ListBoxycfy.
+        TabControl1.SelectedIndex = 3
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -287,6 +287,7 @@ Partial Public Class Form1
             Oledcn1.Close()
             Oledcn1.Dispose()
             Oledcm1.Dispose()
+            PrescriptionRecord = ""
             For x As Integer = 0 To ListBoxycfy.Items.Count - 1
                 Dim txt As New System.Windows.Forms.TextBox
                 index = 0
@@ -303,8 +304,7 @@ Partial Public Class Form1
                     txt.Tag = index
                     index = index + 1
                     Me.FlowLayoutPanel8.Controls.Add(txt)
-                    ' PrescriptionRecord is not cleared in this handler. Each click appends every
-                    ' line again, each followed by "|".
+                    ' PrescriptionRecord is rebuilt from the lines, each followed by "|".
                     PrescriptionRecord = PrescriptionRecord & ListBoxycfy.Items(x) & "|"
                 Else
                     txt.Parent = Me.FlowLayoutPanel8
@@ -323,8 +323,8 @@ Partial Public Class Form1
                 End If
 
             Next
-            ' Tab 5 holds FlowLayoutPanel8.
-            TabControl1.SelectedIndex = 5
+            ' Tab 4 (病历/处方) holds FlowLayoutPanel8.
+            TabControl1.SelectedIndex = 4
         End If
     End Sub
 
@@ -348,6 +348,8 @@ Partial Public Class Form1
             Oledcn2.Dispose()
             Oledcm2.Dispose()
             Label70.Text = ListBox1.Items.Count & "位"
+        Else
+            _diagnosisHelper.LoadPatientList()
         End If
     End Sub
 

@@ -521,6 +521,8 @@ Partial Public Class HerbProbabilityUpdater
         Form1.GroupBox18.Text = "方剂组成"
         Form1.Label24.Text = "已选方药"
         WesternDrugPrescription = ""
+        ' The record on screen is no longer the follow-up that 加减中药 started.
+        HasEmergencyHerbs = "no"
         Form1.保存ToolStripMenuItem.Enabled = False
         Form1.保存ToolStripMenuItem.ForeColor = Color.Black
         Form1.ToolStripTextBox2.Text = ""
