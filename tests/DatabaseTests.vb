@@ -3,6 +3,7 @@
 ''' compaction (stubs/DAO.vb), issue 4.
 ''' </summary>
 Public Class DatabaseTests
+    Inherits ClosesWindows
 
     <Fact>
     Public Sub MainSymptomScoring_RaisesItsDiseases_WhichTheListsShow()

@@ -6,6 +6,7 @@ Imports System.Reflection
 ''' 川芎茶调散 (川芎 12 g, 白芷 6 g) of the syndrome 风寒头痛.
 ''' </summary>
 Public Class DiagnosisTests
+    Inherits ClosesWindows
 
     ''' <summary>
     ''' The main window logged in, the knowledge base seeded and the record (Form1) opened.

@@ -5,6 +5,7 @@ Imports Microsoft.Win32
 ''' under HKEY_CURRENT_USER; the test command gives the run a HOME of its own).
 ''' </summary>
 Public Class LicenceTests
+    Inherits ClosesWindows
 
     Private Shared Function Opened(ByVal firstRun As Date, ByVal lastRun As Date) As MDIParent1
         FreshDatabases()

@@ -5,6 +5,7 @@ Imports ProgramSettings = 中医疾病辨治_辅助_系统.My.Settings
 ''' The program's start, its login and the main window's menus (jobs 1, 4-7 and 10).
 ''' </summary>
 Public Class StartTests
+    Inherits ClosesWindows
 
     <Fact>
     Public Sub Main_CopiesTheVisitsOnTheFirstRun_AndRunsTheMainWindow()

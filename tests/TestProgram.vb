@@ -88,3 +88,17 @@ Module TestProgram
         Next
     End Sub
 End Module
+
+''' <summary>
+''' Test classes that open the program's windows close them after each test: a Form1 left open until
+''' the runner unloads is finalized there, and Mono's ToolStripTextBox finalizer then fails on an
+''' already finalized Font.
+''' </summary>
+Public MustInherit Class ClosesWindows
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.Form1 = Nothing
+        Forms.MDIParent1 = Nothing
+    End Sub
+End Class

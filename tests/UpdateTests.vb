@@ -7,6 +7,7 @@ Imports System.Reflection
 ''' 更新 (job 8): the version check against stubs/update_server.py, reached as a proxy.
 ''' </summary>
 Public Class UpdateTests
+    Inherits ClosesWindows
 
     <Fact>
     Public Sub VersionCheck_MarksUpdateWhenTheServerOffersMore_AndSaysLatestOtherwise()

@@ -5,16 +5,7 @@ Imports System.Reflection
 ''' Form1's visits: 保存, 已诊患者, the follow-up, printing and the clipboard (jobs 20-24).
 ''' </summary>
 Public Class VisitTests
-    Implements IDisposable
-
-    ''' <summary>
-    ''' Closes the windows after each test: a Form1 left open until the runner unloads is finalized
-    ''' there, and Mono's ToolStripTextBox finalizer then fails on an already finalized Font.
-    ''' </summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Forms.Form1 = Nothing
-        Forms.MDIParent1 = Nothing
-    End Sub
+    Inherits ClosesWindows
 
     ''' <summary>
     ''' Runs SQL with ? parameters on the patients' database and gives the first column of the
