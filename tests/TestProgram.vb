@@ -68,14 +68,25 @@ Module TestProgram
     ''' of the first row, if any.
     ''' </summary>
     Function Sql(ByVal text As String, ParamArray values() As Object) As Object
-        Dim con As New OleDbConnection(strCon_sjk)
+        Return Query(strCon_sjk, text, values)
+    End Function
+
+    ''' <summary>
+    ''' The same on the patients' database (strCon).
+    ''' </summary>
+    Function VisitSql(ByVal text As String, ParamArray values() As Object) As Object
+        Return Query(strCon, text, values)
+    End Function
+
+    Private Function Query(ByVal connection As String, ByVal text As String, ByVal values() As Object) As Object
+        Dim con As New OleDbConnection(connection)
         con.Open()
         Dim cmd As New OleDbCommand(text, con)
         For Each v In values
             cmd.Parameters.AddWithValue("?", v)
         Next
         Dim r As OleDbDataReader = cmd.ExecuteReader()
-        Sql = If(r.Read(), r(0), Nothing)
+        Query = If(r.Read(), r(0), Nothing)
         con.Close()
     End Function
 

@@ -7,22 +7,6 @@ Imports System.Reflection
 Public Class VisitTests
     Inherits ClosesWindows
 
-    ''' <summary>
-    ''' Runs SQL with ? parameters on the patients' database and gives the first column of the
-    ''' first row.
-    ''' </summary>
-    Private Shared Function VisitSql(ByVal text As String, ParamArray values() As Object) As Object
-        Dim con As New OleDbConnection(strCon)
-        con.Open()
-        Dim cmd As New OleDbCommand(text, con)
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim r As OleDbDataReader = cmd.ExecuteReader()
-        VisitSql = If(r.Read(), r(0), Nothing)
-        con.Close()
-    End Function
-
     Private Shared Sub AddVisit(ByVal name As String, ByVal py As String, ByVal daysAgo As Integer, ByVal complaint As String, ByVal effect As Integer)
         VisitSql("insert into zhuanzhebl (患者姓名, 拼音, id, 主诉, 疗效, 治疗) values (?, ?, ?, ?, ?, '川芎10克|甘草6克|')",
                  name, py, Date.Today.AddDays(-daysAgo).AddHours(9), complaint, effect)

@@ -9,25 +9,15 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
         If TextBox7.Text <> "" Then
-            ListBox1.Items.Clear()
-            Dim myConnection As New OleDbConnection(strCon)
             Dim myCommand As New OleDbCommand
-            myConnection.Open()
             myCommand.CommandText = " select id2,患者姓名,id from zhuanzhebl  where 拼音 like ? or 患者姓名 like ?  order by id2 desc"
             myCommand.Parameters.AddWithValue("@py", "%" & Trim(TextBox7.Text) & "%")
             myCommand.Parameters.AddWithValue("@xm", "%" & Trim(TextBox7.Text) & "%")
-            myCommand.Connection = myConnection
-            Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
-            While myReader.Read()
-                ListBox1.Items.Add(Trim(myReader.Item("id2") & " " & myReader.Item("患者姓名")) & "       " & Format(myReader.Item("id"), "yyyy-MM-dd HH:mm"))
-            End While
-            myReader.Close()
-            myConnection.Close()
-            myCommand.Dispose()
+            ListVisits(myCommand)
         Else
             _diagnosisHelper.LoadPatientList()
+            Label70.Text = ListBox1.Items.Count & "位"
         End If
-        Label70.Text = ListBox1.Items.Count & "位"
     End Sub
 
     ''' <summary>
@@ -35,10 +25,7 @@ Partial Public Class Form1
     ''' second picker's day (the pickers carry a time of day), narrowed by the 姓名 text if any.
     ''' </summary>
     Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
-        ListBox1.Items.Clear()
-        Dim myConnection As New OleDbConnection(strCon)
         Dim myCommand As New OleDbCommand
-        myConnection.Open()
         Dim fromDay As Date = DateTimePicker1_bl.Value.Date
         Dim toDay As Date = DateTimePicker2_bl.Value.Date.AddDays(1).AddSeconds(-1)
         If TextBox7.Text <> "" Then
@@ -54,6 +41,17 @@ Partial Public Class Form1
             myCommand.Parameters.Add("@ks", OleDbType.Date).Value = fromDay
             myCommand.Parameters.Add("@js", OleDbType.Date).Value = toDay
         End If
+        ListVisits(myCommand)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the visits the command selects (id2, 患者姓名, id) in ListBox1, as LoadPatientList
+    ''' does, with their count.
+    ''' </summary>
+    Private Sub ListVisits(ByVal myCommand As OleDbCommand)
+        ListBox1.Items.Clear()
+        Dim myConnection As New OleDbConnection(strCon)
+        myConnection.Open()
         myCommand.Connection = myConnection
         Dim myReader As OleDbDataReader = myCommand.ExecuteReader()
         While myReader.Read()
