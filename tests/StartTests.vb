@@ -83,12 +83,20 @@ Public Class StartTests
     <Fact>
     Public Sub Closing_WithAnUnsavedRecord_AsksFirst()
         StartLoggedIn()
-        Forms.Form1.保存ToolStripMenuItem.Text = "未保存！"
+        Dim main As MDIParent1 = Forms.MDIParent1
+        main.ToolStripMenuItem1.PerformClick()
+        Forms.Form1.ComboBox_zhxm1.Text = "张三"
+        Forms.Form1.TabControl1.SelectedIndex = 3
+        Forms.Form1.Buttonqrfy.PerformClick()
+        Answer = DialogResult.No
+        Forms.Form1.保存ToolStripMenuItem.PerformClick()
         Answer = DialogResult.Cancel
-        Forms.MDIParent1.Close()
-        Assert.True(Forms.MDIParent1.Visible)
-        Assert.Equal("未保存患者病历！是否确定退出？", Messages(0))
-        Forms.Form1.保存ToolStripMenuItem.Text = "保存"
+        main.Close()
+        Assert.True(main.Visible)
+        Answer = DialogResult.OK
+        main.Close()
+        Assert.True(main.IsDisposed)
+        Assert.Equal({"是否保存张三", "未保存患者病历！是否确定退出？", "未保存患者病历！是否确定退出？"}, Messages)
     End Sub
 
 End Class

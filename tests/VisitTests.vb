@@ -19,6 +19,19 @@ Public Class VisitTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' Cancels the print dialogs that the program opens, until the timer is disposed.
+    ''' </summary>
+    Private Shared Function CancelPrintDialogs() As Timer
+        Dim dialogs As New Timer With {.Interval = 30, .Enabled = True}
+        AddHandler dialogs.Tick, Sub()
+                                     For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(w) w.Text = "Print").ToArray()
+                                         d.DialogResult = DialogResult.Cancel
+                                     Next
+                                 End Sub
+        Return dialogs
+    End Function
+
     Private Shared Function Names(ByVal list As ListBox) As String()
         Return list.Items.Cast(Of String).Select(Function(s) s.Split(" "c)(1)).ToArray()
     End Function
@@ -126,12 +139,7 @@ Public Class VisitTests
         f.DiagnosisBox.Text = "头痛"
         Dim pages As Integer = 0
         AddHandler f.PrintDocument1.BeginPrint, Sub() pages += 1
-        Dim dialogs As New Timer With {.Interval = 30, .Enabled = True}
-        AddHandler dialogs.Tick, Sub()
-                                     For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(w) w.Text = "Print").ToArray()
-                                         d.DialogResult = DialogResult.Cancel
-                                     Next
-                                 End Sub
+        Dim dialogs As Timer = CancelPrintDialogs()
         f.打印处方ToolStripMenuItem.PerformClick()
         dialogs.Dispose()
         Assert.Equal(0, pages)
@@ -140,6 +148,25 @@ Public Class VisitTests
         Assert.Equal("诊断:头痛", slip(6))
         Assert.Equal({"   川芎10克     甘草6克     白芷10克     羌活10克", "   细辛3克     "}, slip.Skip(9).Take(2))
         Assert.Equal("      三副每日1剂 水煎 三次温服", slip(slip.Length - 3))
+    End Sub
+
+    <Fact>
+    Public Sub PrintRecord_CapturesTheRecordPanelFromTheScreen()
+        StartLoggedIn()
+        Sql("insert into zhongyao (id, zhongyao_zzmc) values (1, ?)", Enc("川芎"))
+        AddVisit("张三", "ZS", 1, "头痛", 0)
+        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
+        Dim f As Form1 = Forms.Form1
+        f.ListBox1.SelectedIndex = 0
+        f.Button2.PerformClick()
+        f.Button4.PerformClick()
+        Application.DoEvents()
+        Dim dialogs As Timer = CancelPrintDialogs()
+        f.打印病历ToolStripMenuItem.PerformClick()
+        dialogs.Dispose()
+        Dim shot As Bitmap = GetType(Form1).GetField("memoryImage", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        Assert.Equal(f.Panel_zymzbl.Size, shot.Size)
+        Assert.Equal(Color.White.ToArgb(), shot.GetPixel(1, 1).ToArgb())
     End Sub
 
     <Fact>

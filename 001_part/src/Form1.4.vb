@@ -13,20 +13,14 @@ Partial Public Class Form1
         '创建一个和窗口大小相同的位图对象
         Dim mygraphics As Graphics = Panel_zymzbl.CreateGraphics()
 
-        Dim r As GLEHR.RECT
-        ' GetWindowRect returns screen coordinates; only the width and height are used.
-        GetWindowRect(Panel_zymzbl.Handle, r)
-        Dim rectSrc As Rectangle = Rectangle.FromLTRB(r.Left, r.Top, r.Right, r.Bottom)
+        ' The panel's place on the screen, border included.
+        Dim rectSrc As Rectangle = Panel_zymzbl.Parent.RectangleToScreen(Panel_zymzbl.Bounds)
         memoryImage = New Bitmap(rectSrc.Width, rectSrc.Height, mygraphics)
         Dim memoryGrahics As Graphics = System.Drawing.Graphics.FromImage(memoryImage)
-        '将位图对象通过位块函数BitBlt存储到内存区域
-        Dim dc1 As IntPtr = GetWindowDC(Panel_zymzbl.Handle)
-        Dim dc2 As IntPtr = memoryGrahics.GetHdc
-        BitBlt(dc2, 0, 0, rectSrc.Width, rectSrc.Height, dc1, 0, 0, 13369376)
-        ' Both device contexts are released after the copy; the window DC goes back to the same
-        ' handle it was taken from.
-        ReleaseDC(Panel_zymzbl.Handle, dc1)
-        memoryGrahics.ReleaseHdc(dc2)
+        ' Pending paints first, so that the menu just closed is not copied with the panel.
+        Application.DoEvents()
+        '将屏幕上的这块区域复制到位图
+        memoryGrahics.CopyFromScreen(rectSrc.Location, Point.Empty, rectSrc.Size)
     End Sub
 
     ''' <summary>

@@ -171,45 +171,4 @@ Partial Public Class Form1
 
 #End Region
 
-    ''' <summary>
-    ''' BitBlt copies a block of pixels from hdcSrc to hdcDest. dwRop selects the raster operation
-    ''' and is passed through unchanged. Both handles must stay valid for the whole call. When a
-    ''' handle comes from Graphics.GetHdc, that Graphics cannot be drawn on until ReleaseHdc is
-    ''' called, so keep GetHdc, BitBlt and ReleaseHdc together. A False return means the copy
-    ''' failed. None of these imports sets SetLastError, so Marshal.GetLastWin32Error carries no
-    ''' meaning after them.
-    ''' </summary>
-    <DllImport("gdi32.dll", EntryPoint:="BitBlt")> _
-    Public Shared Function BitBlt(ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
-    End Function
-
-    ''' <summary>
-    ''' GetWindowDC returns a device context for the entire window, non-client area included, so
-    ''' point 0,0 on it is the top-left corner reported by GetWindowRect, not the client origin. It
-    ''' returns IntPtr.Zero on failure. Every DC taken here has to be given back through ReleaseDC
-    ''' with the same window handle, or the system keeps holding it.
-    ''' </summary>
-    <DllImport("User32.dll", EntryPoint:="GetWindowDC")> _
-    Public Shared Function GetWindowDC(ByVal hwd As IntPtr) As IntPtr
-    End Function
-
-    ''' <summary>
-    ''' ReleaseDC returns 1 when the DC was released and 0 when it was not. The hwd passed must be
-    ''' the handle the DC was obtained from.
-    ''' </summary>
-    <DllImport("User32.dll", EntryPoint:="ReleaseDC")> _
-    Public Shared Function ReleaseDC(ByVal hwd As IntPtr, ByVal dc As IntPtr) As Integer
-    End Function
-
-    ''' <summary>
-    ''' GetWindowRect fills lpRect in screen coordinates and covers the whole window, title bar and
-    ''' borders included, not only the client area. RECT has to be a Structure holding four 32-bit
-    ''' integers in left, top, right, bottom order with sequential layout, so that ByRef hands Win32
-    ''' a pointer to that memory. Width is right - left and height is bottom - top: a window at left
-    ''' 100, top 50, right 900, bottom 650 gives an 800 by 600 area.
-    ''' </summary>
-    <DllImport("user32.dll", EntryPoint:="GetWindowRect")> _
-    Public Shared Function GetWindowRect(ByVal hWnd As IntPtr, ByRef lpRect As GLEHR.RECT) As Boolean
-    End Function
-
 End Class

@@ -59,7 +59,7 @@ Public Class MDIParent1
 
     Private Sub MDIParent1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim xddd As String = ""
-        If Form1.保存ToolStripMenuItem.Text = "未保存！" Then
+        If Form1.保存ToolStripMenuItem.Text = "病人信息未保存" Then
             xddd = "未保存患者病历！"
             If MessageBox.Show(xddd & "是否确定退出？", "退出", MessageBoxButtons.OKCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
                 Form1.Close()
