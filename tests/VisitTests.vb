@@ -20,6 +20,20 @@ Public Class VisitTests
     End Sub
 
     ''' <summary>
+    ''' Logs in with 川芎 and 甘草 in the knowledge base and one visit of 张三's (川芎10克|甘草6克|),
+    ''' opens the record window and picks that visit in 已诊患者.
+    ''' </summary>
+    Private Shared Function OpenVisit() As Form1
+        StartLoggedIn()
+        Sql("insert into zhongyao (id, zhongyao_zzmc) values (1, ?)", Enc("川芎"))
+        Sql("insert into zhongyao (id, zhongyao_zzmc) values (2, ?)", Enc("甘草"))
+        AddVisit("张三", "ZS", 1, "头痛", 0)
+        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
+        OpenVisit = Forms.Form1
+        OpenVisit.ListBox1.SelectedIndex = 0
+    End Function
+
+    ''' <summary>
     ''' Cancels the print dialogs that the program opens, until the timer is disposed.
     ''' </summary>
     Private Shared Function CancelPrintDialogs() As Timer
@@ -99,13 +113,7 @@ Public Class VisitTests
 
     <Fact>
     Public Sub FollowUp_SavesTheOutcome_TakesThePrescriptionToChange_AndLaysItOutToPrint()
-        StartLoggedIn()
-        Sql("insert into zhongyao (id, zhongyao_zzmc) values (1, ?)", Enc("川芎"))
-        Sql("insert into zhongyao (id, zhongyao_zzmc) values (2, ?)", Enc("甘草"))
-        AddVisit("张三", "ZS", 1, "头痛", 0)
-        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
-        Dim f As Form1 = Forms.Form1
-        f.ListBox1.SelectedIndex = 0
+        Dim f As Form1 = OpenVisit()
         f.RadioButton1_bl.Checked = True
         f.Button11.PerformClick()
         Answer = DialogResult.Yes
@@ -152,12 +160,7 @@ Public Class VisitTests
 
     <Fact>
     Public Sub PrintRecord_CapturesTheRecordPanelFromTheScreen()
-        StartLoggedIn()
-        Sql("insert into zhongyao (id, zhongyao_zzmc) values (1, ?)", Enc("川芎"))
-        AddVisit("张三", "ZS", 1, "头痛", 0)
-        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
-        Dim f As Form1 = Forms.Form1
-        f.ListBox1.SelectedIndex = 0
+        Dim f As Form1 = OpenVisit()
         f.Button2.PerformClick()
         f.Button4.PerformClick()
         Application.DoEvents()
@@ -171,13 +174,7 @@ Public Class VisitTests
 
     <Fact>
     Public Sub Clipboard_TakesThePrescription_AndClearEmptiesTheRecord()
-        StartLoggedIn()
-        Sql("insert into zhongyao (id, zhongyao_zzmc) values (1, ?)", Enc("川芎"))
-        Sql("insert into zhongyao (id, zhongyao_zzmc) values (2, ?)", Enc("甘草"))
-        AddVisit("张三", "ZS", 1, "头痛", 0)
-        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
-        Dim f As Form1 = Forms.Form1
-        f.ListBox1.SelectedIndex = 0
+        Dim f As Form1 = OpenVisit()
         f.TabControl1.SelectedIndex = 3
         f.Buttonqrfy.PerformClick()
         Assert.Equal("川芎10克  甘草6克  ", Clipboard.GetText())
