@@ -99,4 +99,14 @@ Public Class StartTests
         Assert.Equal({"是否保存张三", "未保存患者病历！是否确定退出？", "未保存患者病历！是否确定退出？"}, Messages)
     End Sub
 
+    <Fact>
+    Public Sub TypedKey_OfferedAsAMnemonicToTheLicenceControl_LeavesTheProgramRunning()
+        StartLoggedIn()
+        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
+        Dim tabs As TabControl = Forms.Form1.TabControl4
+        tabs.Focus()
+        tabs.PreProcessMessage(Message.Create(tabs.Handle, &H102, New IntPtr(AscW("x"c)), IntPtr.Zero))
+        Assert.True(Forms.Form1.Visible)
+    End Sub
+
 End Class

@@ -470,6 +470,14 @@ namespace Axzyxt {
             }
         }
 
+        /// <summary>
+        /// The stand-in control has no mnemonic to take. Mono's AxHost.ProcessMnemonic throws
+        /// NotImplementedException, and the form offers it every key its focused control leaves.
+        /// </summary>
+        protected override bool ProcessMnemonic(char charCode) {
+            return false;
+        }
+
         protected override void AttachInterfaces() {
             try {
                 // Casts the raw control to its dispatch interface. If the cast throws, ocx stays
