@@ -350,59 +350,6 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' 主药: the herb, its notes and its symptoms ticked in ListBoxyxzz, as for the other tiers.
-    ''' </summary>
-    Private Sub ComboBox_zy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_zy.SelectedIndexChanged
-        If ComboBox_zy.Text <> "" Then
-            Dim ym As String = ComboBox_zy.Text.Split("_"c)(0)
-            ComboBoxywxc.Text = ym
-            RichTextBoxzysm.Clear()
-            Dim con As New OleDbConnection(strCon_sjk)
-            Dim cmd As New OleDbCommand
-            con.Open()
-            cmd.CommandText = " select id, zy_zhengxing, sm from zhongyao  where zhongyao_zzmc= ?"
-            cmd.Parameters.AddWithValue("?", wrapper.EncryptData(ym))
-            cmd.Connection = con
-            Dim dr As OleDbDataReader = cmd.ExecuteReader
-            Dim idyao As Integer
-            If dr.HasRows Then
-                While dr.Read
-                    If dr("sm") IsNot "" Then
-                        RichTextBoxzysm.Text = dr("sm")
-                        idyao = dr("id")
-                    Else
-                        RichTextBoxzysm.Text = "没有说明"
-                    End If
-                    RichTextBoxzysm.ForeColor = If(InStr(dr("zy_zhengxing"), "毒") > 0, Color.Red, Color.Black)
-                End While
-                ' The main symptom, without any "(...)", is shown in blue in the notes.
-                Dim zz As String = ComboBox_hzzyzz.Text.Split("("c)(0)
-                Dim a3 As Integer = RichTextBoxzysm.Find(zz)
-                If a3 >= 0 Then
-                    RichTextBoxzysm.SelectionColor = Color.Blue
-                    RichTextBoxzysm.ScrollToCaret()
-                    RichTextBoxzysm.Focus()
-                    RichTextBoxzysm.Select(a3, zz.Length)
-                End If
-            End If
-            dr.Close()
-            cmd.Dispose()
-            Dim cmd2 As New OleDbCommand(" select  zzmc from zz   where  id=?", con)
-            cmd2.Parameters.AddWithValue("?", idyao)
-            dr = cmd2.ExecuteReader
-            While dr.Read
-                For x As Integer = ListBoxyxzz.Items.Count - 1 To 0 Step -1
-                    If InStr(wrapper.DecryptData(dr("zzmc")), Trim(ListBoxyxzz.Items(x))) > 0 Then ListBoxyxzz.Items(x) = ListBoxyxzz.Items(x) & "√"
-                Next
-            End While
-            dr.Close()
-            cmd2.Dispose()
-            con.Close()
-            con.Dispose()
-        End If
-    End Sub
-
-    ''' <summary>
     ''' 注意: the 禁忌 of the herb last picked in ComboBoxywxc.
     ''' </summary>
     Private Sub Button61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button61.Click

@@ -3,10 +3,13 @@ Imports System.Data.OleDb
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub ComboBox_zyao_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_zyao.SelectedIndexChanged
+    ''' <summary>
+    ''' 佐药 and 主药: the herb picked in either box, its notes and its symptoms ticked in ListBoxyxzz.
+    ''' </summary>
+    Private Sub ComboBox_zyao_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_zyao.SelectedIndexChanged, ComboBox_zy.SelectedIndexChanged
         Dim C_id As Integer
-        If ComboBox_zyao.Text <> "" Then
-            Dim M1 As String = ComboBox_zyao.Text
+        If CType(sender, ComboBox).Text <> "" Then
+            Dim M1 As String = CType(sender, ComboBox).Text
             ' Only the text before the first underscore is the herb name. For example "A_B" gives
             ' "A", and text with no underscore is used whole.
             Dim M2 As String() = M1.Split("_")
