@@ -82,10 +82,11 @@ Partial Public Class Form1
             equcon.Dispose()
 
         End If
-        ' The count label changes only when something was found, so an empty result leaves the
-        ' previous count showing.
+        ' The count label shows the number found, and an empty result shows zero.
         If ListBox2.Items.Count > 0 Then
             Label59.Text = "病症查找(" + CStr(ListBox2.Items.Count) + ")条"
+        Else
+            Label59.Text = "病症查找(0)条"
         End If
 
     End Sub
@@ -237,6 +238,8 @@ Partial Public Class Form1
             zbcon.Dispose()
             If ComboBox_xzbszz.Items.Count > 0 Then
                 Label1.Text = "伴随症状(" + CStr(ComboBox_xzbszz.Items.Count) + ")"
+            Else
+                Label1.Text = "伴随症状(0)"
             End If
 
         Else
@@ -422,16 +425,14 @@ Partial Public Class Form1
                                 End If
 
                             End If
-                            If Not ListBox3.Items.Contains(stra(s)) Then
-                                If InStr(wxy, stra(s)) < 0 Then
-                                    ListBox3.Items.Add(stra(s))
-                                End If
-
-                            End If
 
                         Next
+                        ' A related disease that no ListBox3 item holds yet is added to the list.
+                        If stra(s) <> "" And Not ListBox3.Items.Cast(Of Object).Any(Function(it) InStr(CStr(it), stra(s)) > 0) Then
+                            ListBox3.Items.Add(stra(s))
+                        End If
 
-                        If Not ComboBoxxjb.Items.Contains(stra(s)) Then
+                        If stra(s) <> "" And Not ComboBoxxjb.Items.Contains(stra(s)) Then
                             ComboBoxxjb.Items.Add(stra(s))
                         End If
 
@@ -493,6 +494,7 @@ Partial Public Class Form1
         PrintDialog1.PrinterSettings.ToPage = 1
         Dim hx As System.Windows.Forms.DialogResult = PrintDialog1.ShowDialog()
         If hx = Windows.Forms.DialogResult.OK Then
+            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintDocument1_PrintPage
             AddHandler PrintDocument1.PrintPage, AddressOf PrintDocument1_PrintPage
             PrintDocument1.Print()
         End If
