@@ -9,12 +9,24 @@ Partial Public Class Form1
 
 #Region "打印"
 
+    Private printOffset As Integer = 0 '已打印的字符数
+
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
-        Dim myPen As Pen = New Pen(Drawing.Color.Blue, 2)
-        Me.PrintDocument1.DefaultPageSettings = pageset '设置打印机对象页面为用户定义页面
-        ' Draws the whole text once at 10,10 with no bounds and never sets HasMorePages, so only
-        ' one page prints and text past the page edge is cut off.
-        e.Graphics.DrawString(Me.RichTextBox1.Text, New Drawing.Font("宋体", 12), myPen.Brush, 10, 10) '打印表单
+        Using myPen As Pen = New Pen(Drawing.Color.Blue, 2), printFont As New Drawing.Font("宋体", 12)
+            Me.PrintDocument1.DefaultPageSettings = pageset '设置打印机对象页面为用户定义页面
+            ' Draws as much of the remaining text as fits in the page from 10,10 and asks for
+            ' another page while text remains.
+            Dim allText As String = Me.RichTextBox1.Text
+            If printOffset > allText.Length Then printOffset = 0
+            Dim rest As String = allText.Substring(printOffset)
+            Dim area As New Drawing.RectangleF(10, 10, e.PageBounds.Width - 20, e.PageBounds.Height - 20)
+            Dim chars As Integer, lines As Integer
+            e.Graphics.MeasureString(rest, printFont, area.Size, Drawing.StringFormat.GenericDefault, chars, lines)
+            e.Graphics.DrawString(rest.Substring(0, chars), printFont, myPen.Brush, area, Drawing.StringFormat.GenericDefault) '打印表单
+            printOffset += chars
+            e.HasMorePages = chars > 0 AndAlso printOffset < allText.Length
+            If Not e.HasMorePages Then printOffset = 0
+        End Using
     End Sub
 
 #End Region
