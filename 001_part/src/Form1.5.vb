@@ -22,13 +22,15 @@ Partial Public Class Form1
         Dim myConnection As OleDb.OleDbConnection = New OleDb.OleDbConnection(strCon)
         Dim myCommand As OleDb.OleDbCommand = New OleDb.OleDbCommand
         myConnection.Open()
+        Dim myReader As OleDb.OleDbDataReader = Nothing
+        Try
         myCommand.CommandText = " select  * from  zhuanzhebl where 患者姓名=? and  id=? "
         myCommand.Parameters.AddWithValue("?", ComboBox_zhxm.Text)
         ' CDate throws on text that is not a date, so the visit box must hold a value from that
         ' list.
         myCommand.Parameters.Add("?", OleDb.OleDbType.Date).Value = CDate(Trim(ComboBox5.Text))
         myCommand.Connection = myConnection
-        Dim myReader As OleDb.OleDbDataReader = myCommand.ExecuteReader
+        myReader = myCommand.ExecuteReader
         ComboBox_blzyzz.Text = ""
         TextBox9.Text = ""
         TextBox10.Text = ""
@@ -68,10 +70,12 @@ Partial Public Class Form1
                 TextBox13_bl.Text = myReader.Item("治疗情况反馈")
             End If
         End While
-        myReader.Close()
+        Finally
+        If myReader IsNot Nothing Then myReader.Close()
         myConnection.Close()
         myConnection.Dispose()
         myCommand.Dispose()
+        End Try
 
 
         ListBox10.Items.Clear()
@@ -104,6 +108,8 @@ Partial Public Class Form1
 
         ComboBox5.Items.Clear()
         ComboBox17.Items.Clear()
+        ComboBox_zuzi.Items.Clear()
+        ComboBo_lxfs.Items.Clear()
         ComboBox_xyjb.Text = ""
         ComboBox5.Text = ""
         ComboBox17.Text = ""
@@ -395,13 +401,14 @@ Partial Public Class Form1
 
                 Dim myConnection As OleDb.OleDbConnection
                 Dim myCommand As OleDb.OleDbCommand
-                Dim myReader As OleDb.OleDbDataReader
+                Dim myReader As OleDb.OleDbDataReader = Nothing
 
                 ' Symptom names come from the strCon_sjk database, not the patient database.
                 myConnection = New OleDb.OleDbConnection(strCon_sjk)
                 myCommand = New OleDb.OleDbCommand
 
                 myConnection.Open()
+                Try
 
                 ' Every branch excludes zzfk 'xyjbmc'. 男 also excludes _primaryCode, and 女
                 ' excludes _secondaryCode. Any other sex text leaves CommandText empty;
@@ -465,10 +472,12 @@ Partial Public Class Form1
                     If ComboBox_zztd.Items.Count = 1 Then ComboBox_zztd.Text = zdlb
                 End If
 
-                myConnection.Dispose()
-                myConnection.Close()
-                myReader.Close()
-                myCommand.Dispose()
+                Finally
+                    If myReader IsNot Nothing Then myReader.Close()
+                    myConnection.Close()
+                    myConnection.Dispose()
+                    myCommand.Dispose()
+                End Try
 
                 ' Opens the list so a single candidate can be picked at once.
                 If ComboBox_hzzyzz.Items.Count = 1 Then
