@@ -13,6 +13,8 @@ Namespace Global.System.Data.OleDb
     End Enum
 
     Public Class OleDbConnection
+        Implements IDisposable
+
         Public Property ConnectionString As String
         Friend Db As SqliteConnection
 
@@ -40,7 +42,7 @@ Namespace Global.System.Data.OleDb
             Db = Nothing
         End Sub
 
-        Public Sub Dispose()
+        Public Sub Dispose() Implements IDisposable.Dispose
             Close()
         End Sub
     End Class

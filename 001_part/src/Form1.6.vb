@@ -16,7 +16,7 @@ Partial Public Class Form1
             Dim M As String = M2(0)
             Me.ComboBoxywxc.Text = M
             Me.RichTextBoxzysm.Clear()
-            Dim OleDbConnection_sjks As New OleDbConnection(strCon_sjk)
+            Using OleDbConnection_sjks As New OleDbConnection(strCon_sjk)
             Dim OleDbCommand_sjks As New OleDbCommand
             OleDbConnection_sjks.Open()
             OleDbCommand_sjks.CommandText = " select id, zy_zhengxing, sm from zhongyao   where zhongyao_zzmc= ?"
@@ -29,7 +29,7 @@ Partial Public Class Form1
             ' row read is what stays on screen.
             If OleDbDataReader_sjks.HasRows Then
                 Do While OleDbDataReader_sjks.Read()
-                    If OleDbDataReader_sjks("sm") IsNot "" Then
+                    If Not IsDBNull(OleDbDataReader_sjks("sm")) AndAlso CStr(OleDbDataReader_sjks("sm")) <> "" Then
                         Me.RichTextBoxzysm.Text = OleDbDataReader_sjks("sm")
                         ' C_id is set only for a row with a description. Otherwise it stays 0, and
                         ' the zz query below runs with id=0.
@@ -98,6 +98,7 @@ Partial Public Class Form1
             OleDbCommand_sjk_yyb = Nothing
             OleDbConnection_sjks.Close()
             OleDbConnection_sjks.Dispose()
+            End Using
         End If
     End Sub
 
@@ -429,6 +430,7 @@ Partial Public Class Form1
                 index = CStr(index + TSX.Length)
             End If
         End If
+        OleDbDataReader_sjks.Close()
         Dim OleDbCommand_sjk_yyb As New OleDbCommand
         OleDbCommand_sjk_yyb.CommandText = " select  zzmc from zz   where  id=" & C_id
         OleDbCommand_sjk_yyb.Connection = OleDbConnection_sjks
