@@ -261,12 +261,12 @@ Public Class DiagnosisTests
         f.TabControl1.SelectedIndex = 3
         Answer = DialogResult.Yes
         f.ComboBoxyl.Text = "6"
-        For Each herb In {"甘草", "海藻"}
+        For Each herb In {"甘草", "海藻", "藜芦", "白芍", "川乌", "草乌", "浙贝母"}
             f.ComboBoxywxc.Text = herb
             f.ClickButtonTjyw.PerformClick()
         Next
         f.Buttonqrfy.PerformClick()
-        Assert.Equal({"中药十八反之:甘草反海藻是否继续添加海藻", "中药十八反之:甘草反海藻"}, Messages)
+        Assert.Equal({"中药十八反之:甘草反海藻是否继续添加海藻", "中药十八反之:甘草反海藻", "中药十八反之: 藜芦反白芍", "中药十八反之: 川乌反 浙贝母", "中药十八反之: 草乌反 浙贝母"}, Messages)
         Assert.Equal("自拟方药", f.TextBox_zybz.Text)
     End Sub
 

@@ -87,6 +87,7 @@ Partial Public Class Form1
             If ListBox10.Items.Contains(tsqns1) And ListBox10.Items.Contains(tsqns8) Then MsgBox("中药十八反之: 藜芦反沙参", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns1) And ListBox10.Items.Contains(tsqns9) Then MsgBox("中药十八反之: 藜芦反细辛", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns1) And ListBox10.Items.Contains(tsqnxx) Then MsgBox("中药十八反之: 藜芦反赤芍", 48, "系统警告")
+            If ListBox10.Items.Contains(tsqns1) And ListBox10.Items.Contains(tsqnx) Then MsgBox("中药十八反之: 藜芦反白芍", 48, "系统警告")
 
             If ListBox10.Items.Contains(tsqns11) And ListBox10.Items.Contains(tsqns41) Then MsgBox("中药十八反之: 乌头反半夏", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns11) And ListBox10.Items.Contains(tsqns6) Then MsgBox("中药十八反之: 乌头反瓜萎", 48, "系统警告")
@@ -102,7 +103,7 @@ Partial Public Class Form1
             If ListBox10.Items.Contains(tsqns10) And ListBox10.Items.Contains(tsqns6) Then MsgBox("中药十八反之: 川乌反瓜萎", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns10) And ListBox10.Items.Contains(tsqns3) Then MsgBox("中药十八反之: 川乌反白蔹", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns10) And ListBox10.Items.Contains(tsqns61) Then MsgBox("中药十八反之: 川乌反 川贝母", 48, "系统警告")
-            If ListBox10.Items.Contains(tsqns10) And ListBox10.Items.Contains(tsqns3) Then MsgBox("中药十八反之: 川乌反 白蔹", 48, "系统警告")
+            If ListBox10.Items.Contains(tsqns10) And ListBox10.Items.Contains(tsqns611) Then MsgBox("中药十八反之: 川乌反 浙贝母", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns10) And ListBox10.Items.Contains(tsqns32) Then MsgBox("中药十八反之: 川乌反 白芨", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns10) And ListBox10.Items.Contains(tsqns31) Then MsgBox("中药十八反之: 川乌反 天花粉", 48, "系统警告")
 
@@ -110,7 +111,7 @@ Partial Public Class Form1
             If ListBox10.Items.Contains(tsqns101) And ListBox10.Items.Contains(tsqns6) Then MsgBox("中药十八反之: 草乌反瓜萎", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns101) And ListBox10.Items.Contains(tsqns3) Then MsgBox("中药十八反之: 草乌反白蔹", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns101) And ListBox10.Items.Contains(tsqns61) Then MsgBox("中药十八反之: 草乌反 川贝母", 48, "系统警告")
-            If ListBox10.Items.Contains(tsqns101) And ListBox10.Items.Contains(tsqns3) Then MsgBox("中药十八反之: 草乌反 白蔹", 48, "系统警告")
+            If ListBox10.Items.Contains(tsqns101) And ListBox10.Items.Contains(tsqns611) Then MsgBox("中药十八反之: 草乌反 浙贝母", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns101) And ListBox10.Items.Contains(tsqns32) Then MsgBox("中药十八反之: 草乌反 白芨", 48, "系统警告")
             If ListBox10.Items.Contains(tsqns101) And ListBox10.Items.Contains(tsqns31) Then MsgBox("中药十八反之: 草乌反 天花粉", 48, "系统警告")
 
@@ -213,16 +214,15 @@ Partial Public Class Form1
         ' The main symptom takes priority. Without it the chief complaint is built from the
         ' illness list alone. With neither, TextBox_zs keeps its previous text.
         If ComboBox_hzzyzz.Text <> "" Then
-            If TextBox_bszz.Text = "" Then
+            If Trim(TextBox_bszz.Text) = "" Then
                 If ComboBox_zztd.Text <> "" Then
                     TextBox_zs.Text = ComboBox_hzzyzz.Text + "(" + ComboBox_zztd.Text + ")" + TextBox_zyzzsj.Text + ComboBox15.Text + ss
                 Else
                     TextBox_zs.Text = ComboBox_hzzyzz.Text + TextBox_zyzzsj.Text + ComboBox15.Text + ss
                 End If
             Else
-                ' Removes the last character, which is taken to be a separator. Precondition: the
-                ' text holds at least one non-space character. After Trim, an empty string makes
-                ' Substring throw ArgumentOutOfRangeException.
+                ' Removes the last character, which is taken to be a separator. The trimmed text
+                ' holds at least one character here.
                 bszz = Trim(TextBox_bszz.Text).Substring(0, Trim(TextBox_bszz.Text).Length - 1)
                 If ComboBox_zztd.Text <> "" Then
                     TextBox_zs.Text = ComboBox_hzzyzz.Text + "(" + ComboBox_zztd.Text + ")" + TextBox_zyzzsj.Text + ComboBox15.Text + ";伴随" + bszz + ss
@@ -388,7 +388,7 @@ Partial Public Class Form1
         DiseaseTreatment = TextBox1_zzzf.Text
         DiagnosisNote = TextBox_zxzx.Text
         ' Diagnosis forms, with X for the Western disease, Y for the TCM disease and Z for
-        ' _diffMark: "X[Y(Z)]", "X[Y]", "X[Z]", "X", "Y(Z)" or Z alone.
+        ' _diffMark: "X[Y(Z)]", "X[Y]", "X[Z]", "X", "Y(Z)", "Y" or Z alone.
         If ComboBoxxjb.Text <> "" Then
             If ComboBox_zyjbbc.Text <> "" Then
                 If _diffMark <> "" Then
@@ -405,7 +405,11 @@ Partial Public Class Form1
             End If
         Else
             If ComboBox_zyjbbc.Text <> "" Then
-                DiagnosisBox.Text = ComboBox_zyjbbc.Text + "(" + _diffMark + ")"
+                If _diffMark <> "" Then
+                    DiagnosisBox.Text = ComboBox_zyjbbc.Text + "(" + _diffMark + ")"
+                Else
+                    DiagnosisBox.Text = ComboBox_zyjbbc.Text
+                End If
             Else
                 DiagnosisBox.Text = _diffMark
             End If
