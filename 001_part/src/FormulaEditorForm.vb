@@ -13,6 +13,7 @@ Partial Public Class FormulaEditorForm
                     Dim objCmd As New OleDbCommand
                     Dim Com As New OleDbCommand
                     Com.Connection = strCon
+                    Try
                     strCon.Open()
 
                     Dim strSQL As String                            '定义个存放SQL语句的变量  
@@ -25,10 +26,12 @@ Partial Public Class FormulaEditorForm
                     Com.Parameters.AddWithValue("?", TextBox1.Text)
 
                     Com.ExecuteNonQuery()             '执行SQL   
+                    Finally
                     Com.Dispose()                               '释放   
                     strCon.Close()                                  '关闭数据连接   
                     strCon.Dispose()                                '释放   
                     objCmd.Dispose()                                '释放   
+                    End Try
                     MsgBox("已删除" & TextBox7.Text)
             End Select
             ' The list is reloaded whether or not the deletion was confirmed.
