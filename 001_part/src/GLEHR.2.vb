@@ -121,7 +121,9 @@ Partial Public Class GLEHR
                 TreeView1.SelectedNode.Nodes.Add(oChildNode)
             End While
             ' The row count is added to the node text, for example "(12条)" after 12 rows.
-            TreeView1.SelectedNode.Text = TreeView1.SelectedNode.Text & "(" & i & "条)"
+            If Not TreeView1.SelectedNode.Text.EndsWith("(" & i & "条)") Then
+                TreeView1.SelectedNode.Text = TreeView1.SelectedNode.Text & "(" & i & "条)"
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally '将指定的语句块的执行放在finally里 可保证代码块始终执行
@@ -138,6 +140,7 @@ Partial Public Class GLEHR
         ' bitmap.
         GetWindowRect(Me.Panel6.Handle, windowRect) '获取控件在屏幕上的区域
         Dim bounds As Rectangle = Rectangle.FromLTRB(windowRect.Left, windowRect.Top, windowRect.Right, windowRect.Bottom)
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(bounds.Width, bounds.Height, myGraphics) '创建Bitmap对象
         memoryGraphics = Graphics.FromImage(memoryImage) '创建Graphics对象
         ' GetWindowDC includes the border, so copying from 0,0 takes the whole window as it
@@ -148,6 +151,8 @@ Partial Public Class GLEHR
         BitBlt(hdcDest, 0, 0, bounds.Width, bounds.Height, hdcSrc, 0, 0, &HCC0020) '拷贝图像数据
         ReleaseDC(Me.Panel6.Handle, hdcSrc)
         memoryGraphics.ReleaseHdc(hdcDest)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub CaptureScreen() 'textbox1
         Dim hdcSrc, hdcDest As IntPtr
@@ -156,6 +161,7 @@ Partial Public Class GLEHR
         Dim windowRect As RECT
         GetWindowRect(Me.Panel1.Handle, windowRect) '获取控件在屏幕上的区域
         Dim bounds As Rectangle = Rectangle.FromLTRB(windowRect.Left, windowRect.Top, windowRect.Right, windowRect.Bottom)
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(bounds.Width, bounds.Height, myGraphics) '创建Bitmap对象
         memoryGraphics = Graphics.FromImage(memoryImage) '创建Graphics对象
         hdcSrc = GetWindowDC(Me.Panel1.Handle)
@@ -164,6 +170,8 @@ Partial Public Class GLEHR
         BitBlt(hdcDest, 0, 0, bounds.Width, bounds.Height, hdcSrc, 0, 0, &HCC0020) '拷贝图像数据
         ReleaseDC(Me.Panel1.Handle, hdcSrc)
         memoryGraphics.ReleaseHdc(hdcDest)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
     Private Sub Document_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         ' Prints the image from the last capture. Both capture routines write to the same
@@ -201,11 +209,12 @@ Partial Public Class GLEHR
     End Sub
 
     Private Sub Label10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label10.Click
+        Dim myconn As OleDbConnection = Nothing
         Try
             Dim myclass1 As New HerbProbabilityUpdater
             Me.Cursor = System.Windows.Forms.Cursors.AppStarting
             ' 连接数据库文件 
-            Dim myconn As New OleDbConnection(strCon_sjk)
+            myconn = New OleDbConnection(strCon_sjk)
             Dim myda As New OleDbCommand
             Dim mydr As OleDbDataReader
             myconn.Open()
@@ -233,6 +242,9 @@ Partial Public Class GLEHR
                 Me.Cursor = System.Windows.Forms.Cursors.Default
             End If
         Catch ex As Exception
+            If myconn IsNot Nothing Then myconn.Close()
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+            MsgBox(ex.Message)
 
         End Try
     End Sub
