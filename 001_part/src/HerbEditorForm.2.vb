@@ -150,6 +150,7 @@ Partial Class HerbEditorForm
         orddr = cmd_fk.ExecuteReader
 
         Dim i_fk As Integer = 0
+        ComboBox_zhongyaomc.Items.Clear()
         If orddr.HasRows Then
             While orddr.Read
                 ComboBox_zhongyaomc.Items.Add(Module1.wrapper.DecryptData(orddr("zhongyao_zzmc")))
