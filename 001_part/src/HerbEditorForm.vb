@@ -27,6 +27,7 @@ Partial Public Class HerbEditorForm
 
             Dim drcom As OleDbDataReader
             drcom = comiszh2.ExecuteReader
+            Try
             If drcom.HasRows Then
                 ' Every matching row overwrites the same controls. If several rows share the
                 ' name, the ascending order means the row with the highest id decides what is
@@ -48,12 +49,14 @@ Partial Public Class HerbEditorForm
                 End While
 
             End If
+            Finally
             ' The reader is closed before its connection, because an open reader keeps the
             ' connection busy.
             drcom.Close()
             cnis2.Close()
             cnis2.Dispose()
             comiszh2.Dispose()
+            End Try
 
             Dim strSQL_zhongyao_zz As String
             Dim cniszz As New OleDbConnection(strCon_sjk)
@@ -367,6 +370,12 @@ Partial Public Class HerbEditorForm
                 ComboBox_lizheng.BackColor = Color.Red
             Else
                 ComboBox_lizheng.BackColor = Color.White
+            End If
+
+            If ComboBox_banbiaobanlizheng.Text = "yes" Then
+                ComboBox_banbiaobanlizheng.BackColor = Color.Red
+            Else
+                ComboBox_banbiaobanlizheng.BackColor = Color.White
             End If
 
             If ComboBox_bx_hrjz.Text = "yes" Then
