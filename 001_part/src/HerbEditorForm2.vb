@@ -410,7 +410,7 @@ Partial Public Class HerbEditorForm
             ii = MsgBox("需要修改 " + ComboBox_zhongyaomc.Text + "?", MsgBoxStyle.YesNo)
             If ii = MsgBoxResult.Yes Then
 
-                Dim conn_sjk2 As New OleDbConnection(strCon_sjk)
+                Using conn_sjk2 As New OleDbConnection(strCon_sjk)
 
                 conn_sjk2.Open()
                 da_sjk = New OleDbCommand
@@ -437,6 +437,7 @@ Partial Public Class HerbEditorForm
                 da_sjk.Dispose()
                 conn_sjk2.Close()
                 conn_sjk2.Dispose()
+                End Using
 
                 MsgBox("已修改" + ComboBox_zhongyaomc.Text)
             Else
