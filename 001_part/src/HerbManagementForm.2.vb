@@ -14,6 +14,7 @@ Partial Public Class HerbManagementForm
             '*********************************************************************************************************
             Dim conn2 As New OleDb.OleDbConnection(strCon_sjk) ' 证候病机及治法
             Dim comm2 As New OleDb.OleDbCommand
+            Try
             conn2.Open()
             ' The WHERE value is the chosen name itself, so zy_zhengxing read back into
             ' ComboBox_zhongyaaoxw repeats the selection.
@@ -39,9 +40,11 @@ Partial Public Class HerbManagementForm
                 End While
             End If
             myRead2.Close()
+            Finally
             conn2.Close()
             conn2.Dispose()
             comm2.Dispose()
+            End Try
             '*********************************************************************************************************
             Dim conn1 As New OleDb.OleDbConnection(strCon_sjk)
             Dim comm1 As New OleDb.OleDbCommand
@@ -339,6 +342,12 @@ Partial Public Class HerbManagementForm
                 ComboBox_lizheng.BackColor = Color.Red
             Else
                 ComboBox_lizheng.BackColor = Color.White
+            End If
+
+            If ComboBox_banbiaobanlizheng.Text = "yes" Then
+                ComboBox_banbiaobanlizheng.BackColor = Color.Red
+            Else
+                ComboBox_banbiaobanlizheng.BackColor = Color.White
             End If
 
             If ComboBox_bx_hrjz.Text = "yes" Then
