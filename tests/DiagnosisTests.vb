@@ -235,6 +235,12 @@ Public Class DiagnosisTests
 
     <Fact>
     Public Sub Diagnosis_WithNoMainSymptom_FindsNoDisease_AndGoesToTheFormulas()
+        ' First on the knowledge base as shipped, which holds no herbs yet.
+        StartLoggedIn()
+        Forms.MDIParent1.ToolStripMenuItem1.PerformClick()
+        Forms.Form1.TabControl1.SelectedIndex = 1
+        Forms.Form1.Button63.PerformClick()
+        Assert.Equal(3, Forms.Form1.TabControl1.SelectedIndex)
         Dim f As Form1 = Opened()
         f.TabControl1.SelectedIndex = 1
         f.Button63.PerformClick()

@@ -63,6 +63,7 @@ Partial Public Class HerbProbabilityUpdater
     ''' </summary>
     Public Sub PopulateHerbComboBoxes()
         Form1.ComboBoxzyzybz.Items.Clear()
+        Form1.ComboBoxzyfycl.Items.Clear()
         Dim cn1 As OleDbConnection
         Dim cmd2 As OleDbCommand
         Dim dr2 As OleDbDataReader
@@ -91,7 +92,10 @@ Partial Public Class HerbProbabilityUpdater
         cmd2 = New OleDbCommand(sql, cn1)
         dr2 = cmd2.ExecuteReader()
         dr2.Read()
-        max = dr2(0)
+        If dr2(0).ToString = "" Then
+        Else
+            max = dr2(0)
+        End If
         dr2.Close()
         cn1.Close()
         cn1.Dispose()
