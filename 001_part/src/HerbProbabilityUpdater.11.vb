@@ -3,6 +3,7 @@ Partial Public Class HerbProbabilityUpdater
     Public Sub LoadHerbSuggestions()
 
         Form1.ComboBoxzyzybz.Items.Clear()
+        Form1.ComboBoxzyfycl.Items.Clear()
 
         Dim adoCmd As OleDb.OleDbCommand
         Dim adoConn As OleDb.OleDbConnection
