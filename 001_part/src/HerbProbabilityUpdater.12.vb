@@ -110,15 +110,13 @@ Partial Public Class HerbProbabilityUpdater
                     Dim a2 As String = "Update zhongyao set  probility= probility-3 where   id=" & txt_id
                     cmd.CommandText = a2
                     cmd.ExecuteNonQuery()
+                    ' This runs for each id read, mirroring the +3 per id in bansuizz1_zhongyao.
+                    If InStr(Form1.ComboBox_hzzyzz.Text & Form1.ComboBox_zztd.Text, "痛") > 0 Then
+                        Dim b2 = "Update zhongyao set  probility=probility-3 where zhifa like '%" & tongluo & "%'and id=" & txt_id
+                        cmd.CommandText = b2
+                        cmd.ExecuteNonQuery()
+                    End If
                 Loop
-                ' This runs once after the loop, so it uses the id last read. Ids arrive in
-                ' descending order, so that is the smallest matching id, or 0 when nothing
-                ' matched.
-                If InStr(Form1.ComboBox_hzzyzz.Text & Form1.ComboBox_zztd.Text, "痛") > 0 Then
-                    Dim b2 = "Update zhongyao set  probility=probility-3 where zhifa like '%" & tongluo & "%'and id=" & txt_id
-                    cmd.CommandText = b2
-                    cmd.ExecuteNonQuery()
-                End If
             End If
             rdr.Close()
             inscmd.Dispose()
@@ -171,11 +169,11 @@ Partial Public Class HerbProbabilityUpdater
         Dim cmd1 = New OleDbCommand 'cmd1方剂组成
         Dim cmd = New OleDbCommand
 
-        cnn2.Open()
-        cmd.Connection = cnn2
         ' The text is converted to Integer implicitly, so non-numeric text throws
         ' InvalidCastException before any update.
         Dim yl As Integer = Form1.ComboBoxyl.Text
+        cnn2.Open()
+        cmd.Connection = cnn2
         cmd1.CommandText = "select fjzc.id as id1,probility ,zhuz from fjzc,fangji where  zhucheng= ? and fjzc.id=fangji.id order by fjzc.id desc"
         ' zhucheng is compared as trimmed plain text, not encrypted like zzmc.
         cmd1.Parameters.AddWithValue("?", Trim(Form1.ComboBoxywxc.Text))
@@ -356,7 +354,7 @@ Partial Public Class HerbProbabilityUpdater
         Dim cnn = New OleDbConnection(strCon_sjk)
         Dim cmd = New OleDbCommand
         cnn.Open()
-        cmd.CommandText = " select xy_zzmc,tezheng,probility from xyjb where probility>0 and  tezheng like ? order by probility & py  desc"
+        cmd.CommandText = " select xy_zzmc,tezheng,probility from xyjb where probility>0 and  tezheng like ? order by probility desc, py  desc"
         cmd.Parameters.AddWithValue("?", "%" & Form1.ListBox_XYJBSSXT.Text & "%")
         cmd.Connection = cnn
         Dim rdr1 As OleDbDataReader
