@@ -23,6 +23,7 @@ Partial Public Class HerbProbabilityUpdater
         ' therefore commits on its own. If a later statement throws, the increments already made
         ' stay in the tables.
         dconn.Open()
+        Try
         ' This one value is bound to every marker column in every statement. A row matches only
         ' when each tested marker column equals it. The If fallback puts a string rather than
         ' Nothing into the parameters when SecretTokenA is Nothing.
@@ -428,11 +429,12 @@ Partial Public Class HerbProbabilityUpdater
                 cmda.Parameters.AddWithValue("?", flagValue)
                 cmda.ExecuteNonQuery()
 
-                strSQLming11 = "Update zhongyao  set   probility = probility +12 where  bw_gan=?  and bx_han=?  "
+                strSQLming11 = "Update zhongyao  set   probility = probility +12 where  bw_gan=?  and bx_han=? and zy_zhengxing like ?  "
                 cmda.CommandText = strSQLming11
                 cmda.Parameters.Clear()
                 cmda.Parameters.AddWithValue("?", flagValue)
                 cmda.Parameters.AddWithValue("?", flagValue)
+                cmda.Parameters.AddWithValue("?", "%" & suanw & "%")
                 cmda.ExecuteNonQuery()
                 Form1.ToolStripTextBox1.Text = "综合处理:" & Str(0) & "%"
                 Form1.ToolStripProgressBar2.Value = Str(0)
@@ -1102,11 +1104,12 @@ Partial Public Class HerbProbabilityUpdater
                 Form1.ToolStripProgressBar2.Value = Str(0)
             End If
         End If
-        ' These lines run only when every update above has completed. An exception from any
-        ' ExecuteNonQuery leaves the method before reaching them.
+        Finally
+        ' These lines run whether the updates above complete or an ExecuteNonQuery throws.
         dconn.Close()
         dconn.Dispose()
         cmdd.Dispose()
+        End Try
     End Sub
 
 End Class
