@@ -55,6 +55,7 @@ Partial Public Class HerbProbabilityUpdater
 
         Dim cmd_update_mzbl As New OleDbCommand
         cmd_insert.Connection = conn
+        Try
         conn.Open()
 
         Dim sqlmzblinsert As String
@@ -93,10 +94,12 @@ Partial Public Class HerbProbabilityUpdater
         cmd_insert.Parameters.AddWithValue("?", Trim(Module1.DiagnosisNote))
         cmd_insert.Parameters.AddWithValue("?", Trim(Form1.DiagnosisBox.Text))
         cmd_insert.ExecuteNonQuery()
+        Finally
         cmd_insert.Dispose()
         conn.Close()
         conn.Dispose()
         cmd_update_mzbl.Dispose()
+        End Try
 
         ' These lines run only after the insert returns. An exception from ExecuteNonQuery skips
         ' them and leaves the menu item enabled.
