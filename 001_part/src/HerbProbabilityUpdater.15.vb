@@ -144,7 +144,7 @@ Partial Public Class HerbProbabilityUpdater
             End If
             If child.HasChildren Then
                 Dim c As Object
-                IterateThroughControls_wl(child)
+                IterateThroughControls_wl1(child)
                 For Each c In child.Controls
                     With c
                         .BackColor = ColorTranslator.FromHtml("#d7e4f2")
