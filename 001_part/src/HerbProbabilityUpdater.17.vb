@@ -9,6 +9,7 @@ Partial Public Class HerbProbabilityUpdater
 		Dim comNew As OleDbCommand = New OleDbCommand()
 		Dim comTmp As OleDbCommand = New OleDbCommand()
 		comTmp.Connection = Conn
+		Try
 		Conn.Open()
 		' Herbs scored zero or below stay unchanged.
 		strSQL = "Update zhongyao set  probility=probility+1 where jf=? and probility>0 "
@@ -16,10 +17,12 @@ Partial Public Class HerbProbabilityUpdater
 		' OLE DB binds "?" by position, not by the "@jf" name, so parameter order must match.
 		comTmp.Parameters.AddWithValue("@jf", jf)
 		comTmp.ExecuteNonQuery()
+		Finally
 		comTmp.Dispose()
 		Conn.Close()
 		Conn.Dispose()
 		comNew.Dispose()
+		End Try
 	End Sub
 
 End Class
