@@ -34,6 +34,7 @@ Partial Public Class HerbProbabilityUpdater
         Dim temp41, temp42, temp43, temp44, temp45, temp46, temp47, temp48, temp49, temp50 As String
         Dim temp51 As String
         Dim OleDbConnection2 As OleDbConnection
+        Try
         ' A flag is both the gate and the amount added, so a zero or negative flag leaves the
         ' table untouched. A row that matches several columns gets the sum of their flags. For
         ' example, a row matching bw_gan and bw_pi with LiverFlag 4 and SpleenFlag 3 goes up by 7.
@@ -454,9 +455,11 @@ Partial Public Class HerbProbabilityUpdater
         Form1.ToolStripProgressBar2.Value = Str(100)
         ' The first connection is closed before the maximum is read, so the read below sees every
         ' update above already applied.
+        Finally
         OleDbConnection1.Close()
         OleDbConnection1.Dispose()
         OleDbCommand2.Dispose()
+        End Try
 
 
         Dim OleDbCommand5 As OleDbCommand
@@ -493,6 +496,7 @@ Partial Public Class HerbProbabilityUpdater
             Dim OleDbCommand7 As OleDbCommand = New OleDbCommand
             OleDbCommand7.Connection = OleDbConnection3
             OleDbConnection3.Open()
+            Try
             Dim SQL3 As String
             ' For example, if zuid is 130, temp100 is 30, so every positive zxybzxyhzxt row loses
             ' 30.
@@ -503,8 +507,10 @@ Partial Public Class HerbProbabilityUpdater
             SQL3 = "Update zxybzxyhzxt   set  probility = probility - " & temp100 & " where probility>0"
             OleDbCommand7.CommandText = SQL3
             OleDbCommand7.ExecuteNonQuery()
+            Finally
             OleDbConnection3.Close()
             OleDbConnection3.Dispose()
+            End Try
         End If
 
     End Sub
