@@ -88,6 +88,7 @@ Partial Public Class HerbProbabilityUpdater
 
         Module1.ClinicalSyndromeNote = hzzyzz
         cn = New OleDbConnection(strCon_sjk)
+        Try
         cn.Open()
         cm = New OleDbCommand
         cm.Connection = cn
@@ -243,10 +244,12 @@ Partial Public Class HerbProbabilityUpdater
             Loop
 
         End If
-        dr.Close()
-        cm1.Dispose()
+        Finally
+        If dr IsNot Nothing Then dr.Close()
+        If cm1 IsNot Nothing Then cm1.Dispose()
         cn.Close()
-        cm.Dispose()
+        If cm IsNot Nothing Then cm.Dispose()
         cn.Dispose()
+        End Try
     End Sub
 End Class
