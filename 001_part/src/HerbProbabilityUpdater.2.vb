@@ -98,7 +98,7 @@ Label_zysz_wenzhs_wangz44:
         ' All three head-shape choices share one set of weights.
         If Form1.ComboBox49.Text = "头形增大" Or Form1.ComboBox49.Text = "头形狭小" Or Form1.ComboBox49.Text = "头呈方形" Then bw_sheng123 = bw_sheng123 + 6 : DeficiencyPatternFlag = DeficiencyPatternFlag + 6 : JinTypeFlag = JinTypeFlag + 6 : xui_yang123 = xui_yang123 + 6 : by_suiyin123 = by_suiyin123 + 6
         If Form1.ComboBox49.Text = "囟门凸起" Then RealPatternFlag = RealPatternFlag + 6 : bw_sheng123 = bw_sheng123 + 6
-        If Form1.ComboBox49.Text = "囟门凹陷" Then DeficiencyPatternFlag = DeficiencyPatternFlag : bw_sheng123 = bw_sheng123 + 6
+        If Form1.ComboBox49.Text = "囟门凹陷" Then DeficiencyPatternFlag = DeficiencyPatternFlag + 6 : bw_sheng123 = bw_sheng123 + 6
         If Form1.ComboBox49.Text = "囟门闭迟" Then bw_sheng123 = bw_sheng123 + 6 : xui_yang123 = xui_yang123 + 6 : DeficiencyPatternFlag = DeficiencyPatternFlag + 6 : SpleenFlag = SpleenFlag + 6
         If Form1.ComboBox49.Text = "头摇" Then LiverFlag = LiverFlag + 6 : HeatPatternFlag = HeatPatternFlag + 6 : DeficiencyPatternFlag = DeficiencyPatternFlag + 6 : xui_ying123 = xui_ying123 + 6 : bw_sheng123 = bw_sheng123 + 6 : BloodTypeFlag = BloodTypeFlag + 6 : by_fong123 = by_fong123 + 9
 
