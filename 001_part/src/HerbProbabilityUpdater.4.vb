@@ -17,6 +17,7 @@ Partial Public Class HerbProbabilityUpdater
         olecom4 = New OleDb.OleDbCommand()
         ' One open connection and one command object serve every statement below. Each block
         ' overwrites CommandText and rebinds parameters before it runs.
+        Try
         oleconn3.Open()
         olecom3 = New OleDb.OleDbCommand()
         olecom3.Connection = oleconn3
@@ -741,10 +742,12 @@ Partial Public Class HerbProbabilityUpdater
             olecom3.ExecuteNonQuery()
         End If
 
-        olecom3.Dispose()
+        Finally
+        If olecom3 IsNot Nothing Then olecom3.Dispose()
         oleconn3.Dispose()
         oleconn3.Close()
         olecom4.Dispose()
+        End Try
 
     End Sub
 
