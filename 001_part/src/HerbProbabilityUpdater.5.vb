@@ -106,8 +106,9 @@ Partial Public Class HerbProbabilityUpdater
         Form1.ToolStripTextBox1.Text = "正在处理主要症状..."
         Dim zyzzmc As String = ""
         ' The lookup key is the main symptom followed by the qualifier in parentheses, e.g.
-        ' "A(B)". With no qualifier, zyzzmc stays empty.
+        ' "A(B)". With no qualifier, the key is the bare main symptom.
         If Form1.ComboBox_zztd.Text = ("") Then
+            zyzzmc = Form1.ComboBox_hzzyzz.Text
         Else
             zyzzmc = Form1.ComboBox_hzzyzz.Text & ("(") & Form1.ComboBox_zztd.Text & (")")
         End If
@@ -356,7 +357,7 @@ Partial Public Class HerbProbabilityUpdater
         Dim xy As Integer = 0
         Dim zl As String = "病因"
         '显示数据
-        Form1.FlowLayoutPanel2.Controls.Clear()
+        ClearPanelControls(Form1.FlowLayoutPanel2)
         ' Clear also removes Label56, so it is added back first as the panel's leading label.
         Form1.FlowLayoutPanel2.Controls.Add(Form1.Label56)
         Dim sjcon As New OleDbConnection(strCon_sjk)
@@ -454,7 +455,7 @@ Partial Public Class HerbProbabilityUpdater
         sjcon.Dispose()
 
         ' This panel is cleared fully and, unlike the cause panel, no header label is put back.
-        Form1.FlowLayoutPanel5.Controls.Clear()
+        ClearPanelControls(Form1.FlowLayoutPanel5)
         Dim sxcon As New OleDbConnection(strCon_sjk)
         Dim sxcomm As New OleDbCommand '创建命令
         Dim sxcomm1 As New OleDbCommand '创建命令
@@ -508,5 +509,18 @@ Partial Public Class HerbProbabilityUpdater
         sxcomm = Nothing
         sxcon.Close()
         sxcon.Dispose()
+    End Sub
+    Private Sub ClearPanelControls(ByVal panel As FlowLayoutPanel)
+        Dim oldControls(panel.Controls.Count - 1) As Control
+        panel.Controls.CopyTo(oldControls, 0)
+        panel.Controls.Clear()
+        For Each c As Control In oldControls
+            If c IsNot Form1.Label56 AndAlso c IsNot Form1.NumericUpDown1 Then
+                If TypeOf c Is NumericUpDown Then
+                    RemoveHandler c.Click, AddressOf Btns_Click
+                End If
+                c.Dispose()
+            End If
+        Next
     End Sub
 End Class ' 类程序CLASS
