@@ -231,13 +231,13 @@ Partial Public Class HerbProbabilityUpdater
         If m_sqlDR.HasRows Then
             While m_sqlDR.Read()
                 id = m_sqlDR.Item("id")
-                Dim sqll As String = "Update fangji set  probility=35 where  jf=123 and id=" & id
+                Dim sqll As String = "Update  fangji set  probility=30  where  id=" & id
                 sqlcom.CommandText = sqll
                 sqlcom.ExecuteNonQuery()
                 Dim sqlll As String = "Update zhongyao  set  probility=18 where   id=" & id
                 sqlcom.CommandText = sqlll
                 sqlcom.ExecuteNonQuery()
-                Dim sql1 As String = "Update  fangji set  probility=30  where  id=" & id
+                Dim sql1 As String = "Update fangji set  probility=35 where  jf=123 and id=" & id
                 sqlcom.CommandText = sql1
                 sqlcom.ExecuteNonQuery()
                 Dim sql3 As String = "Update  zz set  ok=1  where  id=" & id
