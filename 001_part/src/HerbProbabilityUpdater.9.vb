@@ -11,6 +11,7 @@ Partial Public Class HerbProbabilityUpdater
         cmd_m_sjk.Connection = conn2_sjk
 
         conn2_sjk.Open()
+        Try
         Form1.ToolStripTextBox1.Text = "综合处理:" & Str(0) & "%"
         Form1.ToolStripProgressBar2.Value = Str(0)
         Dim SQL1_sjk, SQL2_sjk, SQL3_sjk, SQL4_sjk, SQL5_sjk, SQL6_sjk, SQL7_sjk As String
@@ -319,9 +320,12 @@ Partial Public Class HerbProbabilityUpdater
         End If
         Form1.ToolStripTextBox1.Text = "综合处理:" & Str(100) & "%"
         Form1.ToolStripProgressBar2.Value = Str(100)
+        Finally
         conn2_sjk.Close()
         conn2_sjk.Dispose()
         cmd_sjk.Dispose()
+        cmd_m_sjk.Dispose()
+        End Try
     End Sub
 #End Region
 
