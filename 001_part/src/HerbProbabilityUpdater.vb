@@ -8,9 +8,9 @@ Partial Public Class HerbProbabilityUpdater
         Else
             Dim PlayBtn As NumericUpDown
             PlayBtn = CType(sender, NumericUpDown)
-            ' Text is converted to a number for this comparison. The colour is only ever set to
-            ' red here and never restored.
-            If PlayBtn.Text > 0 Then
+            ' The spinner's value is compared, so text emptied or left unfinished in the box does not
+            ' throw. The colour is only ever set to red here and never restored.
+            If PlayBtn.Value > 0 Then
                 PlayBtn.ForeColor = Color.Red
             End If
 
@@ -97,6 +97,7 @@ Partial Public Class HerbProbabilityUpdater
         sjk_Command2.Connection = sjk_Conn
         ' The updates run one at a time with no transaction. If one fails, the earlier tables stay
         ' zeroed and the later ones keep their old values.
+        Try
         sjk_Conn.Open()
         ' There is no WHERE clause, so every row in each table is reset.
         sql7 = "update zhongyao set  probility =0 "
@@ -124,10 +125,12 @@ Partial Public Class HerbProbabilityUpdater
         sql5 = "update  zxybzxyhzxt set  probility =0"
         sjk_Command2.CommandText = sql5
         sjk_Command2.ExecuteNonQuery()
+        Finally
         sjk_Command2.Dispose()
         sjk_Conn.Close()
         sjk_Conn.Dispose()
         Sjk_adp.Dispose()
+        End Try
     End Sub
 
 
