@@ -41,7 +41,11 @@ Public Class UpdateTests
             File.WriteAllText(Path.Combine(site, "www.tcm-assist.example/update/中医疾病辨治(辅助)系统update.exe"), "installer")
             Dim installer As String = Application.StartupPath & "\Temp\中医疾病辨治(辅助)系统update.exe"
             File.Delete(installer)
+            ' The check runs once the window is up, as its Load starts it, and sets the menu item on
+            ' the window's thread when that thread next takes its queued calls.
+            Forms.MDIParent1.Show()
             setA.Invoke(Forms.MDIParent1, Nothing)
+            Application.DoEvents()
             Assert.Equal(ToolStripItemDisplayStyle.ImageAndText, item.DisplayStyle)
             Answer = DialogResult.Yes
             item.PerformClick()
@@ -52,6 +56,7 @@ Public Class UpdateTests
             Messages.Clear()
             File.WriteAllText(versionFile, "100")
             setA.Invoke(Forms.MDIParent1, Nothing)
+            Application.DoEvents()
             Assert.Equal(ToolStripItemDisplayStyle.Text, item.DisplayStyle)
             item.PerformClick()
             Assert.Equal({"目前为最新版本无需更新"}, Messages)

@@ -19,14 +19,16 @@ Public Class MDIParent1
     End Sub
     Private Sub setA()
         Try
-            更新ToolStripMenuItem.DisplayStyle = ToolStripItemDisplayStyle.Text
+            Me.BeginInvoke(New MethodInvoker(Sub() 更新ToolStripMenuItem.DisplayStyle = ToolStripItemDisplayStyle.Text))
             If My.Computer.Network.IsAvailable Then
-                Dim wc1 As New WebClient()
-                Dim mybyt1() As Byte = wc1.DownloadData("http://www.tcm-helper.example/update/123.txt")
+                Dim mybyt1() As Byte
+                Using wc1 As New WebClient()
+                    mybyt1 = wc1.DownloadData("http://www.tcm-helper.example/update/123.txt")
+                End Using
                 Dim content1 = System.Text.Encoding.Default.GetString(mybyt1)
                 Dim A = My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build
                 If Val(content1) > Val(A) Then
-                    更新ToolStripMenuItem.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+                    Me.BeginInvoke(New MethodInvoker(Sub() 更新ToolStripMenuItem.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText))
 
                 End If
             Else
@@ -138,8 +140,10 @@ Public Class MDIParent1
         If 更新ToolStripMenuItem.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText Then
             Try
                 If My.Computer.Network.IsAvailable Then
-                    Dim wc1 As New WebClient()
-                    Dim mybyt1() As Byte = wc1.DownloadData("http://www.tcm-helper.example/update/123.txt")
+                    Dim mybyt1() As Byte
+                    Using wc1 As New WebClient()
+                        mybyt1 = wc1.DownloadData("http://www.tcm-helper.example/update/123.txt")
+                    End Using
                     content = System.Text.Encoding.Default.GetString(mybyt1)
                     Dim re As DialogResult = MessageBox.Show("当前版本：" & My.Application.Info.Version.Major & My.Application.Info.Version.Minor & My.Application.Info.Version.Build & vbCrLf & "最新版本：" & content, My.Application.Info.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                     If re = Windows.Forms.DialogResult.Yes Then
@@ -258,11 +262,11 @@ Public Class MDIParent1
                 a.ResetFormControls(Me)
                 Me.Refresh()
             End If
+            Form1.保存ToolStripMenuItem.Text = "保存"
         Catch ex As Exception
 
         End Try
 
-        Form1.保存ToolStripMenuItem.Text = "保存"
         TrimWorkingSet(Process.GetCurrentProcess)
         TrimWorkingSet(Process.GetCurrentProcess)
         Me.Cursor = Cursors.Default
