@@ -216,20 +216,28 @@ Module Module1
     End Sub
     ''' <summary>
     ''' Start-up order matters. The data folder is prepared before the main window opens, and the
-    ''' user database is copied only on the run that creates the folder. An existing copy is
+    ''' user database is copied only when it is not already in the folder. An existing copy is
     ''' therefore never overwritten.
     ''' </summary>
     Sub Main()
         MDIParent1.更新ToolStripMenuItem.DisplayStyle = ToolStripItemDisplayStyle.Text
         Dim instance As Process = Process.GetCurrentProcess()
         Dim booo As String = CreateFile("C:\中医疾病辨治系统", True)
-        ' FolderStatus becomes "yes" only when CreateFile has just created the directory. If the
-        ' folder already exists or creation fails, it keeps its starting value and the copy is
-        ' skipped.
-        If FolderStatus = "yes" Then
-            ' If userdata.dll is absent beside the executable, FileCopy throws here and
-            ' Application.Run is never reached.
-            FileCopy(Application.StartupPath + "/userdata.dll", "C:\中医疾病辨治系统\userdata.dll")
+        If Not Directory.Exists("C:\中医疾病辨治系统") Then
+            MessageBox.Show(booo, SystemTitle)
+            Return
+        End If
+        ' The copy runs whenever userdata.dll is not yet in the folder, so a copy that failed on
+        ' an earlier run is tried again.
+        If Not File.Exists("C:\中医疾病辨治系统\userdata.dll") Then
+            ' If userdata.dll is absent beside the executable, FileCopy throws here, the message
+            ' is shown and Application.Run is never reached.
+            Try
+                FileCopy(Application.StartupPath + "/userdata.dll", "C:\中医疾病辨治系统\userdata.dll")
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, SystemTitle)
+                Return
+            End Try
             Dim dirinfo As New DirectoryInfo("C:\中医疾病辨治系统")
             ' Assigning Attributes replaces every existing attribute with Hidden alone.
             dirinfo.Attributes = FileAttributes.Hidden '将目录属性设置成隐藏
