@@ -77,7 +77,7 @@ Partial Public Class SymptomAttributesForm
         If ComboBox_by_re.Text = "yes" Then by_re = "cccccccccc" Else by_re = "ccccccccc"                               '热
         If ComboBox_by_huo.Text = "yes" Then by_huo = "cccccccccc" Else by_huo = "ccccccccc"                            '火
         If ComboBox_by_du.Text = "yes" Then by_du = "cccccccccc" Else by_du = "ccccccccc"                              '毒
-        If ComboBox_by_tang.Text = "yes" Then by_tang = "yes" Else by_tang = "ccccccccc"                        '痰
+        If ComboBox_by_tang.Text = "yes" Then by_tang = "cccccccccc" Else by_tang = "ccccccccc"                        '痰
         If ComboBox_by_xueyu.Text = "yes" Then by_xueyu = "cccccccccc" Else by_xueyu = "ccccccccc"                       '血瘀
         If ComboBox_by_qizi.Text = "yes" Then by_qizi = "cccccccccc" Else by_qizi = "ccccccccc"                        '七辛
         If ComboBox_by_shizi.Text = "yes" Then by_shizhi = "cccccccccc" Else by_shizhi = "ccccccccc"                     '食滞
@@ -114,9 +114,10 @@ Partial Public Class SymptomAttributesForm
 
         Dim CND As OleDbConnection
         Dim VAR As String
-        Dim cmd As OleDbCommand
+        Dim cmd As OleDbCommand = Nothing
 
         CND = New OleDbConnection(strCon_sjk)
+        Try
         CND.Open()
         cmd = New OleDbCommand
         cmd.Connection = CND
@@ -183,12 +184,14 @@ Partial Public Class SymptomAttributesForm
         ' message below still reports a change. If several rows share the name, all of them are
         ' updated.
         cmd.ExecuteNonQuery()
-        cmd.Dispose()
+        Finally
+            If cmd IsNot Nothing Then cmd.Dispose()
 
-        ' The connection is closed before the message box, so the database is released while the
-        ' dialog waits for the user.
-        CND.Close()
-        CND.Dispose()
+            ' The connection is closed before the message box, so the database is released while the
+            ' dialog waits for the user.
+            CND.Close()
+            CND.Dispose()
+        End Try
         MsgBox("已修改" & ComboBox_zzsx.Text)
 
     End Sub
