@@ -14,6 +14,8 @@ Partial Public Class SymptomAttributesForm
 
         Dim Conn As New OleDbConnection(strCon_sjk)
         Dim OleDbs_cmd As New OleDbCommand
+        Dim Rd As OleDbDataReader = Nothing
+        Try
         Conn.Open()
 
         Dim zx As String
@@ -21,7 +23,7 @@ Partial Public Class SymptomAttributesForm
         OleDbs_cmd.CommandText = "select id,zy_zhengxing  from zxybzxyhzxt   order by py asc"
         OleDbs_cmd.Connection = Conn
 
-        Dim Rd As OleDbDataReader = OleDbs_cmd.ExecuteReader()
+        Rd = OleDbs_cmd.ExecuteReader()
         Dim i As Integer = 0
         ' An empty table leaves the list empty and the label shows 0.
         If Rd.HasRows Then
@@ -35,11 +37,13 @@ Partial Public Class SymptomAttributesForm
                 End If
             End While
         End If
+        Finally
         ' The reader is closed before the connection it reads from.
-        Rd.Close()
+        If Rd IsNot Nothing Then Rd.Close()
         Conn.Close()
         Conn.Dispose()
         OleDbs_cmd.Dispose()
+        End Try
         ' The label shows the number of distinct types, not the number of rows read.
         Label2.Text = ComboBox_zzsx.Items.Count
     End Sub
