@@ -40,7 +40,7 @@ Partial Public Class SyndromeDiagnosisForm
         rdr.Read()
         ' The new id is the current maximum plus one, so a maximum of 57 gives 58. It is read
         ' before any input check, so the query runs even when nothing is added.
-        Dim shuzhu_length As Integer = Val(rdr(0))
+        Dim shuzhu_length As Integer = If(IsDBNull(rdr(0)), 0, Val(rdr(0)))
         myConn.Close()
         myConn.Dispose()
         rdr.Close()
@@ -106,6 +106,7 @@ Partial Public Class SyndromeDiagnosisForm
                 myConn1.Close()
                 myConn1.Dispose()
                 MyCmd1.Dispose()
+                ComboBox_xyjb.Items.Add(ComboBox_xyjb.Text)
                 MsgBox("已添加" & ComboBox_xyjb.Text)
             End If
         Else
@@ -314,6 +315,7 @@ Partial Public Class SyndromeDiagnosisForm
                 myConn.Close()
                 myConn.Dispose()
                 MyCmd.Dispose()
+                ListBox7.Items.Add(TextBox10.Text)
                 MsgBox("已添加" & TextBox10.Text)
             End If
         End If
