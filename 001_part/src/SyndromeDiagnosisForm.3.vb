@@ -19,9 +19,8 @@ Partial Public Class SyndromeDiagnosisForm
 
         dr.Read()
         Dim aid As Integer
-        ' zyjb must already hold at least one row. On an empty table max(id) is NULL, and the
-        ' conversion to Integer fails.
-        aid = dr.Item(0)
+        ' On an empty table max(id) is NULL, and aid stays 0.
+        If Not IsDBNull(dr.Item(0)) Then aid = dr.Item(0)
 
         cn.Close()
         cn.Dispose()
@@ -73,7 +72,7 @@ Partial Public Class SyndromeDiagnosisForm
                     ' blank.
                     jcgz = "无相关西医疾病"
                 Else
-                    jcgz = ComboBox8.Text
+                    jcgz = ComboBox9.Text
                 End If
 
                 Dim mycon_zjzldb As New OleDbConnection(strCon_sjk)
@@ -145,7 +144,7 @@ Partial Public Class SyndromeDiagnosisForm
                 mycom_zjzldb.Parameters.AddWithValue("@zy_zzmc", wrapper.EncryptData(ComboBox3.Text))
                 mycom_zjzldb.Parameters.AddWithValue("@binji", Trim(TextBox3.Text))
                 mycom_zjzldb.Parameters.AddWithValue("@sm", Trim(TextBox1.Text))
-                mycom_zjzldb.Parameters.AddWithValue("@xyjb", Trim(ComboBox9.Text))
+                mycom_zjzldb.Parameters.AddWithValue("@xyjb", xyjbzz)
                 mycom_zjzldb.Parameters.AddWithValue("@id", ComboBox2.Text)
                 mycom_zjzldb.ExecuteNonQuery()
 
@@ -170,6 +169,7 @@ Partial Public Class SyndromeDiagnosisForm
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         'listbox3
+        ListBox3.Items.Clear()
         If ComboBox3.Items.Count > 0 Then
 
 
@@ -603,6 +603,10 @@ Partial Public Class SyndromeDiagnosisForm
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        If ComboBox14.Text = "" Or ComboBox_qx.Text = "" Or ComboBox_zjzlbz.Text = "" Or TextBox_zccz.Text = "" Then
+            MsgBox("资料不完整")
+            Exit Sub
+        End If
 
         Dim mycon_zjzldb As New OleDbConnection(strCon_sjk)
         Dim mycom_zjzldb As New OleDbCommand
@@ -616,7 +620,7 @@ Partial Public Class SyndromeDiagnosisForm
         mycom_zjzldb.Parameters.AddWithValue("@xwmc", wrapper.EncryptData(Trim(ComboBox_qx.Text)))
         mycom_zjzldb.Parameters.AddWithValue("@zz", wrapper.EncryptData(Trim(ComboBox_zjzlbz.Text)))
         mycom_zjzldb.Parameters.AddWithValue("@zfa", wrapper.EncryptData(Trim(TextBox_zccz.Text)))
-        mycom_zjzldb.Parameters.AddWithValue("@id", ComboBox2.Text)
+        mycom_zjzldb.Parameters.AddWithValue("@id", ComboBox14.Text)
         mycom_zjzldb.ExecuteNonQuery()
 
         mycom_zjzldb.Dispose()
@@ -638,9 +642,9 @@ Partial Public Class SyndromeDiagnosisForm
         Dim cm As New OleDbCommand
 
         cn.Open()
-        ' The two tables are listed with no join condition, so each zjxw row comes back once per
-        ' zjzl row. Only the zz list is deduplicated, and that happens after decryption.
-        cm.CommandText = " select zjxw.xwmc as jlxw,zz from zjxw,zjzl    "
+        ' The two tables are read separately, so each zjxw row comes back once.
+        ' Only the zz list is deduplicated, and that happens after decryption.
+        cm.CommandText = " select zjxw.xwmc as jlxw from zjxw    "
 
         cm.Connection = cn
         Dim dr As OleDbDataReader
@@ -648,6 +652,13 @@ Partial Public Class SyndromeDiagnosisForm
 
         While dr.Read()
             ComboBox_qx.Items.Add(dr("jlxw"))
+        End While
+        dr.Close()
+
+        cm.CommandText = " select zz from zjzl    "
+        dr = cm.ExecuteReader
+
+        While dr.Read()
             If Not ComboBox_zjzlbz.Items.Contains(wrapper.DecryptData(dr("zz"))) Then
                 ComboBox_zjzlbz.Items.Add(wrapper.DecryptData(dr("zz")))
             End If
