@@ -64,7 +64,7 @@ Partial Public Class SyndromeDiagnosisForm
                 ComboBox11.Items.Add(Trim(Reader("id")))
                 ComboBox_xyjb.Items.Add(wrapper.DecryptData(Reader("xy_zzmc")))
 
-                If Not ComboBox13.Items.Contains(Reader("tezheng")) Then
+                If Not ComboBox13.Items.Contains(Trim(Reader("tezheng"))) Then
                     ComboBox13.Items.Add(Trim(Reader("tezheng")))
                 End If
 
@@ -158,7 +158,9 @@ Partial Public Class SyndromeDiagnosisForm
                     ' fangji queries below all read their key from it. If no row matched, it keeps
                     ' whatever id was there before.
                     ComboBox11.Text = sq2("id")
-                    ComboBox_xyjb.Items.Add(wrapper.DecryptData(sq2("xy_zzmc")))
+                    If Not ComboBox_xyjb.Items.Contains(wrapper.DecryptData(sq2("xy_zzmc"))) Then
+                        ComboBox_xyjb.Items.Add(wrapper.DecryptData(sq2("xy_zzmc")))
+                    End If
                     TextBox2.Text = sq2("binji")
                     TextBox4.Text = sq2("sm")
 
