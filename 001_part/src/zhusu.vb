@@ -293,6 +293,7 @@ Public Class zhusu
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
+        Dim con As OleDbConnection = Nothing
 
         Try
 
@@ -307,7 +308,7 @@ Public Class zhusu
             ComboBox_xyjbmc.Text = ""
             If Not TextBox2.Text = "" Then
 
-                Dim con As New OleDbConnection(strCon_sjk)
+                con = New OleDbConnection(strCon_sjk)
 
                 Dim cmd As New OleDbCommand
                 Dim mydatareader2 As OleDbDataReader
@@ -360,7 +361,7 @@ Public Class zhusu
 
             End If
         Catch ex As Exception
-
+            If con IsNot Nothing Then con.Dispose()
         End Try
     End Sub
     Private Sub ComboBox_xyjbmc_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_xyjbmc.SelectedIndexChanged
