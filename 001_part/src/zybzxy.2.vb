@@ -68,11 +68,13 @@ Partial Public Class zybzxy
             Dim i2 As Integer
             Dim C3 As New OleDb.OleDbConnection(Module1.strCon_sjk)
             Dim comm3 As New OleDb.OleDbCommand()
+            Dim dr3 As OleDbDataReader = Nothing
+            Try
             C3.Open()
             comm3.CommandText = " select id,zzmc,zyfjmc,zhifa,zx_binji,zzbj,zx_binji,用法 from fangji where  zy_zhengxing=? and  probility=" & zuid & "  order by probility desc"
             comm3.Parameters.AddWithValue("?", fffg3)
             comm3.Connection = C3
-            Dim dr3 As OleDbDataReader = comm3.ExecuteReader
+            dr3 = comm3.ExecuteReader
 
             If dr3.HasRows Then
                 ' Each row overwrites the prescription name, method and usage, so the last row
@@ -120,7 +122,10 @@ Partial Public Class zybzxy
                     End If
                 End While
             End If
-            dr3.Close() : comm3 = Nothing : C3.Close() : C3.Dispose()
+            Finally
+                If dr3 IsNot Nothing Then dr3.Close()
+                comm3 = Nothing : C3.Close() : C3.Dispose()
+            End Try
             Dim C_czz As New OleDb.OleDbConnection(Module1.strCon_sjk)
             Dim comm_czz As New OleDb.OleDbCommand()
             C_czz.Open()
