@@ -24,6 +24,7 @@ Partial Public Class zybzxy
 
             RichTextBoxzysm.Clear()
             Dim conn_obj_sjk As New OleDbConnection(Module1.strCon_sjk)
+            Try
             Dim comd_obj_sjk As New OleDbCommand
             conn_obj_sjk.Open()
 
@@ -40,7 +41,7 @@ Partial Public Class zybzxy
                 ' If several rows match, the last row read decides the description, the colour and
                 ' hzids.
                 Do While reader.Read
-                    If reader("sm") IsNot "" Then
+                    If Not IsDBNull(reader("sm")) AndAlso reader("sm").ToString() <> "" Then
                         RichTextBoxzysm.Text = reader("sm")
                         ' hzids is set only for a row that takes this branch. Otherwise it keeps
                         ' the Integer default of 0, and the symptom query below runs with id=0.
@@ -107,8 +108,10 @@ Partial Public Class zybzxy
             reader_a.Close()
             comd_obj_a = Nothing
 
+            Finally
             conn_obj_sjk.Close()
             conn_obj_sjk.Dispose()
+            End Try
         End If
     End Sub
 
