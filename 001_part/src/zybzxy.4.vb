@@ -163,6 +163,10 @@ Partial Public Class zybzxy
                 MsgBox("中药十八反之: 藜芦反细辛", MsgBoxStyle.Exclamation, "系统警告")
 
             End If
+            If ListBox10.Items.Contains(cy2) And ListBox10.Items.Contains(cy8) Then
+                MsgBox("中药十八反之: 藜芦反白芍", MsgBoxStyle.Exclamation, "系统警告")
+
+            End If
             If ListBox10.Items.Contains(cy2) And ListBox10.Items.Contains(cy9) Then
                 MsgBox("中药十八反之: 藜芦反赤芍", MsgBoxStyle.Exclamation, "系统警告")
 
@@ -185,8 +189,8 @@ Partial Public Class zybzxy
             End If
 
 
-            If ListBox10.Items.Contains(ty2) And ListBox10.Items.Contains(ty7) Then
-                MsgBox("中药十八反之: 乌头反 白蔹", MsgBoxStyle.Exclamation, "系统警告")
+            If ListBox10.Items.Contains(ty2) And ListBox10.Items.Contains(ty6) Then
+                MsgBox("中药十八反之: 乌头反 浙贝母", MsgBoxStyle.Exclamation, "系统警告")
 
             End If
             If ListBox10.Items.Contains(ty2) And ListBox10.Items.Contains(ty8) Then
@@ -224,8 +228,8 @@ Partial Public Class zybzxy
             End If
 
 
-            If ListBox10.Items.Contains(du5) And ListBox10.Items.Contains(ty7) Then
-                MsgBox("中药十八反之: 川乌反 白蔹", MsgBoxStyle.Exclamation, "系统警告")
+            If ListBox10.Items.Contains(du5) And ListBox10.Items.Contains(ty6) Then
+                MsgBox("中药十八反之: 川乌反 浙贝母", MsgBoxStyle.Exclamation, "系统警告")
 
             End If
             If ListBox10.Items.Contains(du5) And ListBox10.Items.Contains(ty8) Then
@@ -287,6 +291,7 @@ Partial Public Class zybzxy
             Commandgl2.Connection = Connsjkg
             Dim Readerrr2 As OleDbDataReader
             Readerrr2 = Commandgl2.ExecuteReader
+            iidd = 0
             If Readerrr2.HasRows Then
 
                 ' Every row overwrites iidd and the text boxes, so the last row read wins.
@@ -321,8 +326,8 @@ Partial Public Class zybzxy
             Dim Readerrrr As OleDbDataReader
             ConnsjkgD.Open()
             Dim kk As String = ""
-            ' Uses the id from the last row above. If that query returned no rows, iidd still
-            ' holds the id from the previous selection.
+            ' Uses the id from the last row above. If that query returned no rows, iidd is 0
+            ' and no symptoms or herbs are found.
             CommandglD.CommandText = " select zzmc from fangji where  id=" & iidd & "  group by zzmc order by zzmc desc"
             CommandglD.Connection = ConnsjkgD
             Readerrrr = CommandglD.ExecuteReader
