@@ -113,6 +113,7 @@ Partial Public Class SymptomAttributesForm
             ' change together.
             If ComboBox_biaozheng.Text = "yes" Then ComboBox_biaozheng.BackColor = Color.Red Else ComboBox_biaozheng.BackColor = Color.White
             If ComboBox_lizheng.Text = "yes" Then ComboBox_lizheng.BackColor = Color.Red Else ComboBox_lizheng.BackColor = Color.White
+            If ComboBox_banbiaobanlizheng.Text = "yes" Then ComboBox_banbiaobanlizheng.BackColor = Color.Red Else ComboBox_banbiaobanlizheng.BackColor = Color.White
             If ComboBox_bx_hrjz.Text = "yes" Then ComboBox_bx_hrjz.BackColor = Color.Red Else ComboBox_bx_hrjz.BackColor = Color.White
             If ComboBox_bx_xu.Text = "yes" Then ComboBox_bx_xu.BackColor = Color.Red Else ComboBox_bx_xu.BackColor = Color.White
             If ComboBox_bx_han.Text = "yes" Then ComboBox_bx_han.BackColor = Color.Red Else ComboBox_bx_han.BackColor = Color.White
