@@ -102,6 +102,7 @@ Partial Public Class SyndromeDiagnosisForm
                 mycon_zjzldb.Dispose()
 
                 mylog_zjzldb.Dispose()
+                ComboBox3.Items.Add(ComboBox3.Text)
 
                 MsgBox("已添加" & ComboBox3.Text)
             End If
