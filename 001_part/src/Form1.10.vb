@@ -330,7 +330,7 @@ Partial Public Class Form1
                 equdr3 = equcom3.ExecuteReader
                 If equdr3.HasRows Then
                     Do While equdr3.Read()
-                        If Not CheckedListBox1.Items.Contains(wrapper.DecryptData(equdr3("zyfjmc"))) Then
+                        If Not CheckedListBox1.Items.Contains(Trim(wrapper.DecryptData(equdr3("zyfjmc")))) Then
                             CheckedListBox1.Items.Add(Trim(wrapper.DecryptData(equdr3("zyfjmc"))))
                         End If
 
