@@ -15,12 +15,15 @@ Partial Public Class Form1
 
         ' The panel's place on the screen, border included.
         Dim rectSrc As Rectangle = Panel_zymzbl.Parent.RectangleToScreen(Panel_zymzbl.Bounds)
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(rectSrc.Width, rectSrc.Height, mygraphics)
         Dim memoryGrahics As Graphics = System.Drawing.Graphics.FromImage(memoryImage)
         ' Pending paints first, so that the menu just closed is not copied with the panel.
         Application.DoEvents()
         '将屏幕上的这块区域复制到位图
         memoryGrahics.CopyFromScreen(rectSrc.Location, Point.Empty, rectSrc.Size)
+        memoryGrahics.Dispose()
+        mygraphics.Dispose()
     End Sub
 
     ''' <summary>
@@ -112,7 +115,9 @@ Partial Public Class Form1
                 TreeView1.SelectedNode.Nodes.Add(tmpnode)
 
             Loop
-            TreeView1.SelectedNode.Text = TreeView1.SelectedNode.Text & "(" & jishu & "条)"
+            If Not TreeView1.SelectedNode.Text.EndsWith("(" & jishu & "条)") Then
+                TreeView1.SelectedNode.Text = TreeView1.SelectedNode.Text & "(" & jishu & "条)"
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
 
@@ -418,6 +423,7 @@ Partial Public Class Form1
             If ComboBox_zhxm.Text <> "" Then
                 ComboBox5.Items.Clear()
                 ComboBox17.Items.Clear()
+                ComboBox_zuzi.Items.Clear()
                 Dim mycon As New OleDbConnection(strCon)
                 Dim mycmd As New OleDbCommand
                 Dim ssq As OleDbDataReader

@@ -249,6 +249,8 @@ Partial Public Class GLEHR
             mycommand = New OleDbCommand
 
             Me.ComboBox1.Items.Clear()
+            Me.ComboBox_zuzi.Items.Clear()
+            Me.ComboBo_lxfs.Items.Clear()
 
             myconnection.Open()
             ' Rows come newest first, and each row overwrites the same fields. The form therefore
@@ -283,7 +285,6 @@ Partial Public Class GLEHR
                 Me.ComboBox1.Text = Trim(mydatareader.Item("id"))
                 Me.ComboBox1.Items.Add((Trim(mydatareader.Item("id"))))
                 ' Addresses are de-duplicated, but contact entries are added once per visit row.
-                ' Neither list is cleared here, so items build up across patients.
                 If Not ComboBox_zuzi.Items.Contains(Trim(mydatareader.Item("住址"))) Then
                     ComboBox_zuzi.Items.Add(Trim(mydatareader.Item("住址")))
                 End If
