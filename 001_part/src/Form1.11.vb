@@ -426,7 +426,7 @@ Partial Public Class Form1
             Dim idyao As Integer
             If DtReader1.HasRows Then
                 While DtReader1.Read
-                    If DtReader1("sm") IsNot "" Then
+                    If Not IsDBNull(DtReader1("sm")) AndAlso CStr(DtReader1("sm")) <> "" Then
                         RichTextBoxzysm.Text = DtReader1("sm")
                         idyao = DtReader1("id")
                     Else

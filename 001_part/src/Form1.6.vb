@@ -119,7 +119,7 @@ Partial Public Class Form1
             Dim OleDbDataReader_sjks As OleDbDataReader = OleDbCommand_sjks.ExecuteReader()
             If OleDbDataReader_sjks.HasRows Then
                 Do While OleDbDataReader_sjks.Read()
-                    If OleDbDataReader_sjks("sm") IsNot "" Then
+                    If Not IsDBNull(OleDbDataReader_sjks("sm")) AndAlso CStr(OleDbDataReader_sjks("sm")) <> "" Then
                         Me.RichTextBoxzysm.Text = OleDbDataReader_sjks("sm")
                         C_id = OleDbDataReader_sjks("id")
                     Else
@@ -193,7 +193,7 @@ Partial Public Class Form1
             Dim OleDbDataReader_sjks As OleDbDataReader = OleDbCommand_sjks.ExecuteReader()
             If OleDbDataReader_sjks.HasRows Then
                 Do While OleDbDataReader_sjks.Read()
-                    If OleDbDataReader_sjks("sm") IsNot "" Then
+                    If Not IsDBNull(OleDbDataReader_sjks("sm")) AndAlso CStr(OleDbDataReader_sjks("sm")) <> "" Then
                         Me.RichTextBoxzysm.Text = OleDbDataReader_sjks("sm")
                         C_id = OleDbDataReader_sjks("id")
                     Else
@@ -397,7 +397,7 @@ Partial Public Class Form1
                 ' Unlike the herb-list handlers, C_id is taken from every row, whether or not it
                 ' has a description.
                 C_id = OleDbDataReader_sjks("id")
-                If OleDbDataReader_sjks("sm") IsNot "" Then
+                If Not IsDBNull(OleDbDataReader_sjks("sm")) AndAlso CStr(OleDbDataReader_sjks("sm")) <> "" Then
                     Me.RichTextBoxzysm.Text = OleDbDataReader_sjks("sm")
                     _contraindicationText = OleDbDataReader_sjks("禁忌")
                 Else

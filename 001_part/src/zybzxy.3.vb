@@ -139,7 +139,7 @@ Partial Public Class zybzxy
 
             If reader.HasRows Then
                 Do While reader.Read
-                    If reader("sm") IsNot "" Then
+                    If Not IsDBNull(reader("sm")) AndAlso reader("sm").ToString() <> "" Then
                         RichTextBoxzysm.Text = reader("sm")
                         hzids = reader("id")
                     Else
@@ -219,7 +219,7 @@ Partial Public Class zybzxy
 
             If reader.HasRows Then
                 Do While reader.Read
-                    If reader("sm") IsNot "" Then
+                    If Not IsDBNull(reader("sm")) AndAlso reader("sm").ToString() <> "" Then
                         RichTextBoxzysm.Text = reader("sm")
                         hzids = reader("id")
                     Else
@@ -302,7 +302,7 @@ Partial Public Class zybzxy
 
             If reader.HasRows Then
                 Do While reader.Read
-                    If reader("sm") IsNot "" Then
+                    If Not IsDBNull(reader("sm")) AndAlso reader("sm").ToString() <> "" Then
                         RichTextBoxzysm.Text = reader("sm")
                         hzids = reader("id")
                     Else
