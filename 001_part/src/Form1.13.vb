@@ -223,6 +223,7 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("?", wrapper.EncryptData(ComboBox_fj.Text))
             cmd.Parameters.AddWithValue("?", zuid)
             cmd.Connection = con
+            RecordId = 0
             Dim dr As OleDbDataReader = cmd.ExecuteReader
             While dr.Read
                 RecordId = dr("id")
