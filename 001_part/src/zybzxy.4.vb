@@ -72,8 +72,10 @@ Partial Public Class zybzxy
                 GLEHR.TextBox27.Text = WesternDiseaseName & "[" & TextBox_zxzx.Text & " ]"
             End If
         Else
-            If TcmDiseaseName <> "" Then
+            If TcmDiseaseName <> "" And TextBox_zxzx.Text <> "" Then
                 GLEHR.TextBox27.Text = TcmDiseaseName & "(" & TextBox_zxzx.Text & ")"
+            ElseIf TcmDiseaseName <> "" Then
+                GLEHR.TextBox27.Text = TcmDiseaseName
 
             Else
                 GLEHR.TextBox27.Text = TextBox_zxzx.Text
