@@ -7,7 +7,7 @@ Partial Public Class HerbProbabilityUpdater
     ''' </summary>
     Sub BuildZhengQiPanel()
         Dim Fleimin As String = "正气"
-        Form1.FlowLayoutPanel3.Controls.Clear()
+        ClearPanelControls(Form1.FlowLayoutPanel3)
         ' Clear also removes the header label, so it is added back first to keep it at the top of
         ' the flow layout.
         Form1.FlowLayoutPanel3.Controls.Add(Form1.Label56)
@@ -124,7 +124,7 @@ Partial Public Class HerbProbabilityUpdater
         conSjk.Close()
         conSjk.Dispose()
 
-        Form1.FlowLayoutPanel4.Controls.Clear()
+        ClearPanelControls(Form1.FlowLayoutPanel4)
         Dim conSjk1 = New OleDb.OleDbConnection(strCon_sjk)
         Dim sqlcom2, sqlcom3 As OleDb.OleDbCommand
         Dim L1 As Label
