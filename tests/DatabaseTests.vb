@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The program's Jet SQL through its OleDb stand-in (stubs/OleDb.vb, over SQLite) and the DAO
-''' compaction (stubs/DAO.vb), issue 4.
+''' compaction (stubs/DAO.vb).
 ''' </summary>
 Public Class DatabaseTests
     Inherits ClosesWindows

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Form1's symptom entry, diagnosis and prescription (issue 7, jobs 11-19), on a small knowledge
+''' Form1's symptom entry, diagnosis and prescription, on a small knowledge
 ''' base: the symptom 头痛(外感) of the TCM disease 头痛 and the Western disease 偏头痛, and the formula
 ''' 川芎茶调散 (川芎 12 g, 白芷 6 g) of the syndrome 风寒头痛.
 ''' </summary>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports ProgramSettings = 中医疾病辨治_辅助_系统.My.Settings
 
 ''' <summary>
-''' The program's start, its login and the main window's menus (jobs 1, 4-7 and 10).
+''' The program's start, its login and the main window's menus.
 ''' </summary>
 Public Class StartTests
     Inherits ClosesWindows

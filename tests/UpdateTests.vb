@@ -4,7 +4,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 
 ''' <summary>
-''' 更新 (job 8): the version check against stubs/update_server.py, reached as a proxy.
+''' 更新: the version check against stubs/update_server.py, reached as a proxy.
 ''' </summary>
 Public Class UpdateTests
     Inherits ClosesWindows

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Form1's visits: 保存, 已诊患者, the follow-up, printing and the clipboard (jobs 20-24).
+''' Form1's visits: 保存, 已诊患者, the follow-up, printing and the clipboard.
 ''' </summary>
 Public Class VisitTests
     Inherits ClosesWindows
