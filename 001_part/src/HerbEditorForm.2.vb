@@ -309,7 +309,8 @@ Partial Class HerbEditorForm
 
         oleconnetion_fk.Open()
         Dim biaoge As String
-        ' This writes the flag to table zz1, while the list in Button4 filters ok=0 on table zz.
+        ' zz1 is a saved query over zz, so this marks the row that the list in Button4 (ok=0 on
+        ' zz) then leaves out.
         biaoge = "update zz1 set  ok =100 where zzmc = ? "
 
         OleDbCommand1.CommandText = biaoge

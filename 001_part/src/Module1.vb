@@ -188,8 +188,8 @@ Module Module1
     Public FolderStatus As String = "0ff"
     Public PrescriptionRecord As String = ""
     ''' <summary>
-    ''' Never throws. The result is a status message or the exception text, so callers must check
-    ''' FolderStatus rather than the return value.
+    ''' Never throws. The result is a status message or the exception text, and FolderStatus becomes
+    ''' "yes" only when this call creates the folder.
     ''' </summary>
     Function CreateFile(ByVal path As String, ByVal IsDirectorySecurity As Boolean) As String
         Try
