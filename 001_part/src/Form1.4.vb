@@ -1,7 +1,6 @@
 Option Explicit On
 Imports System.Drawing.Imaging
 Imports System.Data.OleDb
-Imports System.Runtime.InteropServices
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

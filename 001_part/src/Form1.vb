@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.Runtime.InteropServices
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
 
