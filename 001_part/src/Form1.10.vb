@@ -83,11 +83,7 @@ Partial Public Class Form1
 
         End If
         ' The count label shows the number found, and an empty result shows zero.
-        If ListBox2.Items.Count > 0 Then
-            Label59.Text = "病症查找(" + CStr(ListBox2.Items.Count) + ")条"
-        Else
-            Label59.Text = "病症查找(0)条"
-        End If
+        Label59.Text = "病症查找(" + CStr(ListBox2.Items.Count) + ")条"
 
     End Sub
     Private Sub ComboBox_zztd_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_zztd.SelectedIndexChanged
@@ -236,11 +232,7 @@ Partial Public Class Form1
             zbcom.Dispose()
             zbcon.Close()
             zbcon.Dispose()
-            If ComboBox_xzbszz.Items.Count > 0 Then
-                Label1.Text = "伴随症状(" + CStr(ComboBox_xzbszz.Items.Count) + ")"
-            Else
-                Label1.Text = "伴随症状(0)"
-            End If
+            Label1.Text = "伴随症状(" + CStr(ComboBox_xzbszz.Items.Count) + ")"
 
         Else
             ComboBox_zztd.Items.Clear()
