@@ -486,8 +486,6 @@ Partial Public Class Form1
         PrintDialog1.PrinterSettings.ToPage = 1
         Dim hx As System.Windows.Forms.DialogResult = PrintDialog1.ShowDialog()
         If hx = Windows.Forms.DialogResult.OK Then
-            RemoveHandler PrintDocument1.PrintPage, AddressOf PrintDocument1_PrintPage
-            AddHandler PrintDocument1.PrintPage, AddressOf PrintDocument1_PrintPage
             PrintDocument1.Print()
         End If
     End Sub

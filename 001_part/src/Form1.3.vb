@@ -11,7 +11,7 @@ Partial Public Class Form1
 
     Private printOffset As Integer = 0 '已打印的字符数
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Using myPen As Pen = New Pen(Drawing.Color.Blue, 2), printFont As New Drawing.Font("宋体", 12)
             Me.PrintDocument1.DefaultPageSettings = pageset '设置打印机对象页面为用户定义页面
             ' Draws as much of the remaining text as fits in the page from 10,10 and asks for
