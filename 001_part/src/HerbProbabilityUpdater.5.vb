@@ -516,9 +516,6 @@ Partial Public Class HerbProbabilityUpdater
         panel.Controls.Clear()
         For Each c As Control In oldControls
             If c IsNot Form1.Label56 AndAlso c IsNot Form1.NumericUpDown1 Then
-                If TypeOf c Is NumericUpDown Then
-                    RemoveHandler c.Click, AddressOf Btns_Click
-                End If
                 c.Dispose()
             End If
         Next
