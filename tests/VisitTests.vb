@@ -112,6 +112,22 @@ Public Class VisitTests
     End Sub
 
     <Fact>
+    Public Sub SeenPatients_ANameWithASpace_OpensItsOwnVisit_AndIsDeleted()
+        Dim f As Form1 = OpenVisit()
+        VisitSql("insert into zhuanzhebl (患者姓名, 拼音, id, 主诉) values ('John Smith', 'JS', ?, '咳嗽')", Date.Today.AddHours(9))
+        f.TextBox7.Text = "js"
+        f.ListBox1.SelectedIndex = 0
+        Assert.Equal("John Smith", f.ComboBox_zhxm.Text)
+        Assert.Equal("咳嗽", f.ComboBox_blzyzz.Text)
+        Assert.Empty(f.ListBoxycfy.Items)
+
+        Answer = DialogResult.Yes
+        f.删除病人ToolStripMenuItem.PerformClick()
+        Assert.Equal({"需要删除 John Smith?", "已删除John Smith"}, Messages)
+        Assert.Equal(1L, VisitSql("select count(*) from zhuanzhebl"))
+    End Sub
+
+    <Fact>
     Public Sub FollowUp_SavesTheOutcome_TakesThePrescriptionToChange_AndLaysItOutToPrint()
         Dim f As Form1 = OpenVisit()
         f.RadioButton1_bl.Checked = True

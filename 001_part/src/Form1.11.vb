@@ -373,7 +373,7 @@ Partial Public Class Form1
             Dim bbb4 As String
             bbb4 = msgg3
             bbb = Split(bbb4, " ")
-            bbb2 = String.Join("       ", bbb, 1, bbb.Length - 1)
+            bbb2 = String.Join(" ", bbb, 1, bbb.Length - 1)
             bbb3 = String.Join("       ", bbb, 0, 1)
             Dim KL As MsgBoxResult = MsgBox("需要删除 " & bbb2 & "?", MsgBoxStyle.YesNo)
             If KL = vbYes Then

@@ -413,9 +413,9 @@ Partial Public Class Form1
             xmtmp2 = bmazh
             ' This splits on a single space: the first token becomes bzszh (matched against id2)
             ' and the remaining tokens become the name. For "A B", bzszh is "A" and bzzz is "B". A
-            ' name that itself has spaces is rejoined with seven spaces, not one.
+            ' name that itself has spaces is rejoined with its single spaces.
             xm2 = Split(xmtmp2, " ")
-            bzzz = String.Join("       ", xm2, 1, xm2.Length - 1)
+            bzzz = String.Join(" ", xm2, 1, xm2.Length - 1)
             bzszh = String.Join("       ", xm2, 0, 1)
             ComboBox_zhxm.Text = bzzz  '病人的姓名
 

@@ -429,7 +429,7 @@ Partial Public Class GLEHR
 
             Dim s2 As String = wo
             man_arry = Split(s2, " ")
-            wo = String.Join("       ", man_arry, 1, man_arry.Length - 1)
+            wo = String.Join(" ", man_arry, 1, man_arry.Length - 1)
 
 
             Me.ComboBox_zhxm.Text = wo

@@ -9,7 +9,7 @@ Partial Public Class HerbProbabilityUpdater
         If GLEHR.ListBox1.Text <> "" Then
             Dim msgg() As String = Split(GLEHR.ListBox1.Text, "       ")
             Dim bbb() As String = Split(msgg(0), " ")
-            Dim bbb2 As String = String.Join("       ", bbb, 1, bbb.Length - 1)
+            Dim bbb2 As String = String.Join(" ", bbb, 1, bbb.Length - 1)
             If MsgBox("需要删除 " & bbb2 & "?", MsgBoxStyle.YesNo) = vbYes Then
                 Dim conn As New OleDbConnection(strCon)
                 Dim cmd As New OleDbCommand
