@@ -399,6 +399,7 @@ Partial Public Class Form1
             Dim qbfy, bzzz, bzszh, hzfyl, zysj, bmazh As String
             Button4.Enabled = True '查看方解，仅在任意历史情况下可用
             hzfyl = ""  '保证前一个值清空
+            _relatedTreatments = ""
             zysj = ListBox1.Text
             Dim xm2() As String
             Dim xmtmp() As String
