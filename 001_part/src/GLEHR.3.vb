@@ -233,12 +233,13 @@ Partial Public Class GLEHR
         Label19.Text = Module1.IdCardNumber
         CaptureScreen1()
 
-        Me.PrintDialog1.ShowDialog() '弹出打印设置界面，以确定使用哪台打印机打印
-        Dim pd As New PrintDocument '定义PrintDocument对象
-        ' The document prints to whatever printer the dialog left selected.
-        pd.PrinterSettings = Me.PrintDialog1.PrinterSettings  '指定打印参数 ，包括使用哪台打印机
-        AddHandler pd.PrintPage, AddressOf Document_PrintPage    '指定打印机事件，即需要打印的内容
-        pd.Print()  '开始按指定要求打印
+        If Me.PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then '弹出打印设置界面，以确定使用哪台打印机打印
+            Dim pd As New PrintDocument '定义PrintDocument对象
+            ' The document prints to the printer chosen in the dialog.
+            pd.PrinterSettings = Me.PrintDialog1.PrinterSettings  '指定打印参数 ，包括使用哪台打印机
+            AddHandler pd.PrintPage, AddressOf Document_PrintPage    '指定打印机事件，即需要打印的内容
+            pd.Print()  '开始按指定要求打印
+        End If
     End Sub
 
     Private Sub ComboBox_zhxm_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_zhxm.SelectedIndexChanged
