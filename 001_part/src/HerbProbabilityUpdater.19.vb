@@ -164,7 +164,7 @@ Partial Public Class HerbProbabilityUpdater
                     Module1.bw_sanj123 = Module1.bw_sanj123 + 1
                 End If
                 If dr("by_fong") = "cccccccccc" Then
-                    Module1.bw_sanj123 = Module1.bw_sanj123 + 1
+                    Module1.by_fong123 = Module1.by_fong123 + 1
                 End If
 
                 If dr("by_han") = "cccccccccc" Then
